@@ -1,0 +1,5 @@
+Partial Public Class Key
+    Inherits System.Windows.Forms.Form
+
+
+End Class

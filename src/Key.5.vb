@@ -1,0 +1,622 @@
+Partial Public Class Key : Inherits System.Windows.Forms.Form
+
+    Private Sub Funkcne_prec_popisky(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F1.MouseLeave, F2.MouseLeave, F3.MouseLeave, F4.MouseLeave, F5.MouseLeave, F6.MouseLeave, F7.MouseLeave, F8.MouseLeave, F9.MouseLeave, F10.MouseLeave, F11.MouseLeave, F12.MouseLeave, F13.MouseLeave, F14.MouseLeave, F15.MouseLeave, F16.MouseLeave, F17.MouseLeave
+        ' Clears the tip that hovering a function key put in panel 0.
+        SBar.Panels.Item(0).Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Right-button presses on letter keys run file and clipboard commands instead of typing.
+    ''' </summary>
+    Private Sub WinCtrlFunkcie(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LetterKeyO.MouseDown, LetterKeyP.MouseDown, LetterKeyR.MouseDown, LetterKeyE.MouseDown, LetterKeyZ.MouseDown, LetterKeyV.MouseDown, LetterKeyC.MouseDown, LetterKeyX.MouseDown, LetterKeyY.MouseDown, F.MouseDown, LetterKeyS.MouseDown, LetterKeyD.MouseDown, L.MouseDown, LetterKeyM.MouseDown, LetterKeyN.MouseDown, SpecialKeyLabelPP.MouseDown, ZZ.MouseDown, SpecialKeyLabelRR.MouseDown, SpecialKeyLabelEE.MouseDown, LL.MouseDown, FF.MouseDown, SpecialKeyLabelDD.MouseDown, SpecialKeyLabelSS.MouseDown, SpecialKeyLabelNN.MouseDown, SpecialKeyLabelVV.MouseDown, SpecialKeyLabelCC.MouseDown, SpecialKeyLabelXX.MouseDown, YY.MouseDown
+        Dim K As String
+
+
+        If e.Button = Windows.Forms.MouseButtons.Right Then
+
+            ' Raised before dispatching so that Napis drops the letter this same key would
+            ' otherwise type.
+            Wstatus = True
+
+            ' Matching uses the control's run-time Name. A name that matches none of the cases
+            ' below only sets Wstatus.
+            K = sender.name
+
+            If K = "E" Or K = "EE" Then
+                ' TopMost is dropped so that the launched window or dialog can appear above the
+                ' keyboard.
+                Me.TopMost = False
+                System.Diagnostics.Process.Start("comp.lnk")
+            End If
+
+            If K = "R" Or K = "RR" Then
+                Me.TopMost = False
+                System.Diagnostics.Process.Start("run.lnk")
+            End If
+
+            If K = "D" Or K = "DD" Then
+                System.Diagnostics.Process.Start("showDTP.scf")
+            End If
+
+            If K = "M" Then System.Diagnostics.Process.Start("showDTP.scf")
+
+            If K = "O" Then
+                Me.TopMost = False
+                OpenFile(sender, e)
+            End If
+
+            If K = "P" Or K = "PP" Then
+                Me.TopMost = False
+                Printing(sender, e)
+            End If
+
+            If K = "S" Or K = "SS" Then
+                Me.TopMost = False
+                SaveFile(sender, e)
+            End If
+
+            If K = "N" Or K = "NN" Then
+                Me.TopMost = False
+                NewFile(sender, e)
+            End If
+
+            If K = "X" Or K = "XX" Then
+                Cuting(sender, e)
+            End If
+
+            If K = "C" Or K = "CC" Then
+                Copying(sender, e)
+            End If
+
+            If K = "V" Or K = "VV" Then
+                Pasting(sender, e)
+            End If
+        End If
+    End Sub
+
+    Private Sub Klavesnica()
+        Dim layoutId As Integer
+        Dim locale As System.Globalization.CultureInfo
+
+        Call KeyboardAPI.GetKeyboardLayoutName(builder)
+        layoutName = builder.ToString()
+        ' The layout name is a hex string. For example, "00000409" parses to 1033, an English
+        ' culture, and "EN" is shown. This parse runs before On Error, so only the CultureInfo
+        ' construction falls back to "N/A".
+        layoutId = Int32.Parse(layoutName, System.Globalization.NumberStyles.HexNumber)
+        On Error GoTo Err_Handler
+        locale = New System.Globalization.CultureInfo(layoutId)
+        SBar.Panels.Item(4).Text = UCase(locale.TwoLetterISOLanguageName)
+        Exit Sub
+Err_Handler:
+        SBar.Panels.Item(4).Text = "N/A"
+        Exit Sub
+    End Sub
+
+    Private Sub Lock()
+
+        ' Virtual-key codes: 0x14 Caps Lock, 0x90 Num Lock, 0x91 Scroll Lock. They map to status
+        ' panels 1–3.
+        VK_KLAVES = &H14
+        _pressedCode = 1
+        KeySt = "CAPS"
+        Call RefreshLockIndicators()
+
+        VK_KLAVES = &H90
+        _pressedCode = 2
+        KeySt = "NUM"
+        Call RefreshLockIndicators()
+
+        VK_KLAVES = &H91
+        _pressedCode = 3
+        KeySt = "SCROLL"
+        Call RefreshLockIndicators()
+    End Sub
+
+    Private Sub RefreshLockIndicators()
+        ' VK_KLAVES, _pressedCode and KeySt are shared fields, so each of them must be set before
+        ' this call. Any nonzero GetKeyState result shows the label: the low bit is the toggle
+        ' state and the high bit the pressed state.
+        If GetKeyState(VK_KLAVES) Then SBar.Panels.Item(_pressedCode).Text = KeySt Else SBar.Panels.Item(_pressedCode).Text = ""
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Call Klavesnica()
+        Call Lock()
+        Call Reg_work()
+
+        ' Settings are re-read on every tick. RegRead raises an error if a value is absent. A
+        ' value of "1" swaps the Y and Z captions; UpdateEnabled selects the uppercase captions.
+        If CStr(WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\key")) = "1" Then
+            LetterKeyY.Text = "z" : If UpdateEnabled = True Then LetterKeyY.Text = "Z"
+            LetterKeyZ.Text = "y" : If UpdateEnabled = True Then LetterKeyZ.Text = "Y"
+        Else
+            LetterKeyY.Text = "y" : If UpdateEnabled = True Then LetterKeyY.Text = "Y"
+            LetterKeyZ.Text = "z" : If UpdateEnabled = True Then LetterKeyZ.Text = "Z"
+        End If
+
+        If CStr(WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\lng")) = "1" Then
+            CZtexty() : SKtipy() : LoadSlovakFileMenu()
+        Else
+            SKtexty() : LoadCzechTips() : LoadCzechFileMenu()
+        End If
+
+        ' CShort fails on a non-numeric value. A value of 0 or less makes the tab key insert
+        ' nothing.
+        TABULATOR = CShort(CStr(WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\tab")))
+
+        ' The keyboard is shown and hidden together with the editor window.
+        If _textForm.WindowState = FormWindowState.Minimized Then Me.Hide()
+        If _textForm.WindowState <> FormWindowState.Minimized Then Me.Show()
+
+        ' Focus() tries to move focus and reports whether it succeeded, so this is not a read-only
+        ' test. A list that can't take focus is hidden.
+        If _textForm.lstFiles1.Focus = False Then _textForm.lstFiles1.Visible = False
+        If _textForm.lstFiles2.Focus = False Then _textForm.lstFiles2.Visible = False
+
+        If Rich Then _textForm.Text = RTFfileName Else _textForm.Text = TXTfileName
+    End Sub
+
+    Private Sub Medzera(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SPC.Click
+        Call Napis(" ")
+    End Sub
+
+    Private Sub Standardne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Q.Click, DE.Click, DI.Click, DA.Click, DY.Click, DZ.Click, CharKeyDT.Click, DC.Click, DS.Click, CharKeyDL.Click, D1.Click, I.Click, U.Click, LetterKeyO.Click, LetterKeyP.Click, T.Click, LetterKeyR.Click, LetterKeyE.Click, W.Click, LetterKeyV.Click, LetterKeyC.Click, LetterKeyX.Click, K.Click, H.Click, G.Click, F.Click, LetterKeyA.Click, LetterKeyS.Click, LetterKeyD.Click, J.Click, L.Click, LetterKeyM.Click, LetterKeyN.Click, B.Click, DÚ.Click, K1.Click, K0.Click, K9.Click, K8.Click, K7.Click, K4.Click, K3.Click, K6.Click, K5.Click, K2.Click
+        ' For these two keys the visible caption, not a fixed Tag, is what gets typed.
+        If sender.name = "DT" Or sender.name = "DL" Then sender.tag = sender.text
+        Call Napis(sender.tag)
+    End Sub
+
+    Private Sub OnCustomKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X1.Click, X2.Click, X3.Click, X4.Click, X5.Click, X6.Click, X7.Click, X8.Click, X9.Click, X10.Click, X11.Click, X12.Click, X13.Click, X14.Click, X15.Click, X16.Click, X17.Click, X18.Click, X19.Click, X20.Click, X21.Click, X22.Click, SpecialKeyLabelPP.Click, ZZ.Click, TT.Click, SpecialKeyLabelRR.Click, SpecialKeyLabelEE.Click, WW.Click, QQ.Click, LL.Click, KK.Click, GG.Click, FF.Click, SpecialKeyLabelDD.Click, SpecialKeyLabelSS.Click, SpecialKeyLabelNN.Click, BB.Click, SpecialKeyLabelVV.Click, SpecialKeyLabelCC.Click, SpecialKeyLabelXX.Click, YY.Click
+        Call Napis(sender.tag)
+    End Sub
+
+    Private Sub Specialne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DÄ.Click, DÔ.Click, DŇ.Click, DÄA.Click, DŇA.Click
+        ' A "¨" caption acts as a dead key: it arms UpperCaseKey with the pending accent instead
+        ' of typing.
+        If sender.text = "¨" Then
+            UpperCaseKey.Text = sender.tag
+            UpperCaseKey.Visible = True
+        Else
+            Call Napis(sender.text)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Arms an accent. The next letter passed to Napis is composed through the L1/L2 tables.
+    ''' </summary>
+    Private Sub Diakriticke(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZN1.Click, ZN2.Click, ZN3.Click, ZN5.Click, ZN6.Click, ZN7.Click, ZN8.Click, ZN9.Click, ZN10.Click, ZN11.Click, ZN12.Click, ZN13.Click, ZN14.Click, ZN15.Click
+        UpperCaseKey.Text = sender.tag
+        UpperCaseKey.Visible = True
+
+        Call KeyClick()
+
+    End Sub
+
+    ''' <summary>
+    ''' Right button cancels the pending accent. Left button types the accent character itself.
+    ''' </summary>
+    Private Sub UPPER(ByVal sender As Object, ByVal e As Windows.Forms.MouseEventArgs) Handles UpperCaseKey.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Right Then
+            UpperCaseKey.Visible = False
+            Call KeyClick()
+        Else
+            If e.Button = Windows.Forms.MouseButtons.Left Then Call Napis(UpperCaseKey.Text)
+        End If
+    End Sub
+
+    Private Sub ZYChkeys(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LetterKeyZ.Click, CharsetKeyLabel.Click, LetterKeyY.Click
+        Call Napis(sender.text)
+    End Sub
+
+    Sub Napis(ByVal znak As String)
+        Dim TMPznak As String = "", I As Integer, K As Integer
+        Dim keyxy As Object
+
+
+        Call _textForm.ToUndo()
+
+        _textForm.lstFiles1.Visible = False
+        _textForm.lstFiles2.Visible = False
+
+        ' A right-button press on a letter key sets Wstatus, so the click that follows it inserts
+        ' nothing and only clears the flag. ToUndo has already run by this point.
+        If Wstatus = True Then
+            Wstatus = False
+            Exit Sub
+        End If
+
+
+        If Dstatus = True Then
+            If UpperCaseKey.Visible Then
+
+                For I = 0 To _textForm.L1.Items.Count - 1
+                    ' Each L1 row starts with an accent character followed by uppercase base
+                    ' letters, and the L2 row at the same index holds the accented results one
+                    ' position earlier. For example, with L1 row "´AEI" and L2 row "ÁÉÍ", a typed
+                    ' "e" matches at K=3 and becomes Mid(L2,2,1) = "É".
+                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+
+                            TMPznak = UCase(znak)
+
+                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                                Exit For
+                            End If
+                        Next
+                    End If
+                Next
+
+                ' Only plain ASCII a–z input is folded back to lower case. If the accent row has
+                ' no matching letter, the base letter is typed unaccented.
+                If Asc(znak) > 96 And Asc(znak) < 123 Then TMPznak = LCase(TMPznak)
+
+                znak = TMPznak
+
+            End If
+
+            UpperCaseKey.Visible = False
+
+            ' In overwrite mode a Delete key (VK 0x2E) is sent first to remove the character being
+            ' replaced. The digraph "ch" replaces two characters, so a second Delete is sent.
+            If Prepis = True Then
+                keyxy = &H2E
+                DISP.Focus()
+                keybd_event(keyxy, 0, 0, 0)
+                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                If LCase(znak) = "ch" Then
+                    _textForm.TXT.Focus()
+                    keybd_event(keyxy, 0, 0, 0)
+                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                End If
+
+            End If
+
+            If UpdateEnabled = True Then znak = UCase(znak)
+
+            If SHstatus = True Then
+                Call ShiftFn()
+                ' With Shift active, the digraph is title-cased: "CH" becomes "Ch". Caps alone
+                ' leaves it "CH".
+                If znak = "CH" Then znak = "Ch"
+            End If
+
+            ' The tab key has already clicked once for the whole run of spaces, so no click is
+            ' made per space.
+            If TMP <> "TAB" Then KeyClick()
+
+            ' Collapsing the selection first makes SelectedText insert at the caret rather than
+            ' replace selected text.
+            DISP.SelectionLength = 0
+            DISP.SelectedText = znak
+            DISP.SelectionLength = 0
+
+        ElseIf Mstatus = True And MPole = 1 Then
+
+
+            If UpperCaseKey.Visible Then
+
+                For I = 0 To _textForm.L1.Items.Count - 1
+                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+
+                            TMPznak = UCase(znak)
+
+                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                                Exit For
+                            End If
+                        Next
+                    End If
+                Next
+
+                If Asc(znak) > 96 And Asc(znak) < 123 Then TMPznak = LCase(TMPznak)
+
+                znak = TMPznak
+
+            End If
+
+            UpperCaseKey.Visible = False
+
+            If Prepis = True Then
+                keyxy = &H2E
+                DISP.Focus()
+                keybd_event(keyxy, 0, 0, 0)
+                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                If LCase(znak) = "ch" Then
+                    _textForm.TXT.Focus()
+                    keybd_event(keyxy, 0, 0, 0)
+                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                End If
+            End If
+
+            If UpdateEnabled = True Then znak = UCase(znak)
+
+            If SHstatus = True Then
+                Call ShiftFn()
+                If znak = "CH" Then znak = "Ch"
+            End If
+
+            If TMP <> "TAB" Then KeyClick()
+
+            _textForm.KT.SelectionLength = 0
+            _textForm.KT.SelectedText = znak
+            _textForm.KT.SelectionLength = 0
+
+        ElseIf Mstatus = True And MPole = 2 Then
+
+
+            If UpperCaseKey.Visible Then
+
+                For I = 0 To _textForm.L1.Items.Count - 1
+                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+
+                            TMPznak = UCase(znak)
+
+                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                                Exit For
+                            End If
+                        Next
+                    End If
+                Next
+
+                If Asc(znak) > 96 And Asc(znak) < 123 Then TMPznak = LCase(TMPznak)
+
+                znak = TMPznak
+
+            End If
+
+            UpperCaseKey.Visible = False
+
+            If Prepis = True Then
+                keyxy = &H2E
+                DISP.Focus()
+                keybd_event(keyxy, 0, 0, 0)
+                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                If LCase(znak) = "ch" Then
+                    _textForm.TXT.Focus()
+                    keybd_event(keyxy, 0, 0, 0)
+                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                End If
+            End If
+
+            If UpdateEnabled = True Then znak = UCase(znak)
+
+            If SHstatus = True Then
+                Call ShiftFn()
+                If znak = "CH" Then znak = "Ch"
+            End If
+
+            If TMP <> "TAB" Then KeyClick()
+
+            _textForm.PT.SelectionLength = 0
+            _textForm.PT.SelectedText = znak
+            _textForm.PT.SelectionLength = 0
+
+        ElseIf Rich = False Then
+
+
+            If UpperCaseKey.Visible Then
+
+                For I = 0 To _textForm.L1.Items.Count - 1
+                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+
+                            TMPznak = UCase(znak)
+
+                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                                Exit For
+                            End If
+                        Next
+                    End If
+                Next
+
+                If Asc(znak) > 96 And Asc(znak) < 123 Then TMPznak = LCase(TMPznak)
+
+                znak = TMPznak
+
+            End If
+
+            UpperCaseKey.Visible = False
+
+            If Prepis = True Then
+                keyxy = &H2E
+                _textForm.TXT.Focus()
+                keybd_event(keyxy, 0, 0, 0)
+                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                If LCase(znak) = "ch" Then
+                    _textForm.TXT.Focus()
+                    keybd_event(keyxy, 0, 0, 0)
+                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                End If
+            End If
+
+            If UpdateEnabled = True Then znak = UCase(znak)
+
+            If SHstatus = True Then
+                Call ShiftFn()
+                If znak = "CH" Then znak = "Ch"
+            End If
+
+            If TMP <> "TAB" Then KeyClick()
+
+            _textForm.TXT.SelectedText = znak
+            _textForm.TXT.SelectionLength = 0
+
+            Call GoFocus()
+
+        Else
+
+            If UpperCaseKey.Visible Then
+
+                For I = 0 To _textForm.L1.Items.Count - 1
+                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+
+                            TMPznak = UCase(znak)
+
+                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                                Exit For
+                            End If
+                        Next
+                    End If
+                Next
+
+                If Asc(znak) > 96 And Asc(znak) < 123 Then TMPznak = LCase(TMPznak)
+
+                znak = TMPznak
+
+            End If
+
+            UpperCaseKey.Visible = False
+
+            If Prepis = True Then
+                keyxy = &H2E
+                _textForm.RTF.Focus()
+                keybd_event(keyxy, 0, 0, 0)
+                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                If LCase(znak) = "ch" Then
+                    _textForm.TXT.Focus()
+                    keybd_event(keyxy, 0, 0, 0)
+                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                End If
+            End If
+
+            If UpdateEnabled = True Then znak = UCase(znak)
+
+            If SHstatus = True Then
+                Call ShiftFn()
+                If znak = "CH" Then znak = "Ch"
+            End If
+
+            If TMP <> "TAB" Then KeyClick()
+
+            _textForm.RTF.SelectedText = znak
+
+            Call GoFocus()
+
+        End If
+
+        ' Only on the first insertion is the TXT caret moved to the end and Prva cleared.
+        If Prva = True Then
+            _textForm.TXT.SelectionLength = 0
+            _textForm.TXT.SelectionStart = _textForm.TXT.Text.Length
+            Prva = False
+        End If
+
+        Call _textForm.ToRedo()
+
+    End Sub
+
+    Sub GoFocus()
+
+        ' In rich mode with DISP active, focus goes to DISP and RTF is not marked modified. The
+        ' plain-text path always marks TXT modified.
+        If Rich = False Then
+
+            _textForm.TXT.Modified = True
+            _textForm.TXT.Focus()
+
+        Else
+
+            If Dstatus = True Then
+                DISP.Focus() : Exit Sub
+            End If
+
+            _textForm.RTF.Modified = True
+
+            _textForm.RTF.Focus()
+
+
+        End If
+
+    End Sub
+
+    Private Sub SysKeys(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyBackspace.Click, KeyEnter.Click, PGD.Click, PGU.Click, EEN.Click, HOM.Click, AL.Click, AU.Click, AD.Click, AR.Click
+
+        ' Undo bracketing applies only to controls named ENT or BKS. Navigation keys change no
+        ' text.
+        If sender.name = "ENT" Or sender.name = "BKS" Then Call _textForm.ToUndo()
+
+        KeyClick()
+
+        ' Tag holds the virtual-key code to send.
+        VK_KLAVES = sender.tag
+
+        ' Later lines override earlier ones, so the DISP and KT/PT targets take precedence over
+        ' TXT/RTF. Focus must be set before keybd_event, because the key goes to the focused
+        ' control.
+        If Rich = False Then _textForm.TXT.Focus()
+        If Rich = True Then _textForm.RTF.Focus()
+        If Dstatus = True Then DISP.Focus()
+        If Mstatus = True And MPole = 1 Then _textForm.KT.Focus()
+        If Mstatus = True And MPole = 2 Then _textForm.PT.Focus()
+
+        keybd_event(VK_KLAVES, 0, 0, 0)
+        keybd_event(VK_KLAVES, 0, KEYEVENTF_KEYUP, 0)
+
+        If Prva = True Then
+            _textForm.TXT.SelectionLength = 0
+            Prva = False
+        End If
+
+        If sender.name = "ENT" Or sender.name = "BKS" Then Call _textForm.ToRedo()
+
+    End Sub
+
+    Private Sub TABkey(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAB.Click
+        Dim I As Int16
+
+        ' Napis brackets each space as well; this outer pair spans the whole tab.
+        Call _textForm.ToUndo()
+
+        KeyClick()
+        TMP = "TAB"
+        For I = 1 To TABULATOR
+            Call Napis(" ")
+        Next
+        TMP = ""
+
+        If Prva = True Then
+            _textForm.TXT.SelectionLength = 0
+            _textForm.TXT.SelectionStart = _textForm.TXT.Text.Length
+            Prva = False
+        End If
+
+        Call _textForm.ToRedo()
+
+    End Sub
+
+    Private Sub ShowSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F1.Click
+        setform.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Also reached from a right-press on X. ToUndo and ToRedo surround the cut as a single step.
+    ''' </summary>
+    Private Sub Cuting(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F10.Click
+
+        Call _textForm.ToUndo()
+
+        Call CutSelection()
+
+        Call _textForm.ToRedo()
+
+    End Sub
+
+    Private Sub Copying(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F11.Click
+
+        Call _textForm.ToUndo()
+
+        Call CopySelection()
+
+        Call _textForm.ToRedo()
+
+    End Sub
+
+End Class
