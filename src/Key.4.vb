@@ -27,15 +27,15 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Rich = False
             _textForm.TabC.SelectTab(0)
             If IsWrapped = True Then
-                _textForm.B20.BorderStyle = BorderStyle.FixedSingle
+                _textForm.WrapButton.BorderStyle = BorderStyle.FixedSingle
                 _textForm.TXT.WordWrap = True
             End If
         Else
             Rich = True
             _textForm.TabC.SelectTab(1)
             If RichIsWrapped = True Then
-                _textForm.B20.BorderStyle = BorderStyle.FixedSingle
-                _textForm.RTF.WordWrap = True
+                _textForm.WrapButton.BorderStyle = BorderStyle.FixedSingle
+                _textForm.RtfBox.WordWrap = True
             End If
         End If
         If Rich = True Then _textForm.TabC.SelectedIndex = 1
@@ -166,7 +166,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
 
 #Region " Switch_form_KBT "
 
-    Private Sub KBT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KBT.Click
+    Private Sub KBT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeyKbt.Click
 
         ' TopMost keeps the keyboard above the editor after the editor is activated.
         Me.TopMost = True
@@ -174,7 +174,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
 
     End Sub
 
-    Private Sub DCT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DCT.Click
+    Private Sub DCT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeyDct.Click
 
         _textForm.Activate()
 
@@ -243,7 +243,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         KeyS2.ForeColor = Color.White
 
         If CAPS.Tag = 0 Then 'Normalny klaves
-            Me.BackgroundImage = bkp.BackgroundImage
+            Me.BackgroundImage = _backupStore.BackgroundImage
             UpdateEnabled = False
             LetterKeyZ.Text = LCase(LetterKeyZ.Text)
             LetterKeyY.Text = LCase(LetterKeyY.Text)
@@ -275,7 +275,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
                 DŇA.Text = "¨"
             End If
         Else 'Velky klaves
-            Me.BackgroundImage = bkp.UP.BackgroundImage
+            Me.BackgroundImage = _backupStore.UP.BackgroundImage
             CAPS.ForeColor = Color.Cyan
             UpdateEnabled = True
             LetterKeyZ.Text = UCase(LetterKeyZ.Text)
@@ -334,7 +334,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         ' Shift inverts Caps. Uppercase shows when exactly one of the two is on, so Caps plus
         ' Shift gives lowercase.
         If KeyS1.Tag = 0 And CPstatus = False Then
-            Me.BackgroundImage = bkp.BackgroundImage
+            Me.BackgroundImage = _backupStore.BackgroundImage
             KeyS1.ForeColor = Color.White
             KeyS2.ForeColor = Color.White
             UpdateEnabled = False
@@ -367,7 +367,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
                 DŇA.Text = "¨"
             End If
         ElseIf KeyS1.Tag <> 0 And CPstatus = False Then
-            Me.BackgroundImage = bkp.UP.BackgroundImage
+            Me.BackgroundImage = _backupStore.UP.BackgroundImage
             KeyS1.ForeColor = Color.Cyan
             KeyS2.ForeColor = Color.Cyan
             UpdateEnabled = True
@@ -401,7 +401,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
                 DŇA.Text = "¨"
             End If
         ElseIf KeyS1.Tag = 0 And CPstatus = True Then
-            Me.BackgroundImage = bkp.UP.BackgroundImage
+            Me.BackgroundImage = _backupStore.UP.BackgroundImage
             KeyS1.ForeColor = Color.White
             KeyS2.ForeColor = Color.White
             UpdateEnabled = True
@@ -434,7 +434,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
                 DŇA.Text = "¨"
             End If
         ElseIf KeyS1.Tag <> 0 And CPstatus = True Then
-            Me.BackgroundImage = bkp.BackgroundImage
+            Me.BackgroundImage = _backupStore.BackgroundImage
             KeyS1.ForeColor = Color.Cyan
             KeyS2.ForeColor = Color.Cyan
             UpdateEnabled = False
@@ -518,7 +518,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
 
     End Sub
 
-    Private Sub CZ_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CZ.CheckedChanged
+    Private Sub CZ_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CzechRadio.CheckedChanged
 
         If UpdateEnabled = False Then
             CharKeyDL.Text = "ě"
@@ -580,7 +580,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             ' editor Rich selects.
             _textForm.TXT.SelectedText = DISP.Text
         ElseIf Rich = True Then
-            _textForm.RTF.SelectedText = DISP.Text
+            _textForm.RtfBox.SelectedText = DISP.Text
         End If
 
         SaveDisplay()
@@ -643,7 +643,7 @@ prob1:
 
 #Region " Popisky "
 
-    Private Sub WinCtrl_popisky(ByVal sender As Object, ByVal e As System.EventArgs) Handles O.MouseEnter, P.MouseEnter, R.MouseEnter, E.MouseEnter, LetterKeyZ.MouseEnter, V.MouseEnter, C.MouseEnter, LetterKeyX.MouseEnter, LetterKeyY.MouseEnter, F.MouseEnter, S.MouseEnter, D.MouseEnter, L.MouseEnter, M.MouseEnter, N.MouseEnter, PP.MouseEnter, ZZ.MouseEnter, RR.MouseEnter, EE.MouseEnter, LL.MouseEnter, FF.MouseEnter, DD.MouseEnter, SS.MouseEnter, NN.MouseEnter, VV.MouseEnter, CC.MouseEnter, XX.MouseEnter, YY.MouseEnter
+    Private Sub WinCtrl_popisky(ByVal sender As Object, ByVal e As System.EventArgs) Handles LetterKeyO.MouseEnter, LetterKeyP.MouseEnter, LetterKeyR.MouseEnter, LetterKeyE.MouseEnter, LetterKeyZ.MouseEnter, LetterKeyV.MouseEnter, LetterKeyC.MouseEnter, LetterKeyX.MouseEnter, LetterKeyY.MouseEnter, LetterKeyF.MouseEnter, LetterKeyS.MouseEnter, LetterKeyD.MouseEnter, LetterKeyL.MouseEnter, LetterKeyM.MouseEnter, LetterKeyN.MouseEnter, SpecialKeyLabelPP.MouseEnter, SpecialKeyLabelZZ.MouseEnter, SpecialKeyLabelRR.MouseEnter, SpecialKeyLabelEE.MouseEnter, SpecialKeyLabelLL.MouseEnter, SpecialKeyLabelFF.MouseEnter, SpecialKeyLabelDD.MouseEnter, SpecialKeyLabelSS.MouseEnter, SpecialKeyLabelNN.MouseEnter, SpecialKeyLabelVV.MouseEnter, SpecialKeyLabelCC.MouseEnter, SpecialKeyLabelXX.MouseEnter, SpecialKeyLabelYY.MouseEnter
 
         Dim tmp As String
 
@@ -670,7 +670,7 @@ prob1:
 
     End Sub
 
-    Private Sub WinCtrl_prec_popisky(ByVal sender As Object, ByVal e As System.EventArgs) Handles O.MouseLeave, P.MouseLeave, R.MouseLeave, E.MouseLeave, LetterKeyZ.MouseLeave, V.MouseLeave, C.MouseLeave, LetterKeyX.MouseLeave, LetterKeyY.MouseLeave, F.MouseLeave, S.MouseLeave, D.MouseLeave, L.MouseLeave, M.MouseLeave, N.MouseLeave, PP.MouseLeave, ZZ.MouseLeave, RR.MouseLeave, EE.MouseLeave, LL.MouseLeave, FF.MouseLeave, DD.MouseLeave, SS.MouseLeave, NN.MouseLeave, VV.MouseLeave, CC.MouseLeave, XX.MouseLeave, YY.MouseLeave
+    Private Sub WinCtrl_prec_popisky(ByVal sender As Object, ByVal e As System.EventArgs) Handles LetterKeyO.MouseLeave, LetterKeyP.MouseLeave, LetterKeyR.MouseLeave, LetterKeyE.MouseLeave, LetterKeyZ.MouseLeave, LetterKeyV.MouseLeave, LetterKeyC.MouseLeave, LetterKeyX.MouseLeave, LetterKeyY.MouseLeave, LetterKeyF.MouseLeave, LetterKeyS.MouseLeave, LetterKeyD.MouseLeave, LetterKeyL.MouseLeave, LetterKeyM.MouseLeave, LetterKeyN.MouseLeave, SpecialKeyLabelPP.MouseLeave, SpecialKeyLabelZZ.MouseLeave, SpecialKeyLabelRR.MouseLeave, SpecialKeyLabelEE.MouseLeave, SpecialKeyLabelLL.MouseLeave, SpecialKeyLabelFF.MouseLeave, SpecialKeyLabelDD.MouseLeave, SpecialKeyLabelSS.MouseLeave, SpecialKeyLabelNN.MouseLeave, SpecialKeyLabelVV.MouseLeave, SpecialKeyLabelCC.MouseLeave, SpecialKeyLabelXX.MouseLeave, SpecialKeyLabelYY.MouseLeave
 
         ' Clearing FNstatus to 0 marks that no key is hovered.
         SBar.Panels(0).Text = ""
@@ -678,7 +678,7 @@ prob1:
 
     End Sub
 
-    Private Sub Funkcne_popisky(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeyF16.MouseEnter, FunctionKeyF17.MouseEnter, F15.MouseEnter, F14.MouseEnter, F13.MouseEnter, F12.MouseEnter, F11.MouseEnter, F10.MouseEnter, F9.MouseEnter, F8.MouseEnter, F7.MouseEnter, F6.MouseEnter, F5.MouseEnter, F4.MouseEnter, F3.MouseEnter, F2.MouseEnter, F1.MouseEnter
+    Private Sub Funkcne_popisky(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeyF16.MouseEnter, FunctionKeyF17.MouseEnter, FunctionKeyF15.MouseEnter, ZoomKey.MouseEnter, ClipboardKey.MouseEnter, PasteKey.MouseEnter, CopyKey.MouseEnter, CutKey.MouseEnter, SaveAsKey.MouseEnter, SaveKey.MouseEnter, OpenKey.MouseEnter, NewKey.MouseEnter, RedoKey.MouseEnter, UndoKey.MouseEnter, PrintKey.MouseEnter, HelpKey.MouseEnter, SettingsKey.MouseEnter
 
         Dim tmp As String
 

@@ -1,6 +1,6 @@
 Partial Public Class Key : Inherits System.Windows.Forms.Form
 
-    Private Sub Funkcne_prec_popisky(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F1.MouseLeave, F2.MouseLeave, F3.MouseLeave, F4.MouseLeave, F5.MouseLeave, F6.MouseLeave, F7.MouseLeave, F8.MouseLeave, F9.MouseLeave, F10.MouseLeave, F11.MouseLeave, F12.MouseLeave, F13.MouseLeave, F14.MouseLeave, F15.MouseLeave, F16.MouseLeave, F17.MouseLeave
+    Private Sub Funkcne_prec_popisky(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsKey.MouseLeave, HelpKey.MouseLeave, PrintKey.MouseLeave, UndoKey.MouseLeave, RedoKey.MouseLeave, NewKey.MouseLeave, OpenKey.MouseLeave, SaveKey.MouseLeave, SaveAsKey.MouseLeave, CutKey.MouseLeave, CopyKey.MouseLeave, PasteKey.MouseLeave, ClipboardKey.MouseLeave, ZoomKey.MouseLeave, FunctionKeyF15.MouseLeave, KeyF16.MouseLeave, FunctionKeyF17.MouseLeave
         ' Clears the tip that hovering a function key put in panel 0.
         SBar.Panels.Item(0).Text = ""
     End Sub
@@ -8,7 +8,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Right-button presses on letter keys run file and clipboard commands instead of typing.
     ''' </summary>
-    Private Sub WinCtrlFunkcie(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LetterKeyO.MouseDown, LetterKeyP.MouseDown, LetterKeyR.MouseDown, LetterKeyE.MouseDown, LetterKeyZ.MouseDown, LetterKeyV.MouseDown, LetterKeyC.MouseDown, LetterKeyX.MouseDown, LetterKeyY.MouseDown, F.MouseDown, LetterKeyS.MouseDown, LetterKeyD.MouseDown, L.MouseDown, LetterKeyM.MouseDown, LetterKeyN.MouseDown, SpecialKeyLabelPP.MouseDown, ZZ.MouseDown, SpecialKeyLabelRR.MouseDown, SpecialKeyLabelEE.MouseDown, LL.MouseDown, FF.MouseDown, SpecialKeyLabelDD.MouseDown, SpecialKeyLabelSS.MouseDown, SpecialKeyLabelNN.MouseDown, SpecialKeyLabelVV.MouseDown, SpecialKeyLabelCC.MouseDown, SpecialKeyLabelXX.MouseDown, YY.MouseDown
+    Private Sub WinCtrlFunkcie(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LetterKeyO.MouseDown, LetterKeyP.MouseDown, LetterKeyR.MouseDown, LetterKeyE.MouseDown, LetterKeyZ.MouseDown, LetterKeyV.MouseDown, LetterKeyC.MouseDown, LetterKeyX.MouseDown, LetterKeyY.MouseDown, LetterKeyF.MouseDown, LetterKeyS.MouseDown, LetterKeyD.MouseDown, LetterKeyL.MouseDown, LetterKeyM.MouseDown, LetterKeyN.MouseDown, SpecialKeyLabelPP.MouseDown, SpecialKeyLabelZZ.MouseDown, SpecialKeyLabelRR.MouseDown, SpecialKeyLabelEE.MouseDown, SpecialKeyLabelLL.MouseDown, SpecialKeyLabelFF.MouseDown, SpecialKeyLabelDD.MouseDown, SpecialKeyLabelSS.MouseDown, SpecialKeyLabelNN.MouseDown, SpecialKeyLabelVV.MouseDown, SpecialKeyLabelCC.MouseDown, SpecialKeyLabelXX.MouseDown, SpecialKeyLabelYY.MouseDown
         Dim K As String
 
 
@@ -157,17 +157,17 @@ Err_Handler:
         If Rich Then _textForm.Text = RTFfileName Else _textForm.Text = TXTfileName
     End Sub
 
-    Private Sub Medzera(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SPC.Click
+    Private Sub Medzera(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpaceKey.Click
         Call Napis(" ")
     End Sub
 
-    Private Sub Standardne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Q.Click, DE.Click, DI.Click, DA.Click, DY.Click, DZ.Click, CharKeyDT.Click, DC.Click, DS.Click, CharKeyDL.Click, D1.Click, I.Click, U.Click, LetterKeyO.Click, LetterKeyP.Click, T.Click, LetterKeyR.Click, LetterKeyE.Click, W.Click, LetterKeyV.Click, LetterKeyC.Click, LetterKeyX.Click, K.Click, H.Click, G.Click, F.Click, LetterKeyA.Click, LetterKeyS.Click, LetterKeyD.Click, J.Click, L.Click, LetterKeyM.Click, LetterKeyN.Click, B.Click, DÚ.Click, K1.Click, K0.Click, K9.Click, K8.Click, K7.Click, K4.Click, K3.Click, K6.Click, K5.Click, K2.Click
+    Private Sub Standardne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LetterKeyQ.Click, CharKeyDE.Click, CharKeyDI.Click, CharKeyDA.Click, CharKeyDY.Click, CharKeyDZ.Click, CharKeyDT.Click, CharKeyDC.Click, CharKeyDS.Click, CharKeyDL.Click, DigitKey1.Click, LetterKeyI.Click, LetterKeyU.Click, LetterKeyO.Click, LetterKeyP.Click, LetterKeyT.Click, LetterKeyR.Click, LetterKeyE.Click, LetterKeyW.Click, LetterKeyV.Click, LetterKeyC.Click, LetterKeyX.Click, LetterKeyK.Click, LetterKeyH.Click, LetterKeyG.Click, LetterKeyF.Click, LetterKeyA.Click, LetterKeyS.Click, LetterKeyD.Click, LetterKeyJ.Click, LetterKeyL.Click, LetterKeyM.Click, LetterKeyN.Click, LetterKeyB.Click, DÚ.Click, StandardKey1.Click, StandardKey0.Click, StandardKey9.Click, StandardKey8.Click, StandardKey7.Click, StandardKeyLabel4.Click, StandardKeyLabel3.Click, StandardKeyLabel6.Click, StandardKeyLabel5.Click, StandardKeyLabel2.Click
         ' For these two keys the visible caption, not a fixed Tag, is what gets typed.
         If sender.name = "DT" Or sender.name = "DL" Then sender.tag = sender.text
         Call Napis(sender.tag)
     End Sub
 
-    Private Sub OnCustomKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X1.Click, X2.Click, X3.Click, X4.Click, X5.Click, X6.Click, X7.Click, X8.Click, X9.Click, X10.Click, X11.Click, X12.Click, X13.Click, X14.Click, X15.Click, X16.Click, X17.Click, X18.Click, X19.Click, X20.Click, X21.Click, X22.Click, SpecialKeyLabelPP.Click, ZZ.Click, TT.Click, SpecialKeyLabelRR.Click, SpecialKeyLabelEE.Click, WW.Click, QQ.Click, LL.Click, KK.Click, GG.Click, FF.Click, SpecialKeyLabelDD.Click, SpecialKeyLabelSS.Click, SpecialKeyLabelNN.Click, BB.Click, SpecialKeyLabelVV.Click, SpecialKeyLabelCC.Click, SpecialKeyLabelXX.Click, YY.Click
+    Private Sub OnCustomKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecialKey1.Click, SpecialKey2.Click, SpecialKey3.Click, SpecialKey4.Click, SpecialKey5.Click, SpecialKey6.Click, SpecialKey7.Click, SpecialKey8.Click, SpecialKey9.Click, SpecialKey10.Click, SpecialKey11.Click, SpecialKey12.Click, SpecialKey13.Click, SpecialKey14.Click, SpecialKey15.Click, SpecialKey16.Click, SpecialKey17.Click, SpecialKey18.Click, SpecialKey19.Click, SpecialKey20.Click, SpecialKey21.Click, SpecialKey22.Click, SpecialKeyLabelPP.Click, SpecialKeyLabelZZ.Click, SpecialKeyLabelTT.Click, SpecialKeyLabelRR.Click, SpecialKeyLabelEE.Click, SpecialKeyLabelWW.Click, SpecialKeyLabelQQ.Click, SpecialKeyLabelLL.Click, SpecialKeyLabelKK.Click, SpecialKeyLabelGG.Click, SpecialKeyLabelFF.Click, SpecialKeyLabelDD.Click, SpecialKeyLabelSS.Click, SpecialKeyLabelNN.Click, SpecialKeyLabelBB.Click, SpecialKeyLabelVV.Click, SpecialKeyLabelCC.Click, SpecialKeyLabelXX.Click, SpecialKeyLabelYY.Click
         Call Napis(sender.tag)
     End Sub
 
@@ -185,7 +185,7 @@ Err_Handler:
     ''' <summary>
     ''' Arms an accent. The next letter passed to Napis is composed through the L1/L2 tables.
     ''' </summary>
-    Private Sub Diakriticke(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZN1.Click, ZN2.Click, ZN3.Click, ZN5.Click, ZN6.Click, ZN7.Click, ZN8.Click, ZN9.Click, ZN10.Click, ZN11.Click, ZN12.Click, ZN13.Click, ZN14.Click, ZN15.Click
+    Private Sub Diakriticke(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiacriticKey1.Click, DiacriticKey2.Click, DiacriticKey3.Click, DiacriticKey5.Click, DiacriticKey6.Click, DiacriticKey7.Click, DiacriticKey8.Click, DiacriticKey9.Click, DiacriticKey10.Click, DiacriticKey11.Click, DiacriticKey12.Click, DiacriticKey13.Click, DiacriticKey14.Click, DiacriticKeyLabel.Click
         UpperCaseKey.Text = sender.tag
         UpperCaseKey.Visible = True
 
@@ -230,18 +230,18 @@ Err_Handler:
         If Dstatus = True Then
             If UpperCaseKey.Visible Then
 
-                For I = 0 To _textForm.L1.Items.Count - 1
+                For I = 0 To _textForm.AccentMarks.Items.Count - 1
                     ' Each L1 row starts with an accent character followed by uppercase base
                     ' letters, and the L2 row at the same index holds the accented results one
                     ' position earlier. For example, with L1 row "´AEI" and L2 row "ÁÉÍ", a typed
                     ' "e" matches at K=3 and becomes Mid(L2,2,1) = "É".
-                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
-                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
 
-                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
-                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                            If TMPznak = Mid(_textForm.AccentMarks.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.AccentLetters.Items.Item(I), K - 1, 1)
                                 Exit For
                             End If
                         Next
@@ -297,14 +297,14 @@ Err_Handler:
 
             If UpperCaseKey.Visible Then
 
-                For I = 0 To _textForm.L1.Items.Count - 1
-                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
-                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+                For I = 0 To _textForm.AccentMarks.Items.Count - 1
+                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
 
-                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
-                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                            If TMPznak = Mid(_textForm.AccentMarks.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.AccentLetters.Items.Item(I), K - 1, 1)
                                 Exit For
                             End If
                         Next
@@ -340,23 +340,23 @@ Err_Handler:
 
             If TMP <> "TAB" Then KeyClick()
 
-            _textForm.KT.SelectionLength = 0
-            _textForm.KT.SelectedText = znak
-            _textForm.KT.SelectionLength = 0
+            _textForm.ToBox.SelectionLength = 0
+            _textForm.ToBox.SelectedText = znak
+            _textForm.ToBox.SelectionLength = 0
 
         ElseIf Mstatus = True And MPole = 2 Then
 
 
             If UpperCaseKey.Visible Then
 
-                For I = 0 To _textForm.L1.Items.Count - 1
-                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
-                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+                For I = 0 To _textForm.AccentMarks.Items.Count - 1
+                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
 
-                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
-                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                            If TMPznak = Mid(_textForm.AccentMarks.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.AccentLetters.Items.Item(I), K - 1, 1)
                                 Exit For
                             End If
                         Next
@@ -392,23 +392,23 @@ Err_Handler:
 
             If TMP <> "TAB" Then KeyClick()
 
-            _textForm.PT.SelectionLength = 0
-            _textForm.PT.SelectedText = znak
-            _textForm.PT.SelectionLength = 0
+            _textForm.SubjectBox.SelectionLength = 0
+            _textForm.SubjectBox.SelectedText = znak
+            _textForm.SubjectBox.SelectionLength = 0
 
         ElseIf Rich = False Then
 
 
             If UpperCaseKey.Visible Then
 
-                For I = 0 To _textForm.L1.Items.Count - 1
-                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
-                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+                For I = 0 To _textForm.AccentMarks.Items.Count - 1
+                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
 
-                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
-                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                            If TMPznak = Mid(_textForm.AccentMarks.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.AccentLetters.Items.Item(I), K - 1, 1)
                                 Exit For
                             End If
                         Next
@@ -453,14 +453,14 @@ Err_Handler:
 
             If UpperCaseKey.Visible Then
 
-                For I = 0 To _textForm.L1.Items.Count - 1
-                    If UpperCaseKey.Text = Mid(_textForm.L1.Items.Item(I), 1, 1) Then
-                        For K = 2 To Len(_textForm.L1.Items.Item(I))
+                For I = 0 To _textForm.AccentMarks.Items.Count - 1
+                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                        For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
 
-                            If TMPznak = Mid(_textForm.L1.Items.Item(I), K, 1) Then
-                                TMPznak = Mid(_textForm.L2.Items.Item(I), K - 1, 1)
+                            If TMPznak = Mid(_textForm.AccentMarks.Items.Item(I), K, 1) Then
+                                TMPznak = Mid(_textForm.AccentLetters.Items.Item(I), K - 1, 1)
                                 Exit For
                             End If
                         Next
@@ -477,7 +477,7 @@ Err_Handler:
 
             If Prepis = True Then
                 keyxy = &H2E
-                _textForm.RTF.Focus()
+                _textForm.RtfBox.Focus()
                 keybd_event(keyxy, 0, 0, 0)
                 keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
@@ -496,7 +496,7 @@ Err_Handler:
 
             If TMP <> "TAB" Then KeyClick()
 
-            _textForm.RTF.SelectedText = znak
+            _textForm.RtfBox.SelectedText = znak
 
             Call GoFocus()
 
@@ -528,16 +528,16 @@ Err_Handler:
                 DISP.Focus() : Exit Sub
             End If
 
-            _textForm.RTF.Modified = True
+            _textForm.RtfBox.Modified = True
 
-            _textForm.RTF.Focus()
+            _textForm.RtfBox.Focus()
 
 
         End If
 
     End Sub
 
-    Private Sub SysKeys(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyBackspace.Click, KeyEnter.Click, PGD.Click, PGU.Click, EEN.Click, HOM.Click, AL.Click, AU.Click, AD.Click, AR.Click
+    Private Sub SysKeys(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyBackspace.Click, KeyEnter.Click, KeyPageDown.Click, KeyPageUp.Click, EndKey.Click, HomeKey.Click, ArrowLeftKey.Click, ArrowUpKey.Click, ArrowDownKey.Click, ArrowRightKey.Click
 
         ' Undo bracketing applies only to controls named ENT or BKS. Navigation keys change no
         ' text.
@@ -552,10 +552,10 @@ Err_Handler:
         ' TXT/RTF. Focus must be set before keybd_event, because the key goes to the focused
         ' control.
         If Rich = False Then _textForm.TXT.Focus()
-        If Rich = True Then _textForm.RTF.Focus()
+        If Rich = True Then _textForm.RtfBox.Focus()
         If Dstatus = True Then DISP.Focus()
-        If Mstatus = True And MPole = 1 Then _textForm.KT.Focus()
-        If Mstatus = True And MPole = 2 Then _textForm.PT.Focus()
+        If Mstatus = True And MPole = 1 Then _textForm.ToBox.Focus()
+        If Mstatus = True And MPole = 2 Then _textForm.SubjectBox.Focus()
 
         keybd_event(VK_KLAVES, 0, 0, 0)
         keybd_event(VK_KLAVES, 0, KEYEVENTF_KEYUP, 0)
@@ -592,14 +592,14 @@ Err_Handler:
 
     End Sub
 
-    Private Sub ShowSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F1.Click
+    Private Sub ShowSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsKey.Click
         setform.ShowDialog()
     End Sub
 
     ''' <summary>
     ''' Also reached from a right-press on X. ToUndo and ToRedo surround the cut as a single step.
     ''' </summary>
-    Private Sub Cuting(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F10.Click
+    Private Sub Cuting(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutKey.Click
 
         Call _textForm.ToUndo()
 
@@ -609,7 +609,7 @@ Err_Handler:
 
     End Sub
 
-    Private Sub Copying(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles F11.Click
+    Private Sub Copying(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyKey.Click
 
         Call _textForm.ToUndo()
 

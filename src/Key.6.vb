@@ -10,7 +10,7 @@ Partial Public Class Key
     ''' <summary>
     ''' A non-empty Clip, taken from the calculator log, is pasted in place of the system clipboard.
     ''' </summary>
-    Private Sub Pasting(ByVal sender As System.Object, ByVal e As EventArgs) Handles F12.Click
+    Private Sub Pasting(ByVal sender As System.Object, ByVal e As EventArgs) Handles PasteKey.Click
         ' ToUndo runs before the change and ToRedo after it on both paths, so the paste is
         ' recorded the same way either way.
         Call _textForm.ToUndo()
@@ -61,13 +61,13 @@ Partial Public Class Key
 
 #Region " Clipbrd, Undo-redo, New-Open-Save-Save as "
 
-    Private Sub ShowClipbrd(ByVal sender As System.Object, ByVal e As EventArgs) Handles F13.Click
+    Private Sub ShowClipbrd(ByVal sender As System.Object, ByVal e As EventArgs) Handles ClipboardKey.Click
         ' This panel may be topmost, so it is lowered to let the viewer come in front.
         TopMost = False
         Shell("clipbrd.exe", AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub ActionUndo(ByVal sender As System.Object, ByVal e As EventArgs) Handles F4.Click
+    Private Sub ActionUndo(ByVal sender As System.Object, ByVal e As EventArgs) Handles UndoKey.Click
         ' Replacing the text moves the caret to the start, so both positions are kept and put back
         ' after Spat.
         Tpos = _textForm.TXT.SelectionStart
@@ -78,7 +78,7 @@ Partial Public Class Key
         GoFocus()
     End Sub
 
-    Private Sub ActionRedo(ByVal sender As System.Object, ByVal e As EventArgs) Handles F5.Click
+    Private Sub ActionRedo(ByVal sender As System.Object, ByVal e As EventArgs) Handles RedoKey.Click
         Tpos = _textForm.TXT.SelectionStart
         Rpos = _textForm.RtfBox.SelectionStart
         StepForward()
@@ -87,7 +87,7 @@ Partial Public Class Key
         GoFocus()
     End Sub
 
-    Private Sub NewFile(ByVal sender As System.Object, ByVal e As EventArgs) Handles F6.Click
+    Private Sub NewFile(ByVal sender As System.Object, ByVal e As EventArgs) Handles NewKey.Click
         ' Offer to save pending changes before the box is emptied.
         SaveTest()
         If Not Rich Then
@@ -105,7 +105,7 @@ Partial Public Class Key
         End If
     End Sub
 
-    Private Sub OpenFile(ByVal sender As System.Object, ByVal e As EventArgs) Handles F7.Click
+    Private Sub OpenFile(ByVal sender As System.Object, ByVal e As EventArgs) Handles OpenKey.Click
         SaveTest()
         If Not Rich Then
             OpenTXT()
@@ -114,7 +114,7 @@ Partial Public Class Key
         End If
     End Sub
 
-    Private Sub SaveFile(ByVal sender As System.Object, ByVal e As EventArgs) Handles F8.Click
+    Private Sub SaveFile(ByVal sender As System.Object, ByVal e As EventArgs) Handles SaveKey.Click
         If Not Rich Then
             SavingTXT()
         Else
@@ -122,7 +122,7 @@ Partial Public Class Key
         End If
     End Sub
 
-    Private Sub AsFile(ByVal sender As System.Object, ByVal e As EventArgs) Handles F9.Click
+    Private Sub AsFile(ByVal sender As System.Object, ByVal e As EventArgs) Handles SaveAsKey.Click
         If Not Rich Then
             ' Clearing the name forces the Save dialog, which is what turns Save into Save As.
             Tname = ""
@@ -301,7 +301,7 @@ skok:
 
 #Region " Print "
 
-    Public Sub Printing(ByVal sender As System.Object, ByVal e As EventArgs) Handles F3.Click
+    Public Sub Printing(ByVal sender As System.Object, ByVal e As EventArgs) Handles PrintKey.Click
         Dim Print As String
         Dim hb As String
         TopMost = False
@@ -402,12 +402,12 @@ skok:
         End If
     End Sub
 
-    Private Sub Zoom(ByVal sender As System.Object, ByVal e As EventArgs) Handles F14.Click
+    Private Sub Zoom(ByVal sender As System.Object, ByVal e As EventArgs) Handles ZoomKey.Click
         Dim zoom2 As New Lupa2
         zoom2.Show()
     End Sub
 
-    Private Sub Mail(ByVal sender As System.Object, ByVal e As EventArgs) Handles F15.Click
+    Private Sub Mail(ByVal sender As System.Object, ByVal e As EventArgs) Handles FunctionKeyF15.Click
         With _textForm
             If CzechKeyboard = True Then
                 .SubjectLabel.Text = "Předmět:"
@@ -440,7 +440,7 @@ skok:
         End With
     End Sub
 
-    Private Sub Help(ByVal sender As System.Object, ByVal e As EventArgs) Handles F2.Click
+    Private Sub Help(ByVal sender As System.Object, ByVal e As EventArgs) Handles HelpKey.Click
         TopMost = False
         ' The relative name is looked up from the current working directory.
         System.Diagnostics.Process.Start("help.chm")
@@ -450,7 +450,7 @@ skok:
 
 #Region " UNI lištička "
 
-    Private Sub UNI_ON_OFF(ByVal sender As System.Object, ByVal e As EventArgs) Handles UNI.Click
+    Private Sub UNI_ON_OFF(ByVal sender As System.Object, ByVal e As EventArgs) Handles UnicodeToggleKey.Click
         ' No new DiaForm opens while Ustatus is set; a new one sits 525 to the right of and 10
         ' below this form.
         If Ustatus = True Then Exit Sub

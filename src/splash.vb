@@ -3,6 +3,13 @@ Public Class splash
     Dim runform As New Key
     Dim stfrm As New SettingsForm
 
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
 
     <STAThread()> Public Shared Sub Main()
         Application.Run(splash)
