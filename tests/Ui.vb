@@ -1,0 +1,85 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs every test on one UI thread that keeps pumping the forms' messages between tests, as the
+''' program's own message loop does, and raises the controls' events as a click would.
+''' </summary>
+Module Ui
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private _key As Key
+
+    Sub New()
+        Dim loopThread As New Thread(
+            Sub()
+                Dim job As Action = Nothing
+                Do
+                    Application.DoEvents()
+                    If Work.TryTake(job, 10) Then job()
+                Loop
+            End Sub)
+        loopThread.IsBackground = True
+        loopThread.SetApartmentState(ApartmentState.STA)
+        loopThread.Start()
+    End Sub
+
+    ''' <summary>Runs a test body on the UI thread and rethrows what it throws.</summary>
+    Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Using finished As New ManualResetEventSlim
+            Work.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         End Try
+                         finished.Set()
+                     End Sub)
+            finished.Wait()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>The keyboard, created and shown once as splash does, with the editor it opens.</summary>
+    Function Keyboard() As Key
+        If _key Is Nothing Then
+            _key = New Key
+            _key.Show()
+            Pump(500)
+        End If
+        Return _key
+    End Function
+
+    Function Editor() As TXForm
+        Return CType(Field(Keyboard(), "_textForm"), TXForm)
+    End Function
+
+    Function Field(ByVal owner As Object, ByVal name As String) As Object
+        Return owner.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
+    End Function
+
+    Sub Pump(ByVal milliseconds As Integer)
+        Dim stopAt As Date = Now.AddMilliseconds(milliseconds)
+        Do While Now < stopAt
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+    End Sub
+
+    Sub Raise(ByVal target As Control, ByVal handler As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {args})
+    End Sub
+
+    Sub Click(ByVal ParamArray targets As Control())
+        For Each target As Control In targets
+            Raise(target, "OnClick", EventArgs.Empty)
+        Next
+    End Sub
+
+    Sub Press(ByVal target As Control, ByVal button As MouseButtons)
+        Raise(target, "OnMouseDown", New MouseEventArgs(button, 1, 1, 1, 0))
+    End Sub
+End Module
