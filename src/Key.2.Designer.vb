@@ -249,7 +249,7 @@ Partial Public Class Key
         Me.KeyF16.Cursor = System.Windows.Forms.Cursors.Hand
         Me.KeyF16.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.KeyF16.Location = New System.Drawing.Point(616, 40)
-        Me.KeyF16.Name = "KeyF16"
+        Me.KeyF16.Name = "F16"
         Me.KeyF16.Size = New System.Drawing.Size(30, 34)
         Me.KeyF16.TabIndex = 7
         '
@@ -259,7 +259,7 @@ Partial Public Class Key
         Me.KeyKx1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.KeyKx1.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.KeyKx1.Location = New System.Drawing.Point(610, 80)
-        Me.KeyKx1.Name = "KeyKx1"
+        Me.KeyKx1.Name = "Kx1"
         Me.KeyKx1.Size = New System.Drawing.Size(34, 32)
         Me.KeyKx1.TabIndex = 8
         Me.KeyKx1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -270,7 +270,7 @@ Partial Public Class Key
         Me.KeyKx3.Cursor = System.Windows.Forms.Cursors.Hand
         Me.KeyKx3.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.KeyKx3.Location = New System.Drawing.Point(610, 146)
-        Me.KeyKx3.Name = "KeyKx3"
+        Me.KeyKx3.Name = "Kx3"
         Me.KeyKx3.Size = New System.Drawing.Size(34, 32)
         Me.KeyKx3.TabIndex = 9
         Me.KeyKx3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -281,7 +281,7 @@ Partial Public Class Key
         Me.KeyKx2.Cursor = System.Windows.Forms.Cursors.Hand
         Me.KeyKx2.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.KeyKx2.Location = New System.Drawing.Point(610, 114)
-        Me.KeyKx2.Name = "KeyKx2"
+        Me.KeyKx2.Name = "Kx2"
         Me.KeyKx2.Size = New System.Drawing.Size(34, 32)
         Me.KeyKx2.TabIndex = 10
         Me.KeyKx2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -292,7 +292,7 @@ Partial Public Class Key
         Me.KeyKx4.Cursor = System.Windows.Forms.Cursors.Hand
         Me.KeyKx4.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.KeyKx4.Location = New System.Drawing.Point(610, 180)
-        Me.KeyKx4.Name = "KeyKx4"
+        Me.KeyKx4.Name = "Kx4"
         Me.KeyKx4.Size = New System.Drawing.Size(34, 32)
         Me.KeyKx4.TabIndex = 11
         Me.KeyKx4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -353,7 +353,7 @@ Partial Public Class Key
         Me.KeyBackspace.Cursor = System.Windows.Forms.Cursors.Hand
         Me.KeyBackspace.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.KeyBackspace.Location = New System.Drawing.Point(522, 80)
-        Me.KeyBackspace.Name = "KeyBackspace"
+        Me.KeyBackspace.Name = "BKS"
         Me.KeyBackspace.Size = New System.Drawing.Size(86, 32)
         Me.KeyBackspace.TabIndex = 16
         Me.KeyBackspace.Tag = "&H08"
@@ -364,7 +364,7 @@ Partial Public Class Key
         Me.KeyEnter.Cursor = System.Windows.Forms.Cursors.Hand
         Me.KeyEnter.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.KeyEnter.Location = New System.Drawing.Point(544, 116)
-        Me.KeyEnter.Name = "KeyEnter"
+        Me.KeyEnter.Name = "ENT"
         Me.KeyEnter.Size = New System.Drawing.Size(60, 62)
         Me.KeyEnter.TabIndex = 17
         Me.KeyEnter.Tag = "&H0D"
@@ -577,7 +577,7 @@ Partial Public Class Key
         Me.CharKeyDT.Cursor = System.Windows.Forms.Cursors.Hand
         Me.CharKeyDT.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.CharKeyDT.Location = New System.Drawing.Point(204, 80)
-        Me.CharKeyDT.Name = "CharKeyDT"
+        Me.CharKeyDT.Name = "DT"
         Me.CharKeyDT.Size = New System.Drawing.Size(34, 30)
         Me.CharKeyDT.TabIndex = 2
         Me.CharKeyDT.Tag = "ř"
@@ -610,7 +610,7 @@ Partial Public Class Key
         Me.CharKeyDL.Cursor = System.Windows.Forms.Cursors.Hand
         Me.CharKeyDL.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.CharKeyDL.Location = New System.Drawing.Point(84, 82)
-        Me.CharKeyDL.Name = "CharKeyDL"
+        Me.CharKeyDL.Name = "DL"
         Me.CharKeyDL.Size = New System.Drawing.Size(34, 28)
         Me.CharKeyDL.TabIndex = 1
         Me.CharKeyDL.Tag = "ě"
@@ -652,7 +652,7 @@ Partial Public Class Key
         Me.LetterKeyO.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyO.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyO.Location = New System.Drawing.Point(386, 114)
-        Me.LetterKeyO.Name = "LetterKeyO"
+        Me.LetterKeyO.Name = "O"
         Me.LetterKeyO.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyO.TabIndex = 5
         Me.LetterKeyO.Tag = "o"
@@ -662,7 +662,7 @@ Partial Public Class Key
         Me.LetterKeyP.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyP.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyP.Location = New System.Drawing.Point(426, 114)
-        Me.LetterKeyP.Name = "LetterKeyP"
+        Me.LetterKeyP.Name = "P"
         Me.LetterKeyP.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyP.TabIndex = 6
         Me.LetterKeyP.Tag = "p"
@@ -682,7 +682,7 @@ Partial Public Class Key
         Me.LetterKeyR.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyR.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyR.Location = New System.Drawing.Point(186, 114)
-        Me.LetterKeyR.Name = "LetterKeyR"
+        Me.LetterKeyR.Name = "R"
         Me.LetterKeyR.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyR.TabIndex = 2
         Me.LetterKeyR.Tag = "r"
@@ -692,7 +692,7 @@ Partial Public Class Key
         Me.LetterKeyE.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyE.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyE.Location = New System.Drawing.Point(146, 114)
-        Me.LetterKeyE.Name = "LetterKeyE"
+        Me.LetterKeyE.Name = "E"
         Me.LetterKeyE.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyE.TabIndex = 1
         Me.LetterKeyE.Tag = "e"
@@ -724,7 +724,7 @@ Partial Public Class Key
         Me.LetterKeyV.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyV.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyV.Location = New System.Drawing.Point(222, 180)
-        Me.LetterKeyV.Name = "LetterKeyV"
+        Me.LetterKeyV.Name = "V"
         Me.LetterKeyV.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyV.TabIndex = 14
         Me.LetterKeyV.Tag = "v"
@@ -734,7 +734,7 @@ Partial Public Class Key
         Me.LetterKeyC.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyC.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyC.Location = New System.Drawing.Point(182, 182)
-        Me.LetterKeyC.Name = "LetterKeyC"
+        Me.LetterKeyC.Name = "C"
         Me.LetterKeyC.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyC.TabIndex = 13
         Me.LetterKeyC.Tag = "c"
@@ -744,7 +744,7 @@ Partial Public Class Key
         Me.LetterKeyX.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyX.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyX.Location = New System.Drawing.Point(142, 180)
-        Me.LetterKeyX.Name = "LetterKeyX"
+        Me.LetterKeyX.Name = "X"
         Me.LetterKeyX.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyX.TabIndex = 12
         Me.LetterKeyX.Tag = "x"
@@ -816,7 +816,7 @@ Partial Public Class Key
         Me.LetterKeyS.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyS.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyS.Location = New System.Drawing.Point(124, 148)
-        Me.LetterKeyS.Name = "LetterKeyS"
+        Me.LetterKeyS.Name = "S"
         Me.LetterKeyS.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyS.TabIndex = 7
         Me.LetterKeyS.Tag = "s"
@@ -826,7 +826,7 @@ Partial Public Class Key
         Me.LetterKeyD.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyD.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyD.Location = New System.Drawing.Point(164, 148)
-        Me.LetterKeyD.Name = "LetterKeyD"
+        Me.LetterKeyD.Name = "D"
         Me.LetterKeyD.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyD.TabIndex = 3
         Me.LetterKeyD.Tag = "d"
@@ -856,7 +856,7 @@ Partial Public Class Key
         Me.LetterKeyM.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyM.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyM.Location = New System.Drawing.Point(342, 180)
-        Me.LetterKeyM.Name = "LetterKeyM"
+        Me.LetterKeyM.Name = "M"
         Me.LetterKeyM.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyM.TabIndex = 4
         Me.LetterKeyM.Tag = "m"
@@ -866,7 +866,7 @@ Partial Public Class Key
         Me.LetterKeyN.BackColor = System.Drawing.Color.Transparent
         Me.LetterKeyN.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LetterKeyN.Location = New System.Drawing.Point(302, 180)
-        Me.LetterKeyN.Name = "LetterKeyN"
+        Me.LetterKeyN.Name = "N"
         Me.LetterKeyN.Size = New System.Drawing.Size(34, 30)
         Me.LetterKeyN.TabIndex = 9
         Me.LetterKeyN.Tag = "n"
@@ -950,7 +950,7 @@ Partial Public Class Key
         Me.FunctionKeyF17.Cursor = System.Windows.Forms.Cursors.Default
         Me.FunctionKeyF17.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.FunctionKeyF17.Location = New System.Drawing.Point(652, 40)
-        Me.FunctionKeyF17.Name = "FunctionKeyF17"
+        Me.FunctionKeyF17.Name = "F17"
         Me.FunctionKeyF17.Size = New System.Drawing.Size(30, 30)
         Me.FunctionKeyF17.TabIndex = 73
         '
@@ -960,7 +960,7 @@ Partial Public Class Key
         Me.FunctionKeyF15.Cursor = System.Windows.Forms.Cursors.Hand
         Me.FunctionKeyF15.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.FunctionKeyF15.Location = New System.Drawing.Point(580, 38)
-        Me.FunctionKeyF15.Name = "FunctionKeyF15"
+        Me.FunctionKeyF15.Name = "F15"
         Me.FunctionKeyF15.Size = New System.Drawing.Size(30, 34)
         Me.FunctionKeyF15.TabIndex = 74
         '
@@ -970,7 +970,7 @@ Partial Public Class Key
         Me.ZoomKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.ZoomKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.ZoomKey.Location = New System.Drawing.Point(546, 38)
-        Me.ZoomKey.Name = "ZoomKey"
+        Me.ZoomKey.Name = "F14"
         Me.ZoomKey.Size = New System.Drawing.Size(30, 34)
         Me.ZoomKey.TabIndex = 75
         '
@@ -980,7 +980,7 @@ Partial Public Class Key
         Me.ClipboardKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.ClipboardKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.ClipboardKey.Location = New System.Drawing.Point(500, 38)
-        Me.ClipboardKey.Name = "ClipboardKey"
+        Me.ClipboardKey.Name = "F13"
         Me.ClipboardKey.Size = New System.Drawing.Size(30, 34)
         Me.ClipboardKey.TabIndex = 76
         '
@@ -990,7 +990,7 @@ Partial Public Class Key
         Me.PasteKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PasteKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.PasteKey.Location = New System.Drawing.Point(460, 38)
-        Me.PasteKey.Name = "PasteKey"
+        Me.PasteKey.Name = "F12"
         Me.PasteKey.Size = New System.Drawing.Size(30, 34)
         Me.PasteKey.TabIndex = 77
         '
@@ -1000,7 +1000,7 @@ Partial Public Class Key
         Me.CopyKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.CopyKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.CopyKey.Location = New System.Drawing.Point(420, 38)
-        Me.CopyKey.Name = "CopyKey"
+        Me.CopyKey.Name = "F11"
         Me.CopyKey.Size = New System.Drawing.Size(30, 34)
         Me.CopyKey.TabIndex = 78
         '
@@ -1010,7 +1010,7 @@ Partial Public Class Key
         Me.CutKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.CutKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.CutKey.Location = New System.Drawing.Point(380, 40)
-        Me.CutKey.Name = "CutKey"
+        Me.CutKey.Name = "F10"
         Me.CutKey.Size = New System.Drawing.Size(30, 34)
         Me.CutKey.TabIndex = 79
         '
@@ -1020,7 +1020,7 @@ Partial Public Class Key
         Me.SaveAsKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SaveAsKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SaveAsKey.Location = New System.Drawing.Point(334, 38)
-        Me.SaveAsKey.Name = "SaveAsKey"
+        Me.SaveAsKey.Name = "F9"
         Me.SaveAsKey.Size = New System.Drawing.Size(30, 34)
         Me.SaveAsKey.TabIndex = 80
         '
@@ -1030,7 +1030,7 @@ Partial Public Class Key
         Me.SaveKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SaveKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SaveKey.Location = New System.Drawing.Point(294, 38)
-        Me.SaveKey.Name = "SaveKey"
+        Me.SaveKey.Name = "F8"
         Me.SaveKey.Size = New System.Drawing.Size(30, 34)
         Me.SaveKey.TabIndex = 81
         '
@@ -1040,7 +1040,7 @@ Partial Public Class Key
         Me.OpenKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.OpenKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.OpenKey.Location = New System.Drawing.Point(254, 38)
-        Me.OpenKey.Name = "OpenKey"
+        Me.OpenKey.Name = "F7"
         Me.OpenKey.Size = New System.Drawing.Size(30, 34)
         Me.OpenKey.TabIndex = 82
         '
@@ -1050,7 +1050,7 @@ Partial Public Class Key
         Me.NewKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.NewKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.NewKey.Location = New System.Drawing.Point(214, 38)
-        Me.NewKey.Name = "NewKey"
+        Me.NewKey.Name = "F6"
         Me.NewKey.Size = New System.Drawing.Size(30, 34)
         Me.NewKey.TabIndex = 83
         '
@@ -1060,7 +1060,7 @@ Partial Public Class Key
         Me.RedoKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.RedoKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.RedoKey.Location = New System.Drawing.Point(168, 38)
-        Me.RedoKey.Name = "RedoKey"
+        Me.RedoKey.Name = "F5"
         Me.RedoKey.Size = New System.Drawing.Size(30, 34)
         Me.RedoKey.TabIndex = 84
         '
@@ -1070,7 +1070,7 @@ Partial Public Class Key
         Me.UndoKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.UndoKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.UndoKey.Location = New System.Drawing.Point(126, 38)
-        Me.UndoKey.Name = "UndoKey"
+        Me.UndoKey.Name = "F4"
         Me.UndoKey.Size = New System.Drawing.Size(30, 34)
         Me.UndoKey.TabIndex = 85
         '
@@ -1080,7 +1080,7 @@ Partial Public Class Key
         Me.PrintKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PrintKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.PrintKey.Location = New System.Drawing.Point(88, 38)
-        Me.PrintKey.Name = "PrintKey"
+        Me.PrintKey.Name = "F3"
         Me.PrintKey.Size = New System.Drawing.Size(30, 34)
         Me.PrintKey.TabIndex = 86
         '
@@ -1090,7 +1090,7 @@ Partial Public Class Key
         Me.HelpKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.HelpKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.HelpKey.Location = New System.Drawing.Point(48, 38)
-        Me.HelpKey.Name = "HelpKey"
+        Me.HelpKey.Name = "F2"
         Me.HelpKey.Size = New System.Drawing.Size(30, 34)
         Me.HelpKey.TabIndex = 87
         '
@@ -1100,7 +1100,7 @@ Partial Public Class Key
         Me.SettingsKey.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SettingsKey.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SettingsKey.Location = New System.Drawing.Point(2, 38)
-        Me.SettingsKey.Name = "SettingsKey"
+        Me.SettingsKey.Name = "F1"
         Me.SettingsKey.Size = New System.Drawing.Size(30, 34)
         Me.SettingsKey.TabIndex = 88
         '
@@ -1627,7 +1627,7 @@ Partial Public Class Key
         Me.SpecialKeyLabelPP.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SpecialKeyLabelPP.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SpecialKeyLabelPP.Location = New System.Drawing.Point(446, 114)
-        Me.SpecialKeyLabelPP.Name = "SpecialKeyLabelPP"
+        Me.SpecialKeyLabelPP.Name = "PP"
         Me.SpecialKeyLabelPP.Size = New System.Drawing.Size(16, 16)
         Me.SpecialKeyLabelPP.TabIndex = 26
         Me.SpecialKeyLabelPP.Tag = "'"
@@ -1660,7 +1660,7 @@ Partial Public Class Key
         Me.SpecialKeyLabelRR.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SpecialKeyLabelRR.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SpecialKeyLabelRR.Location = New System.Drawing.Point(204, 114)
-        Me.SpecialKeyLabelRR.Name = "SpecialKeyLabelRR"
+        Me.SpecialKeyLabelRR.Name = "RR"
         Me.SpecialKeyLabelRR.Size = New System.Drawing.Size(16, 16)
         Me.SpecialKeyLabelRR.TabIndex = 22
         Me.SpecialKeyLabelRR.Tag = "®"
@@ -1671,7 +1671,7 @@ Partial Public Class Key
         Me.SpecialKeyLabelEE.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SpecialKeyLabelEE.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SpecialKeyLabelEE.Location = New System.Drawing.Point(166, 114)
-        Me.SpecialKeyLabelEE.Name = "SpecialKeyLabelEE"
+        Me.SpecialKeyLabelEE.Name = "EE"
         Me.SpecialKeyLabelEE.Size = New System.Drawing.Size(16, 18)
         Me.SpecialKeyLabelEE.TabIndex = 21
         Me.SpecialKeyLabelEE.Tag = "€"
@@ -1748,7 +1748,7 @@ Partial Public Class Key
         Me.SpecialKeyLabelDD.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SpecialKeyLabelDD.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SpecialKeyLabelDD.Location = New System.Drawing.Point(182, 148)
-        Me.SpecialKeyLabelDD.Name = "SpecialKeyLabelDD"
+        Me.SpecialKeyLabelDD.Name = "DD"
         Me.SpecialKeyLabelDD.Size = New System.Drawing.Size(16, 16)
         Me.SpecialKeyLabelDD.TabIndex = 23
         Me.SpecialKeyLabelDD.Tag = "Đ"
@@ -1759,7 +1759,7 @@ Partial Public Class Key
         Me.SpecialKeyLabelSS.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SpecialKeyLabelSS.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SpecialKeyLabelSS.Location = New System.Drawing.Point(142, 148)
-        Me.SpecialKeyLabelSS.Name = "SpecialKeyLabelSS"
+        Me.SpecialKeyLabelSS.Name = "SS"
         Me.SpecialKeyLabelSS.Size = New System.Drawing.Size(16, 16)
         Me.SpecialKeyLabelSS.TabIndex = 17
         Me.SpecialKeyLabelSS.Tag = "đ"
@@ -1770,7 +1770,7 @@ Partial Public Class Key
         Me.SpecialKeyLabelNN.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SpecialKeyLabelNN.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SpecialKeyLabelNN.Location = New System.Drawing.Point(318, 182)
-        Me.SpecialKeyLabelNN.Name = "SpecialKeyLabelNN"
+        Me.SpecialKeyLabelNN.Name = "NN"
         Me.SpecialKeyLabelNN.Size = New System.Drawing.Size(16, 16)
         Me.SpecialKeyLabelNN.TabIndex = 29
         Me.SpecialKeyLabelNN.Tag = "}"
@@ -1792,7 +1792,7 @@ Partial Public Class Key
         Me.SpecialKeyLabelVV.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SpecialKeyLabelVV.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SpecialKeyLabelVV.Location = New System.Drawing.Point(240, 180)
-        Me.SpecialKeyLabelVV.Name = "SpecialKeyLabelVV"
+        Me.SpecialKeyLabelVV.Name = "VV"
         Me.SpecialKeyLabelVV.Size = New System.Drawing.Size(16, 16)
         Me.SpecialKeyLabelVV.TabIndex = 34
         Me.SpecialKeyLabelVV.Tag = "@"
@@ -1803,7 +1803,7 @@ Partial Public Class Key
         Me.SpecialKeyLabelCC.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SpecialKeyLabelCC.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SpecialKeyLabelCC.Location = New System.Drawing.Point(198, 182)
-        Me.SpecialKeyLabelCC.Name = "SpecialKeyLabelCC"
+        Me.SpecialKeyLabelCC.Name = "CC"
         Me.SpecialKeyLabelCC.Size = New System.Drawing.Size(16, 16)
         Me.SpecialKeyLabelCC.TabIndex = 33
         Me.SpecialKeyLabelCC.Tag = "&"
@@ -1814,7 +1814,7 @@ Partial Public Class Key
         Me.SpecialKeyLabelXX.Cursor = System.Windows.Forms.Cursors.Hand
         Me.SpecialKeyLabelXX.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SpecialKeyLabelXX.Location = New System.Drawing.Point(160, 180)
-        Me.SpecialKeyLabelXX.Name = "SpecialKeyLabelXX"
+        Me.SpecialKeyLabelXX.Name = "XX"
         Me.SpecialKeyLabelXX.Size = New System.Drawing.Size(16, 16)
         Me.SpecialKeyLabelXX.TabIndex = 32
         Me.SpecialKeyLabelXX.Tag = "#"
@@ -2022,7 +2022,7 @@ Partial Public Class Key
         Me.Name = "Key"
         Me.ShowInTaskbar = False
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.TopMost = True
         CType(Me.Panel0, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CapsLockPanel, System.ComponentModel.ISupportInitialize).EndInit()

@@ -539,7 +539,7 @@ Partial Class TXForm
         'AccentMarks
         '
         Me.AccentMarks.ItemHeight = 18
-        Me.AccentMarks.Items.AddRange(New Object() {"~AINOUY", "ˇACDEILNORSTUZ", "^ACEGHIJOSUWY", "˘GU", "°AU", "˛AEIU", "`AEIOUWY", "•CEGZ", "´ACEILNORSUWYZ", "˝OU", "¨AEIOUY", "¸CGKLNRS"})
+        Me.AccentMarks.Items.AddRange(New Object() {"~AINOUY", "ˇACDEILNORSTUZ", "^ACEGHIJOSUWY", "˘GU", "°AU", "˛AEIU", "`AEIOUWY", "·CEGZ", "´ACEILNORSUWYZ", "˝OU", "¨AEIOUY", "¸CGKLNRS"})
         Me.AccentMarks.Location = New System.Drawing.Point(312, 110)
         Me.AccentMarks.Name = "L1"
         Me.AccentMarks.Size = New System.Drawing.Size(124, 184)

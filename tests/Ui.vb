@@ -2,8 +2,6 @@ Imports System.Collections.Concurrent
 Imports System.Reflection
 Imports System.Threading
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Runs every test on one UI thread that keeps pumping the forms' messages between tests, as the
 ''' program's own message loop does, and raises the controls' events as a click would.
