@@ -309,7 +309,7 @@ skok:
         ' below serve plain text only. An empty rich box falls through to the plain-text check.
         If Rich And Not _textForm.RtfBox.Text = "" Then
             hb = Path.GetTempFileName()
-            _textForm.RtfBox.SaveFile(hb)
+            _textForm.RtfBox.SaveFile(hb, RichTextBoxStreamType.RichText)
             Print = "print """ + hb + """"
             Shell(Print, AppWinStyle.MinimizedFocus)
             Exit Sub

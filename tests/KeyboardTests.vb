@@ -28,10 +28,7 @@ Public Class KeyboardTests
     <Fact>
     Sub ClickedKeysTypeIntoTheEditor()
         Ui.Run(Sub()
-                   Dim k As Key = Keyboard(), txt As TextBox = Editor().TXT
-                   Editor().TabC.SelectedIndex = 0
-                   txt.Text = ""
-                   txt.Focus()
+                   Dim k As Key = Keyboard(), txt As TextBox = Typing("")
                    Click(k.LetterKeyA, k.CharKeyDE, k.KeyS1, k.CharsetKeyLabel, k.CAPS, k.LetterKeyB, k.CAPS)
                    Click(k.DiacriticKey2, k.LetterKeyE, k.SpaceKey, k.TAB, k.SpecialKey3, k.DiacriticKey12, k.LetterKeyZ)
                    Assert.Equal("aéChBé" & Space(1 + rutiny.TABULATOR) & "=ż", txt.Text)
@@ -41,9 +38,7 @@ Public Class KeyboardTests
     <Fact>
     Sub RadiosSwitchTheNationalKeysAndTheirNamesTypeTheCaption()
         Ui.Run(Sub()
-                   Dim k As Key = Keyboard(), txt As TextBox = Editor().TXT
-                   txt.Text = ""
-                   txt.Focus()
+                   Dim k As Key = Keyboard(), txt As TextBox = Typing("")
                    k.CzechRadio.Checked = True
                    Assert.Equal({"ě", "ř", "ů"}, {k.CharKeyDL.Text, k.CharKeyDT.Text, k.DÔ.Text})
                    Click(k.CharKeyDL)
@@ -70,8 +65,7 @@ Public Class KeyboardTests
     <Fact>
     Sub RightButtonOnXCAndVCutsCopiesAndPastesWithoutTyping()
         Ui.Run(Sub()
-                   Dim k As Key = Keyboard(), txt As TextBox = Editor().TXT
-                   txt.Text = "ab cd"
+                   Dim k As Key = Keyboard(), txt As TextBox = Typing("ab cd")
                    txt.Select(0, 2)
                    For Each letter As Label In {k.LetterKeyX, k.LetterKeyV, k.LetterKeyV}
                        Press(letter, MouseButtons.Right)
@@ -90,10 +84,7 @@ Public Class KeyboardTests
     <Fact>
     Sub EnterBackspaceAndTypingCanBeUndoneAndRedone()
         Ui.Run(Sub()
-                   Dim k As Key = Keyboard(), txt As TextBox = Editor().TXT
-                   txt.Text = "ab"
-                   txt.Focus()
-                   txt.Select(2, 0)
+                   Dim k As Key = Keyboard(), txt As TextBox = Typing("ab")
                    Click(k.KeyEnter)
                    Pump(300)
                    Assert.Equal(2, txt.Lines.Length)
@@ -117,10 +108,7 @@ Public Class KeyboardTests
     <Fact>
     Sub BackspaceRemovesTheCharacterBeforeTheCaret()
         Ui.Run(Sub()
-                   Dim k As Key = Keyboard(), txt As TextBox = Editor().TXT
-                   Editor().TabC.SelectedIndex = 0
-                   txt.Text = "abc"
-                   txt.SelectionStart = 3
+                   Dim k As Key = Keyboard(), txt As TextBox = Typing("abc")
                    Click(k.KeyBackspace)
                    Pump(300)
                    Assert.Equal("ab", txt.Text)

@@ -55,6 +55,33 @@ Module Ui
         Return CType(Field(Keyboard(), "_textForm"), TXForm)
     End Function
 
+    ''' <summary>The plain-text editor chosen by its tab and focused, holding text with the caret at its end.</summary>
+    Function Typing(ByVal text As String) As TextBox
+        Editor().TabC.SelectedIndex = 0
+        rutiny.Dstatus = False
+        rutiny.Mstatus = False
+        Editor().TXT.Text = text
+        Editor().TXT.Focus()
+        Pump(100)
+        Editor().TXT.Select(text.Length, 0)
+        Return Editor().TXT
+    End Function
+
+    ''' <summary>Waits up to 5 s for a stand-in in stubs/ to report the line it was started with.</summary>
+    Private ReadOnly log As String = IO.Path.Combine(IO.Path.GetTempPath(), "mousepad-stubs.log")
+
+    Sub ClearReports()
+        IO.File.Delete(log)
+    End Sub
+
+    Function Reported(ByVal line As String) As Boolean
+        For attempt As Integer = 1 To 50
+            If IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Contains(line) Then Return True
+            Pump(100)
+        Next
+        Return False
+    End Function
+
     Function Field(ByVal owner As Object, ByVal name As String) As Object
         Return owner.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
     End Function
