@@ -29,9 +29,62 @@ Public Class KeyboardTests
     Sub ClickedKeysTypeIntoTheEditor()
         Ui.Run(Sub()
                    Dim k As Key = Keyboard(), txt As TextBox = Typing("")
-                   Click(k.LetterKeyA, k.CharKeyDE, k.KeyS1, k.CharsetKeyLabel, k.CAPS, k.LetterKeyB, k.CAPS)
-                   Click(k.DiacriticKey2, k.LetterKeyE, k.SpaceKey, k.TAB, k.SpecialKey3, k.DiacriticKey12, k.LetterKeyZ)
-                   Assert.Equal("aéChBé" & Space(1 + rutiny.TABULATOR) & "=ż", txt.Text)
+                   Click(k.LetterKeyA, k.StandardKey1, k.CharKeyDE, k.SpecialKey3, k.SpaceKey, k.TAB, k.CharsetKeyLabel)
+                   Assert.Equal("a1é=" & Space(1 + rutiny.TABULATOR) & "ch", txt.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub ShiftAndCapsLockChangeCaptionsAndTypedCase()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard(), txt As TextBox = Typing("")
+                   Click(k.KeyS1)
+                   Assert.Equal({"Ch", "Ľ"}, {k.CharsetKeyLabel.Text, k.CharKeyDL.Text})
+                   Click(k.CharsetKeyLabel, k.LetterKeyA)
+                   Assert.Equal("ľ", k.CharKeyDL.Text)
+                   Click(k.CAPS)
+                   Assert.Equal("CH", k.CharsetKeyLabel.Text.ToUpper())
+                   Click(k.LetterKeyB, k.CharKeyDE, k.KeyS2, k.LetterKeyC, k.CAPS, k.LetterKeyD)
+                   Assert.Equal("ChaBÉcd", txt.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub AccentKeysComposeCancelOnTheRightButtonAndTypeThemselvesOnTheLeft()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard(), txt As TextBox = Typing("")
+                   Click(k.DiacriticKey2, k.LetterKeyE, k.DiacriticKey12, k.LetterKeyZ, k.DiacriticKey1)
+                   Assert.True(k.UpperCaseKey.Visible)
+                   Press(k.UpperCaseKey, MouseButtons.Right)
+                   Assert.False(k.UpperCaseKey.Visible)
+                   Click(k.LetterKeyC, k.DiacriticKey1)
+                   Press(k.UpperCaseKey, MouseButtons.Left)
+                   Assert.Equal("éżcˇ", txt.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub SystemKeysMoveTheCaretAndDelTogglesOverwrite()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard(), txt As TextBox = Typing(String.Join(vbCrLf, Enumerable.Repeat("abc", 60)))
+                   txt.Select(0, 0)
+                   Dim carets As New List(Of Integer), received As New List(Of Keys)
+                   Dim record As KeyEventHandler = Sub(sender, e) received.Add(e.KeyCode)
+                   AddHandler txt.KeyDown, record
+                   For Each sysKey As Label In {k.EndKey, k.ArrowLeftKey, k.HomeKey, k.ArrowRightKey, k.ArrowDownKey, k.ArrowUpKey, k.KeyPageDown, k.KeyPageUp}
+                       Click(sysKey)
+                       Pump(150)
+                       carets.Add(txt.SelectionStart)
+                   Next
+                   RemoveHandler txt.KeyDown, record
+                   Assert.Equal({3, 2, 0, 1, 6, 1}, carets.Take(6))
+                   Assert.Equal("End Left Home Right Down Up Next Prior", String.Join(" ", received))
+                   Typing("abc").Select(1, 0)
+                   Click(k.DEL, k.LetterKeyX)
+                   Pump(150)
+                   Click(k.DEL, k.LetterKeyY)
+                   Pump(150)
+                   Assert.Equal("axyc", txt.Text)
                End Sub)
     End Sub
 
@@ -67,16 +120,12 @@ Public Class KeyboardTests
         Ui.Run(Sub()
                    Dim k As Key = Keyboard(), txt As TextBox = Typing("ab cd")
                    txt.Select(0, 2)
-                   For Each letter As Label In {k.LetterKeyX, k.LetterKeyV, k.LetterKeyV}
-                       Press(letter, MouseButtons.Right)
-                       Click(letter)
-                   Next
+                   RightClick(k.LetterKeyX, k.LetterKeyV, k.LetterKeyV)
                    Assert.Equal("abab cd", txt.Text)
                    txt.Select(5, 2)
-                   Press(k.LetterKeyC, MouseButtons.Right)
-                   Click(k.LetterKeyC)
+                   RightClick(k.LetterKeyC)
                    txt.Select(0, 0)
-                   Press(k.LetterKeyV, MouseButtons.Right)
+                   RightClick(k.LetterKeyV)
                    Assert.Equal("cdabab cd", txt.Text)
                End Sub)
     End Sub
@@ -112,6 +161,70 @@ Public Class KeyboardTests
                    Click(k.KeyBackspace)
                    Pump(300)
                    Assert.Equal("ab", txt.Text)
+               End Sub)
+    End Sub
+    <Fact>
+    Sub DisplayLineTakesTypingAndTheGreenArrowInsertsItIntoTheEditor()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard(), txt As TextBox = Typing("<>")
+                   txt.Select(1, 0)
+                   k.DISP.Text = ""
+                   Click(k.DISP, k.LetterKeyA, k.LetterKeyB)
+                   Assert.Equal("ab", k.DISP.Text)
+                   Press(k.GreenArrowBox, MouseButtons.Left)
+                   Assert.Equal("<ab>", txt.Text)
+                   Assert.Equal("ab", k.DISP.Items(0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub DisplayHistoryIsNewestFirstWithoutRepeatsAndAtMostTen()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard()
+                   Typing("")
+                   For Each entry As String In {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "10"}
+                       k.DISP.Text = entry
+                       Press(k.GreenArrowBox, MouseButtons.Left)
+                   Next
+                   Assert.Equal({"12", "11", "10", "9", "8", "7", "6", "5", "4", "3"}, k.DISP.Items.Cast(Of String))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub StatusBarShowsTheCapsLockOfTheXKeyboard()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard()
+                   XDo("key Caps_Lock")
+                   Pump(300)
+                   Dim shown As String = k.SBar.Panels(1).Text
+                   XDo("key Caps_Lock")
+                   Pump(300)
+                   Assert.Equal({"CAPS", ""}, {shown, k.SBar.Panels(1).Text})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub F17MovesTheKeyboardWithTheMouse()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard(), start As Point = k.Location
+                   XDo("mousemove 400 300")
+                   Click(k.FunctionKeyF17)
+                   XDo("mousemove 450 330")
+                   Raise(k, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
+                   Click(k.FunctionKeyF17)
+                   Assert.Equal(New Point(start.X + 50, start.Y + 30), k.Location)
+                   Assert.Same(Cursors.Default, k.Cursor)
+                   k.Location = start
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub KbtKeepsTheKeyboardOnTopOfTheEditorItBringsForward()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard()
+                   k.TopMost = False
+                   Click(k.KeyKbt, k.KeyDct)
+                   Assert.True(k.TopMost)
                End Sub)
     End Sub
 End Class

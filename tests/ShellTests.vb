@@ -4,9 +4,7 @@ Public Class ShellTests
         Ui.Run(Sub()
                    Dim k As Key = Keyboard()
                    ClearReports()
-                   For Each letter As Label In {k.LetterKeyE, k.SpecialKeyLabelRR, k.LetterKeyD}
-                       Press(letter, MouseButtons.Right)
-                   Next
+                   RightClick(k.LetterKeyE, k.SpecialKeyLabelRR, k.LetterKeyD)
                    Click(k.HelpKey, k.ClipboardKey)
                    For Each line As String In {"comp.lnk ", "run.lnk ", "showDTP.scf ", "help.chm ", "clipbrd.exe "}
                        Assert.True(Reported(line), line)

@@ -41,12 +41,13 @@ Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>The keyboard, created and shown once as splash does, with the editor it opens.</summary>
+    ''' <summary>The keyboard that splash starts and sets up once its timer has read the settings.</summary>
     Function Keyboard() As Key
         If _key Is Nothing Then
-            _key = New Key
-            _key.Show()
-            Pump(500)
+            Dim start As New splash
+            start.Show()
+            Pump(3800)
+            _key = CType(Field(start, "runform"), Key)
         End If
         Return _key
     End Function
@@ -82,6 +83,12 @@ Module Ui
         Return False
     End Function
 
+    ''' <summary>Acts on the X display as a person would, through xdotool; later, answers a modal dialog.</summary>
+    Sub XDo(ByVal args As String, Optional ByVal later As Boolean = False)
+        Dim run As Process = Process.Start("sh", "-c """ & If(later, "sleep 1.5; ", "") & "xdotool " & args & """")
+        If Not later Then run.WaitForExit()
+    End Sub
+
     Function Field(ByVal owner As Object, ByVal name As String) As Object
         Return owner.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
     End Function
@@ -101,6 +108,14 @@ Module Ui
     Sub Click(ByVal ParamArray targets As Control())
         For Each target As Control In targets
             Raise(target, "OnClick", EventArgs.Empty)
+        Next
+    End Sub
+
+    ''' <summary>A right-button click: the press, then the click that follows it.</summary>
+    Sub RightClick(ByVal ParamArray targets As Control())
+        For Each target As Control In targets
+            Press(target, MouseButtons.Right)
+            Click(target)
         Next
     End Sub
 
