@@ -6,7 +6,7 @@ HOST := PATH="$(CURDIR)/stubs:$$PATH" MONO_IOMAP=all
 
 deps:
 	apt-get update -q
-	DEBIAN_FRONTEND=noninteractive apt-get install -y -q mono-complete xvfb libx11-dev libxtst-dev xdotool \
+	DEBIAN_FRONTEND=noninteractive apt-get install -y -q mono-complete xvfb libx11-dev libxtst-dev xdotool openbox \
 		cups-daemon cups-client printer-driver-cups-pdf fonts-dejavu-core
 
 build:

@@ -24,6 +24,7 @@ Public Class Calc
         ' The starting "=" line gives the first number an operator prefix. While it is the only
         ' line, operator keys skip the calculation.
         lg.List.Items.Add("=")
+        counter = 0
     End Sub
 
     Private Sub Calc_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed

@@ -93,15 +93,16 @@ Partial Public Class Key
         If Not Rich Then
             ' An empty name makes the next Save ask for a file name.
             Tname = ""
-            modT = False
             TXTfileName = "Nový.txt"
             _textForm.TXT.Text = ""
+            ' Cleared after the text, whose TextChanged sets it again.
+            modT = False
 
         Else
             Rname = ""
-            modR = False
             RTFfileName = "Nový.rtf"
             _textForm.RtfBox.Text = ""
+            modR = False
         End If
     End Sub
 

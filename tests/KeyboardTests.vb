@@ -219,12 +219,19 @@ Public Class KeyboardTests
     End Sub
 
     <Fact>
-    Sub KbtKeepsTheKeyboardOnTopOfTheEditorItBringsForward()
+    Sub KbtAndDctBringTheEditorForward()
         Ui.Run(Sub()
                    Dim k As Key = Keyboard()
                    k.TopMost = False
-                   Click(k.KeyKbt, k.KeyDct)
+                   k.Activate()
+                   Click(k.KeyKbt)
+                   Pump(300)
                    Assert.True(k.TopMost)
+                   Assert.Same(Editor(), Form.ActiveForm)
+                   k.Activate()
+                   Click(k.KeyDct)
+                   Pump(300)
+                   Assert.Same(Editor(), Form.ActiveForm)
                End Sub)
     End Sub
 End Class

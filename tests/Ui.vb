@@ -83,10 +83,14 @@ Module Ui
         Return False
     End Function
 
-    ''' <summary>Acts on the X display as a person would, through xdotool; later, answers a modal dialog.</summary>
-    Sub XDo(ByVal args As String, Optional ByVal later As Boolean = False)
-        Dim run As Process = Process.Start("sh", "-c """ & If(later, "sleep 1.5; ", "") & "xdotool " & args & """")
-        If Not later Then run.WaitForExit()
+    ''' <summary>Acts on the X display as a person would, through xdotool.</summary>
+    Sub XDo(ByVal args As String)
+        Process.Start("xdotool", args).WaitForExit()
+    End Sub
+
+    ''' <summary>Once the modal window of this title shows, types the text into it, then presses Enter.</summary>
+    Sub Answer(ByVal title As String, Optional ByVal text As String = "")
+        Process.Start("sh", "-c ""xdotool search --sync --onlyvisible --name '^" & title & "$' mousemove --window %1 20 20 sleep 0.3; xdotool type --delay 20 '" & text & "'; xdotool key Return""")
     End Sub
 
     Function Field(ByVal owner As Object, ByVal name As String) As Object
