@@ -88,9 +88,9 @@ Module Ui
         Process.Start("xdotool", args).WaitForExit()
     End Sub
 
-    ''' <summary>Once the modal window of this title shows, types the text into it, then presses Enter.</summary>
-    Sub Answer(ByVal title As String, Optional ByVal text As String = "")
-        Process.Start("sh", "-c ""xdotool search --sync --onlyvisible --name '^" & title & "$' mousemove --window %1 20 20 sleep 0.3; xdotool type --delay 20 '" & text & "'; xdotool key Return""")
+    ''' <summary>Once the modal window of this title shows, types the text into it, then presses the keys.</summary>
+    Sub Answer(ByVal title As String, Optional ByVal text As String = "", Optional ByVal keys As String = "Return")
+        Process.Start("sh", "-c ""xdotool search --sync --onlyvisible --name '^" & title & "$' mousemove --window %1 20 20 sleep 0.3; xdotool type --delay 20 '" & text & "'; xdotool key " & keys & """")
     End Sub
 
     Function Field(ByVal owner As Object, ByVal name As String) As Object

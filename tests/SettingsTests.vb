@@ -1,0 +1,73 @@
+Imports System.IO
+
+Public Class SettingsTests
+    Private Shared ReadOnly RegistryFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MousePad.reg")
+
+    Private Shared Function Setting(ByVal name As String) As String
+        rutiny.Reg_work()
+        Return rutiny.WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\" & name)
+    End Function
+
+    Private Shared Sub SetTo(ByVal name As String, ByVal value As String)
+        rutiny.Reg_work()
+        rutiny.WSHShell.RegWrite("HKCU\Software\JalmeVex\MousePad\" & name, value)
+    End Sub
+
+    <Fact>
+    Sub F1OpensTheSettingsWhoseChoicesAreStoredInTheRegistry()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard(), saved As String = File.ReadAllText(RegistryFile)
+                   Try
+                       Answer("Nastavenia", "", "alt+F4")
+                       Click(k.SettingsKey)
+                       Dim s As New SettingsForm
+                       s.Show()
+                       Assert.Equal("Build " & Setting("build"), s.BUILD.Text)
+                       Assert.StartsWith("Kód:", s.Label5.Text)
+                       s.CzechRadio.Checked = True
+                       s.QwertyRadio.Checked = True
+                       s.RtfRadio.Checked = True
+                       s.RtfWarningCheck.Checked = False
+                       CType(Field(s, "_DAY"), CheckBox).Checked = True
+                       s.TabSpacesBox.Value = 8
+                       s.DayFormatBox.SelectedItem = "d"
+                       s.DecimalSeparatorBox.SelectedItem = "-"
+                       s.SecondFormatBox.SelectedItem = ""
+                       Assert.Equal({"1", "1", "1", "0", "1", "8", "d-MM/RRRR", "-", ""},
+                                    {Setting("lng"), Setting("key"), Setting("fil"), Setting("ntf"), Setting("day"), Setting("tab"), Setting("dat"), Setting("dsep"), Setting("tim3")})
+                       Assert.Equal(Format(Now, "d-MM-yyyy, dddd HH:mm"), s.PreviewLabel.Text)
+                       Pump(300)
+                       Assert.Equal({"z", "8"}, {k.LetterKeyY.Text, rutiny.TABULATOR.ToString()})
+                       s.Close()
+                   Finally
+                       File.WriteAllText(RegistryFile, saved)
+                   End Try
+                   Dim reread As New SettingsForm
+                   reread.RegRead()
+                   Pump(300)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub DateAndTimeFormatsAreBuiltFromTheirParts()
+        Ui.Run(Sub()
+                   Dim saved As String = File.ReadAllText(RegistryFile)
+                   Dim s As New SettingsForm, formats As New List(Of String)
+                   Try
+                       For Each parts As String() In {({"dd-MM/RRRR", ".", "HH", "", "ss"}), ({"dd-MMMM/RR", ".", "", "mm", ""})}
+                           SetTo("dat", parts(0))
+                           SetTo("dsep", parts(1))
+                           SetTo("tim1", parts(2))
+                           SetTo("tim2", parts(3))
+                           SetTo("tim3", parts(4))
+                           s.RegRead()
+                           formats.Add(rutiny.Datum & "|" & rutiny.TimeText)
+                       Next
+                   Finally
+                       File.WriteAllText(RegistryFile, saved)
+                       s.RegRead()
+                   End Try
+                   Assert.Equal({"dd.MM.yyyy|HH:ss", "dd. MMMM yy|mm"}, formats)
+               End Sub)
+    End Sub
+End Class
