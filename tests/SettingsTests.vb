@@ -70,4 +70,21 @@ Public Class SettingsTests
                    Assert.Equal({"dd.MM.yyyy|HH:ss", "dd. MMMM yy|mm"}, formats)
                End Sub)
     End Sub
+    <Fact>
+    Sub ClosingTheEditorStoresTheWrapSettingAndEndsTheProgram()
+        Dim saved As String = File.ReadAllText(RegistryFile)
+        Dim program As Process = Nothing
+        Try
+            SetTo("twrap", "0")
+            program = Process.Start(New ProcessStartInfo("mono", "MousePad.exe") With {.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory, .UseShellExecute = False})
+            Threading.Thread.Sleep(6000)
+            ' The wrap button, where the X display's font scales the editor's toolbar.
+            XDo("search --onlyvisible --name ^Nov mousemove --window %1 770 14 click 1 sleep 0.5 key alt+F4")
+            Assert.True(program.WaitForExit(10000))
+            Assert.Equal("1", Setting("twrap"))
+        Finally
+            If program IsNot Nothing AndAlso Not program.HasExited Then program.Kill()
+            File.WriteAllText(RegistryFile, saved)
+        End Try
+    End Sub
 End Class
