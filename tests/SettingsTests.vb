@@ -74,17 +74,20 @@ Public Class SettingsTests
     Sub ClosingTheEditorStoresTheWrapSettingAndEndsTheProgram()
         Dim saved As String = File.ReadAllText(RegistryFile)
         Dim program As Process = Nothing
+        ' The editors of this process take another title, so that only the started program's is found.
+        Ui.Run(Sub() rutiny.TXTfileName = "tests.txt")
         Try
             SetTo("twrap", "0")
             program = Process.Start(New ProcessStartInfo("mono", "MousePad.exe") With {.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory, .UseShellExecute = False})
             Threading.Thread.Sleep(6000)
             ' The wrap button, where the X display's font scales the editor's toolbar.
-            XDo("search --onlyvisible --name ^Nov mousemove --window %1 770 14 click 1 sleep 0.5 key alt+F4")
+            XDo("search --onlyvisible --name ^Nov.*txt$ windowactivate --sync %1 mousemove --window %1 770 14 click 1 sleep 0.5 key alt+F4")
             Assert.True(program.WaitForExit(10000))
             Assert.Equal("1", Setting("twrap"))
         Finally
             If program IsNot Nothing AndAlso Not program.HasExited Then program.Kill()
             File.WriteAllText(RegistryFile, saved)
+            Ui.Run(Sub() rutiny.TXTfileName = "Nový.txt")
         End Try
     End Sub
 End Class

@@ -17,10 +17,11 @@ Public Class ToolbarTests
                    Typing("")
                    Click(tx.InsertDateButton, tx.InsertTimeButton)
                    Assert.Matches("^\d\d\.\d\d\.\d{4} \d\d:\d\d:\d\d $", txt.Text)
+                   Dim wrapped As Boolean = rutiny.IsWrapped
                    Click(tx.WrapButton)
-                   Assert.True(txt.WordWrap And rutiny.IsWrapped)
+                   Assert.Equal({Not wrapped, Not wrapped}, {txt.WordWrap, rutiny.IsWrapped})
                    Click(tx.WrapButton)
-                   Assert.False(txt.WordWrap Or rutiny.IsWrapped)
+                   Assert.Equal({wrapped, wrapped}, {txt.WordWrap, rutiny.IsWrapped})
                    tx.TabC.SelectedIndex = 1
                    tx.RtfBox.Text = "centred"
                    tx.RtfBox.SelectAll()
