@@ -1,15 +1,10 @@
 Public Class KeyboardTests
-    Private Shared Function Shell() As Object
-        rutiny.Reg_work()
-        Return rutiny.WSHShell
-    End Function
-
     <Fact>
     Sub SplashStartsTheKeyboardPlacedFromResWithItsStatusBarEditorAndSettings()
         Ui.Run(Sub()
                    Dim screen As Rectangle = Windows.Forms.Screen.PrimaryScreen.Bounds
-                   Shell().RegWrite("HKCU\Software\JalmeVex\MousePad\res", screen.Width & "×" & screen.Height)
-                   Shell().RegWrite("HKCU\Software\JalmeVex\MousePad\key", "1")
+                   SetTo("res", screen.Width & "×" & screen.Height)
+                   SetTo("key", "1")
                    Dim start As New splash
                    start.Show()
                    Pump(4000)
@@ -21,7 +16,7 @@ Public Class KeyboardTests
                    Assert.Equal("", k.SBar.Panels(1).Text)
                    Assert.True(CType(Field(k, "_textForm"), TXForm).Visible)
                    Assert.Equal("z", k.LetterKeyY.Text)
-                   Shell().RegWrite("HKCU\Software\JalmeVex\MousePad\key", "0")
+                   SetTo("key", "0")
                End Sub)
     End Sub
 

@@ -3,16 +3,6 @@ Imports System.IO
 Public Class SettingsTests
     Private Shared ReadOnly RegistryFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MousePad.reg")
 
-    Private Shared Function Setting(ByVal name As String) As String
-        rutiny.Reg_work()
-        Return rutiny.WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\" & name)
-    End Function
-
-    Private Shared Sub SetTo(ByVal name As String, ByVal value As String)
-        rutiny.Reg_work()
-        rutiny.WSHShell.RegWrite("HKCU\Software\JalmeVex\MousePad\" & name, value)
-    End Sub
-
     <Fact>
     Sub F1OpensTheSettingsWhoseChoicesAreStoredInTheRegistry()
         Ui.Run(Sub()

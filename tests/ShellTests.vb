@@ -55,7 +55,7 @@ Public Class ShellTests
                    Click(k.PrintKey)
                    Pump(500)
                    tx.TabC.SelectedIndex = 0
-                   Dim line As String = IO.File.ReadAllLines(IO.Path.Combine(IO.Path.GetTempPath(), "mousepad-stubs.log"))(0)
+                   Dim line As String = IO.File.ReadAllLines(ReportLog)(0)
                    Assert.StartsWith("print ", line)
                    Dim printed As String = IO.File.ReadAllText(line.Substring(6).Trim(""""c))
                    Assert.StartsWith("{\rtf", printed)

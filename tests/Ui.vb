@@ -69,15 +69,15 @@ Module Ui
     End Function
 
     ''' <summary>Waits up to 5 s for a stand-in in stubs/ to report the line it was started with.</summary>
-    Private ReadOnly log As String = IO.Path.Combine(IO.Path.GetTempPath(), "mousepad-stubs.log")
+    Public ReadOnly ReportLog As String = IO.Path.Combine(IO.Path.GetTempPath(), "mousepad-stubs.log")
 
     Sub ClearReports()
-        IO.File.Delete(log)
+        IO.File.Delete(ReportLog)
     End Sub
 
     Function Reported(ByVal line As String) As Boolean
         For attempt As Integer = 1 To 50
-            If IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Contains(line) Then Return True
+            If IO.File.Exists(ReportLog) AndAlso IO.File.ReadAllLines(ReportLog).Contains(line) Then Return True
             Pump(100)
         Next
         Return False
@@ -91,6 +91,17 @@ Module Ui
     ''' <summary>Once the modal window of this title shows, types the text into it, then presses the keys.</summary>
     Sub Answer(ByVal title As String, Optional ByVal text As String = "", Optional ByVal keys As String = "Return")
         Process.Start("sh", "-c ""xdotool search --sync --onlyvisible --name '^" & title & "$' mousemove --window %1 20 20 sleep 0.3; xdotool type --delay 20 '" & text & "'; xdotool key " & keys & """")
+    End Sub
+
+    ''' <summary>A setting in the registry file, read and written as the program does.</summary>
+    Function Setting(ByVal name As String) As String
+        rutiny.Reg_work()
+        Return rutiny.WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\" & name)
+    End Function
+
+    Sub SetTo(ByVal name As String, ByVal value As String)
+        rutiny.Reg_work()
+        rutiny.WSHShell.RegWrite("HKCU\Software\JalmeVex\MousePad\" & name, value)
     End Sub
 
     Function Field(ByVal owner As Object, ByVal name As String) As Object
