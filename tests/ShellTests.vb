@@ -30,12 +30,15 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Sub SendRunsSendWithTheMailtoAddressAndHidesTheFields()
+    Sub SendWarnsOfEmptyFieldsThenRunsSendWithTheMailtoAddressAndHidesTheFields()
         Ui.Run(Sub()
                    Dim k As Key = Keyboard(), tx As TXForm = Editor()
                    Typing("x&y")
                    ClearReports()
                    Click(k.FunctionKeyF15)
+                   tx.ToBox.Text = ""
+                   Answer("MousePad")
+                   Click(tx.SendButton)
                    Assert.True(tx.ToBox.Visible)
                    tx.ToBox.Text = "a@b.sk"
                    tx.SubjectBox.Text = "Hi there"

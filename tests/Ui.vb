@@ -90,7 +90,7 @@ Module Ui
 
     ''' <summary>Once the modal window of this title shows, types the text into it, then presses the keys.</summary>
     Sub Answer(ByVal title As String, Optional ByVal text As String = "", Optional ByVal keys As String = "Return")
-        Process.Start("sh", "-c ""xdotool search --sync --onlyvisible --name '^" & title & "$' mousemove --window %1 20 20 sleep 0.3; xdotool type --delay 20 '" & text & "'; xdotool key " & keys & """")
+        Process.Start("sh", "-c ""timeout 20 xdotool search --sync --onlyvisible --name '^" & title & "$' mousemove --window %1 20 20 sleep 0.3; xdotool type --delay 20 '" & text & "'; xdotool key " & keys & """")
     End Sub
 
     ''' <summary>A setting in the registry file, read and written as the program does.</summary>
