@@ -22,10 +22,10 @@ Public Class SettingsTests
                        s.TabSpacesBox.Value = 8
                        s.DayFormatBox.SelectedItem = "d"
                        s.DecimalSeparatorBox.SelectedItem = "-"
-                       s.SecondFormatBox.SelectedItem = ""
-                       Assert.Equal({"1", "1", "1", "0", "1", "8", "d-MM/RRRR", "-", ""},
+                       s.SecondFormatBox.SelectedItem = "s"
+                       Assert.Equal({"1", "1", "1", "0", "1", "8", "d-MM/RRRR", "-", "s"},
                                     {Setting("lng"), Setting("key"), Setting("fil"), Setting("ntf"), Setting("day"), Setting("tab"), Setting("dat"), Setting("dsep"), Setting("tim3")})
-                       Assert.Equal(Format(Now, "d-MM-yyyy, dddd HH:mm"), s.PreviewLabel.Text)
+                       Assert.StartsWith(Format(Now, "d-MM-yyyy, dddd HH:mm:"), s.PreviewLabel.Text)
                        Pump(300)
                        Assert.Equal({"z", "8"}, {k.LetterKeyY.Text, rutiny.TABULATOR.ToString()})
                        s.Close()
