@@ -9,9 +9,13 @@ Public Class WScriptShell
     Private Shared ReadOnly FilePath As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MousePad.reg")
 
     ' "HKCU\Software\A\name" and "HKEY_CURRENT_USER\Software\A\name" name the same value.
-    Private Shared Function FullName(ByVal name As String) As String
-        If name.StartsWith("HKCU\", StringComparison.OrdinalIgnoreCase) Then name = "HKEY_CURRENT_USER" & name.Substring(4)
-        Return name.ToUpperInvariant()
+    Private Shared Function Expand(ByVal name As String) As String
+        If name.StartsWith("HKCU\", StringComparison.OrdinalIgnoreCase) Then Return "HKEY_CURRENT_USER" & name.Substring(4)
+        Return name
+    End Function
+
+    Private Shared Function Names(ByVal value As String(), ByVal name As String) As Boolean
+        Return String.Equals(value(0) & "\" & value(1), Expand(name), StringComparison.OrdinalIgnoreCase)
     End Function
 
     Private Shared Function Load() As List(Of String())
@@ -34,19 +38,16 @@ Public Class WScriptShell
     End Function
 
     Public Function RegRead(ByVal name As String) As Object
-        For Each value As String() In Load()
-            If FullName(value(0) & "\" & value(1)) = FullName(name) Then Return value(2)
-        Next
-        Throw New IOException("Unable to open registry key """ & name & """ for reading.")
+        Dim found As String() = Load().Find(Function(v) Names(v, name))
+        If found Is Nothing Then Throw New IOException("Unable to open registry key """ & name & """ for reading.")
+        Return found(2)
     End Function
 
     Public Sub RegWrite(ByVal name As String, ByVal value As Object)
         Dim values As List(Of String()) = Load()
-        Dim cut As Integer = name.LastIndexOf("\")
-        Dim key As String = name.Substring(0, cut)
-        If key.StartsWith("HKCU\", StringComparison.OrdinalIgnoreCase) Then key = "HKEY_CURRENT_USER" & key.Substring(4)
-        Dim at As Integer = values.FindIndex(Function(v) FullName(v(0) & "\" & v(1)) = FullName(name))
-        If at < 0 Then values.Add({key, name.Substring(cut + 1), CStr(value)}) Else values(at)(2) = CStr(value)
+        Dim full As String = Expand(name), cut As Integer = full.LastIndexOf("\")
+        Dim at As Integer = values.FindIndex(Function(v) Names(v, name))
+        If at < 0 Then values.Add({full.Substring(0, cut), full.Substring(cut + 1), CStr(value)}) Else values(at)(2) = CStr(value)
         Dim text As New System.Text.StringBuilder("Windows Registry Editor Version 5.00" & vbCrLf)
         For Each k As String In values.ConvertAll(Function(v) v(0)).Distinct()
             text.Append(vbCrLf & "[" & k & "]" & vbCrLf)

@@ -68,13 +68,14 @@ Module Ui
         Return Editor().TXT
     End Function
 
-    ''' <summary>Waits up to 5 s for a stand-in in stubs/ to report the line it was started with.</summary>
+    ''' <summary>Where the stand-ins in stubs/ report the lines they were started with.</summary>
     Public ReadOnly ReportLog As String = IO.Path.Combine(IO.Path.GetTempPath(), "mousepad-stubs.log")
 
     Sub ClearReports()
         IO.File.Delete(ReportLog)
     End Sub
 
+    ''' <summary>Waits up to 5 s for a stand-in to report this line.</summary>
     Function Reported(ByVal line As String) As Boolean
         For attempt As Integer = 1 To 50
             If IO.File.Exists(ReportLog) AndAlso IO.File.ReadAllLines(ReportLog).Contains(line) Then Return True
