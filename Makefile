@@ -11,7 +11,6 @@ deps:
 
 build:
 	dotnet build src/MousePad.vbproj
-	dotnet build stubs/WindowsHost.vbproj
 	dotnet build stubs/res/res.vbproj
 	chmod +x $(BUILD)/res.exe
 	gcc -shared -fPIC -o $(BUILD)/libuser32.so stubs/user32.c -lX11 -lXtst

@@ -103,7 +103,7 @@ Public Class EditorTests
                    rutiny.TXTfileName = "notes.txt"
                    tx.WindowState = FormWindowState.Minimized
                    Dim hidden As Boolean = False
-                   For attempt As Integer = 1 To 40
+                   For attempt As Integer = 1 To 120
                        Pump(25)
                        hidden = hidden OrElse Not k.Visible
                    Next

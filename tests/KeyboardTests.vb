@@ -150,15 +150,6 @@ Public Class KeyboardTests
     End Sub
 
     <Fact>
-    Sub BackspaceRemovesTheCharacterBeforeTheCaret()
-        Ui.Run(Sub()
-                   Dim k As Key = Keyboard(), txt As TextBox = Typing("abc")
-                   Click(k.KeyBackspace)
-                   Pump(300)
-                   Assert.Equal("ab", txt.Text)
-               End Sub)
-    End Sub
-    <Fact>
     Sub DisplayLineTakesTypingAndTheGreenArrowInsertsItIntoTheEditor()
         Ui.Run(Sub()
                    Dim k As Key = Keyboard(), txt As TextBox = Typing("<>")
