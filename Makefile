@@ -2,7 +2,7 @@
 # make test: builds everything and runs all tests (needs an X display: .ci/run starts Xvfb).
 # make run:  builds everything and starts MousePad on the X display in $DISPLAY.
 BUILD := $(CURDIR)/build
-HOST := PATH="$(CURDIR)/stubs:$$PATH" MONO_IOMAP=all
+HOST := PATH="$(CURDIR)/stubs:$$PATH" MONO_IOMAP=all ALSA_CONFIG_PATH="$(CURDIR)/stubs/asound.conf"
 
 deps:
 	apt-get update -q

@@ -101,18 +101,23 @@ Public Class EditorTests
                    Dim k As Key = Keyboard(), tx As TXForm = Editor()
                    Typing("")
                    rutiny.TXTfileName = "notes.txt"
+                   ' Under Mono, hiding the keyboard can bring the editor back within the same tick of the
+                   ' keyboard's timer, which then shows the keyboard again: the hiding is caught as it happens.
+                   Dim hidden As Boolean = False, record As EventHandler = Sub() hidden = hidden OrElse Not k.Visible
+                   AddHandler k.VisibleChanged, record
                    tx.WindowState = FormWindowState.Minimized
-                   Dim hidden As Boolean = False
-                   For attempt As Integer = 1 To 120
-                       Pump(25)
-                       hidden = hidden OrElse Not k.Visible
+                   For attempt As Integer = 1 To 3
+                       Pump(1000)
+                       If hidden Then Exit For
+                       ' Now and then the window manager's mark of a minimised window is lost and Mono sees
+                       ' none: the editor is brought back and minimised again through the window manager.
+                       XDo("search --name \.txt$ windowactivate --sync %1 sleep 0.5 windowminimize %1")
                    Next
+                   RemoveHandler k.VisibleChanged, record
                    tx.WindowState = FormWindowState.Normal
                    Pump(300)
                    rutiny.TXTfileName = "Nový.txt"
-                   Assert.True(hidden)
-                   Assert.True(k.Visible)
-                   Assert.Equal("notes.txt", tx.Text)
+                   Assert.Equal({True, True, "notes.txt"}, {hidden, k.Visible, tx.Text})
                End Sub)
     End Sub
 End Class

@@ -30,7 +30,7 @@ Public Class SettingsTests
                        Assert.Equal({"z", "8"}, {k.LetterKeyY.Text, rutiny.TABULATOR.ToString()})
                        s.Close()
                    Finally
-                       File.WriteAllText(RegistryFile, saved)
+                       Restore(saved)
                    End Try
                    Dim reread As New SettingsForm
                    reread.RegRead()
@@ -54,7 +54,7 @@ Public Class SettingsTests
                            formats.Add(rutiny.Datum & "|" & rutiny.TimeText)
                        Next
                    Finally
-                       File.WriteAllText(RegistryFile, saved)
+                       Restore(saved)
                        s.RegRead()
                    End Try
                    Assert.Equal({"dd.MM.yyyy|HH:ss", "dd. MMMM yy|mm"}, formats)
@@ -64,20 +64,31 @@ Public Class SettingsTests
     Sub ClosingTheEditorStoresTheWrapSettingAndEndsTheProgram()
         Dim saved As String = File.ReadAllText(RegistryFile)
         Dim program As Process = Nothing
-        ' The editors of this process take another title, so that only the started program's is found.
-        Ui.Run(Sub() rutiny.TXTfileName = "tests.txt")
         Try
             SetTo("twrap", "0")
+            ' The editors of this process bear the same title: the started program's is the one that is new.
+            Dim ours As String() = Editors()
             program = Process.Start(New ProcessStartInfo("mono", "MousePad.exe") With {.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory, .UseShellExecute = False})
             Threading.Thread.Sleep(6000)
+            Dim theirs As String = Editors().Except(ours).Single()
             ' The wrap button, where the X display's font scales the editor's toolbar.
-            XDo("search --onlyvisible --name ^Nov.*txt$ windowactivate --sync %1 mousemove --window %1 770 14 click 1 sleep 0.5 key alt+F4")
+            XDo("windowactivate --sync " & theirs & " mousemove --window " & theirs & " 770 14 click 1 sleep 0.5 key alt+F4")
             Assert.True(program.WaitForExit(10000))
             Assert.Equal("1", Setting("twrap"))
         Finally
             If program IsNot Nothing AndAlso Not program.HasExited Then program.Kill()
-            File.WriteAllText(RegistryFile, saved)
-            Ui.Run(Sub() rutiny.TXTfileName = "Nový.txt")
+            Restore(saved)
         End Try
     End Sub
+
+    ''' <summary>Puts the settings back whole, as the registry stand-in writes them, for the keyboard reads them meanwhile.</summary>
+    Private Shared Sub Restore(ByVal saved As String)
+        File.WriteAllText(RegistryFile & ".saved", saved)
+        File.Replace(RegistryFile & ".saved", RegistryFile, Nothing)
+    End Sub
+
+    Private Shared Function Editors() As String()
+        Dim search As Process = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name ^Nov.*txt$") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Return search.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
 End Class

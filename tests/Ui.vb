@@ -2,6 +2,9 @@ Imports System.Collections.Concurrent
 Imports System.Reflection
 Imports System.Threading
 
+' One collection, so that the tests, which share the program's forms, run in one fixed order.
+<Assembly: CollectionBehavior(CollectionBehavior.CollectionPerAssembly)>
+
 ''' <summary>
 ''' Runs every test on one UI thread that keeps pumping the forms' messages between tests, as the
 ''' program's own message loop does, and raises the controls' events as a click would.
@@ -26,18 +29,17 @@ Module Ui
 
     ''' <summary>Runs a test body on the UI thread and rethrows what it throws.</summary>
     Sub Run(ByVal body As Action)
-        Dim failure As Exception = Nothing
-        Using finished As New ManualResetEventSlim
-            Work.Add(Sub()
-                         Try
-                             body()
-                         Catch ex As Exception
-                             failure = ex
-                         End Try
-                         finished.Set()
-                     End Sub)
-            finished.Wait()
-        End Using
+        Dim failure As Exception = Nothing, finished As New ManualResetEventSlim
+        Work.Add(Sub()
+                     Try
+                         body()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     finished.Set()
+                 End Sub)
+        ' A window left open for nobody to answer fails the test instead of holding the run for ever.
+        If Not finished.Wait(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The UI thread did not finish within a minute.")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -62,6 +64,7 @@ Module Ui
         rutiny.Dstatus = False
         rutiny.Mstatus = False
         Editor().TXT.Text = text
+        Editor().Activate()
         Editor().TXT.Focus()
         Pump(100)
         Editor().TXT.Select(text.Length, 0)
@@ -86,12 +89,13 @@ Module Ui
 
     ''' <summary>Acts on the X display as a person would, through xdotool.</summary>
     Sub XDo(ByVal args As String)
-        Process.Start("xdotool", args).WaitForExit()
+        Dim xdotool As Process = Process.Start("xdotool", args)
+        If Not xdotool.WaitForExit(20000) Then xdotool.Kill()
     End Sub
 
     ''' <summary>Once the modal window of this title shows, types the text into it, then presses the keys.</summary>
     Sub Answer(ByVal title As String, Optional ByVal text As String = "", Optional ByVal keys As String = "Return")
-        Process.Start("sh", "-c ""timeout 20 xdotool search --sync --onlyvisible --name '^" & title & "$' mousemove --window %1 20 20 sleep 0.3; xdotool type --delay 20 '" & text & "'; xdotool key " & keys & """")
+        Process.Start("sh", "-c ""timeout 20 xdotool search --sync --onlyvisible --name '^" & title & "$' windowactivate %1 sleep 0.5; xdotool type --delay 20 '" & text & "'; xdotool key " & keys & """")
     End Sub
 
     ''' <summary>A setting in the registry file, read and written as the program does.</summary>
