@@ -2,12 +2,12 @@
 # make test: builds everything and runs all tests (needs an X display: .ci/run starts Xvfb).
 # make run:  builds everything and starts MousePad on the X display in $DISPLAY.
 BUILD := $(CURDIR)/build
-HOST := PATH="$(CURDIR)/stubs:$$PATH" MONO_IOMAP=all ALSA_CONFIG_PATH="$(CURDIR)/stubs/asound.conf"
+HOST := PATH="$(CURDIR)/stubs:$$PATH" MONO_IOMAP=all ALSA_CONFIG_PATH="$(CURDIR)/stubs/asound.conf" FONTCONFIG_FILE="$(CURDIR)/stubs/fonts.conf"
 
 deps:
 	apt-get update -q
 	DEBIAN_FRONTEND=noninteractive apt-get install -y -q mono-complete xvfb libx11-dev libxtst-dev xdotool openbox \
-		cups-daemon cups-client printer-driver-cups-pdf fonts-dejavu-core
+		cups-daemon cups-client printer-driver-cups-pdf fonts-dejavu-core fonts-liberation2
 
 build:
 	dotnet build src/MousePad.vbproj

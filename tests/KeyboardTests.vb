@@ -21,6 +21,14 @@ Public Class KeyboardTests
     End Sub
 
     <Fact>
+    Sub TheRightmostKeyLiesInsideTheStartedKeyboard()
+        Ui.Run(Sub()
+                   Dim k As Key = Keyboard()
+                   Assert.True(k.DEL.Right <= k.ClientSize.Width, "Del ends at " & k.DEL.Right & " in a window " & k.ClientSize.Width & " wide")
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub ClickedKeysTypeIntoTheEditor()
         Ui.Run(Sub()
                    Dim k As Key = Keyboard(), txt As TextBox = Typing("")

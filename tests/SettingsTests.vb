@@ -71,8 +71,8 @@ Public Class SettingsTests
             program = Process.Start(New ProcessStartInfo("mono", "MousePad.exe") With {.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory, .UseShellExecute = False})
             Threading.Thread.Sleep(6000)
             Dim theirs As String = Editors().Except(ours).Single()
-            ' The wrap button, where the X display's font scales the editor's toolbar.
-            XDo("windowactivate --sync " & theirs & " mousemove --window " & theirs & " 770 14 click 1 sleep 0.5 key alt+F4")
+            ' The wrap button, where the designer placed it.
+            XDo("windowactivate --sync " & theirs & " mousemove --window " & theirs & " 602 14 click 1 sleep 0.5 key alt+F4")
             Assert.True(program.WaitForExit(10000))
             Assert.Equal("1", Setting("twrap"))
         Finally
