@@ -68,8 +68,8 @@ Public Class Calc
         End If
 
         ' Takes the number from the current line, which is the new result if one was just added.
-        ' Negative input gives 0.
-        d = CType(Mid(CType(lg.List.Items.Item(counter), String), 2), Double)
+        ' An empty number, as in "=" alone, reads as 0. Negative input gives 0.
+        Double.TryParse(Mid(CType(lg.List.Items.Item(counter), String), 2), d)
         If d >= 0 Then v = Math.Sqrt(d) Else v = 0
         lg.List.Items.Add("=" & v)
         counter += 1

@@ -78,7 +78,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         Dim Gx, Gy, Lx, Left, Top As Integer
         Dim x As Short
         Dim Head, Tail As String
-        Shell("res.exe", AppWinStyle.MinimizedFocus, False)
+        Shell("res.exe", AppWinStyle.MinimizedFocus, True)
         rutiny.Reg_work()
         Head = WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\res")
         ' The value is split at the first "×": the part before it is treated as width and the part

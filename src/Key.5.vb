@@ -149,10 +149,9 @@ Err_Handler:
         If _textForm.WindowState = FormWindowState.Minimized Then Me.Hide()
         If _textForm.WindowState <> FormWindowState.Minimized Then Me.Show()
 
-        ' Focus() tries to move focus and reports whether it succeeded, so this is not a read-only
-        ' test. A list that can't take focus is hidden.
-        If _textForm.lstFiles1.Focus = False Then _textForm.lstFiles1.Visible = False
-        If _textForm.lstFiles2.Focus = False Then _textForm.lstFiles2.Visible = False
+        ' A list that can't take focus is hidden; asking leaves the focus where it is.
+        If _textForm.lstFiles1.CanFocus = False Then _textForm.lstFiles1.Visible = False
+        If _textForm.lstFiles2.CanFocus = False Then _textForm.lstFiles2.Visible = False
 
         If Rich Then _textForm.Text = RTFfileName Else _textForm.Text = TXTfileName
     End Sub
@@ -266,7 +265,7 @@ Err_Handler:
                 keybd_event(keyxy, 0, 0, 0)
                 keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
-                    _textForm.TXT.Focus()
+                    DISP.Focus()
                     keybd_event(keyxy, 0, 0, 0)
                     keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
                 End If
@@ -321,11 +320,11 @@ Err_Handler:
 
             If Prepis = True Then
                 keyxy = &H2E
-                DISP.Focus()
+                _textForm.ToBox.Focus()
                 keybd_event(keyxy, 0, 0, 0)
                 keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
-                    _textForm.TXT.Focus()
+                    _textForm.ToBox.Focus()
                     keybd_event(keyxy, 0, 0, 0)
                     keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
                 End If
@@ -373,11 +372,11 @@ Err_Handler:
 
             If Prepis = True Then
                 keyxy = &H2E
-                DISP.Focus()
+                _textForm.SubjectBox.Focus()
                 keybd_event(keyxy, 0, 0, 0)
                 keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
-                    _textForm.TXT.Focus()
+                    _textForm.SubjectBox.Focus()
                     keybd_event(keyxy, 0, 0, 0)
                     keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
                 End If
@@ -481,7 +480,7 @@ Err_Handler:
                 keybd_event(keyxy, 0, 0, 0)
                 keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
-                    _textForm.TXT.Focus()
+                    _textForm.RtfBox.Focus()
                     keybd_event(keyxy, 0, 0, 0)
                     keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
                 End If

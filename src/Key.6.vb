@@ -391,6 +391,7 @@ skok:
         e.Graphics.MeasureString(Mid(textToPrint, _pendingModifier + 1), Praca, _
                 New SizeF(obdlzWidth, obdlzHeight), Popis, ZeScri, Kod)
         e.Graphics.DrawString(Mid(textToPrint, _pendingModifier + 1), Praca, Brushes.Black, RectangleF, Popis)
+        Praca.Dispose()
         _pendingModifier = _pendingModifier + ZeScri
         ' E.g. 5000 characters at 2100 per page print from offsets 0, 2100 and 4200, and the third
         ' page ends the job.

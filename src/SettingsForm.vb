@@ -308,8 +308,9 @@ Public Class SettingsForm
         sD = sD & sReg
         sP = ""
         ' When a full month name is used, spaces replace the separator between the second and
-        ' third tokens. For example, "dd-MMMM/RRRR" with "." gives "dd. MMMM yyyy".
-        If sD = "MMMM" Or sM = "MMMM" Or sR = "MMMM" Then
+        ' third tokens. For example, "dd-MMMM/RRRR" with "." gives "dd. MMMM yyyy". The first token
+        ' already carries the separator.
+        If sD = "MMMM" & sReg Or sM = "MMMM" Or sR = "MMMM" Then
             sReg = " "
             sP = " "
         End If

@@ -112,17 +112,17 @@ iny:        _FORE.BackColor = RtfBox.SelectionColor
     End Sub
 
     Private Sub FarbaPisma(ByVal sender As Object, ByVal e As System.EventArgs) Handles ForeColorButton.Click
-        ' An undo snapshot is taken in plain mode or when rich text is selected.
+        ' Cancel changes nothing. An undo snapshot is taken in plain mode or when rich text is selected.
+        If Farba.ShowDialog() <> DialogResult.OK Then Exit Sub
         If (RtfBox.SelectedText <> "") Or Rich = False Then ToUndo()
-        Farba.ShowDialog()
         RtfBox.SelectionColor = Farba.Color
         _FORE.BackColor = Farba.Color
         ToRedo()
     End Sub
 
     Private Sub FarbaPozadia(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackColorButton.Click
+        If Farba.ShowDialog() <> DialogResult.OK Then Exit Sub
         If (RtfBox.SelectedText <> "") Or (Rich = False) Then ToUndo()
-        Farba.ShowDialog()
         RtfBox.SelectionBackColor = Farba.Color
         _BACK.BackColor = Farba.Color
         ToRedo()
@@ -156,6 +156,7 @@ end1:
 
     Private Sub Formatovanie()
         Dim warning As String
+        NoValue = 0
         If Not Nstatus Then Exit Sub
         If CzechKeyboard Then
             warning = "Pozor, funkce ovlivní formátování!" & Chr(13) & Chr(10) & "Chcete ji skutečně použít?"
@@ -163,7 +164,7 @@ end1:
             warning = "Pozor, funkcia ovplyvní formátovanie!" & Chr(13) & Chr(10) & "Chcete ju skutočne použiť?"
         End If
         ' Callers compare NoValue with 7, the MsgBox result for No. The question is only asked
-        ' while Nstatus is set.
+        ' while Nstatus is set; otherwise NoValue stays 0.
         NoValue = MsgBox(warning, vbYesNo + vbCritical + vbQuestion, Nothing)
     End Sub
 
@@ -208,19 +209,19 @@ end1:
         If Not Rich Then
             On Error GoTo iny
             TXT.Font = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Regular)
-            If b <> 1 Then Exit Sub
+            If b <> 1 Then ToRedo() : Exit Sub
             On Error GoTo chyba
             TXT.Font = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Bold)
-            If b <> 2 Then Exit Sub
+            If b <> 2 Then ToRedo() : Exit Sub
             On Error GoTo zle
             TXT.Font = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Italic)
         Else
             On Error GoTo iny
             RtfBox.SelectionFont = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Regular)
-            If b <> 1 Then Exit Sub
+            If b <> 1 Then ToRedo() : Exit Sub
             On Error GoTo chyba
             RtfBox.SelectionFont = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Bold)
-            If b <> 2 Then Exit Sub
+            If b <> 2 Then ToRedo() : Exit Sub
             On Error GoTo zle
             RtfBox.SelectionFont = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Italic)
         End If
@@ -340,6 +341,7 @@ end1:
         e.DrawBackground()
         e.Graphics.DrawString(str, ret, br, e.Bounds.X, e.Bounds.Y)
         br.Dispose()
+        ret.Dispose()
     End Sub
 
     ''' <summary>
@@ -894,6 +896,14 @@ err2:       ret = CType(lstFiles1.Font.Clone(), Font)
         ' sent.
         msg = "mailto:" & Uri.EscapeDataString(ToBox.Text) & "?subject=" & Uri.EscapeDataString(SubjectBox.Text) & "&body="
         If Not Rich Then msg = msg & Uri.EscapeDataString(TXT.Text) Else msg = msg & Uri.EscapeDataString(RtfBox.Text)
+        NTxt = "send " & msg
+        ' A command line holds at most 32767 characters, so a longer message is not handed on and
+        ' the fields stay.
+        If Len(NTxt) > 32767 Then
+            If CzechKeyboard Then warning = "Text je příliš dlouhý na odeslání!" Else warning = "Text je príliš dlhý na odoslanie!"
+            MsgBox(warning, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         ' The mail fields are hidden before the shell call, whatever that call returns.
         Mstatus = False
         ToLabel.Visible = False
@@ -902,7 +912,6 @@ err2:       ret = CType(lstFiles1.Font.Clone(), Font)
         SubjectBox.Visible = False
         SendButton.Visible = False
         BackgroundPicture.Visible = False
-        NTxt = "send " & msg
         Shell(NTxt)
     End Sub
 

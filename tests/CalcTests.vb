@@ -7,6 +7,9 @@ Public Class CalcTests
                    Click(calc.Digit1Button, calc.Digit2Button, calc.INC, calc.Digit3Button, calc.EqualsButton)
                    Dim log As LogForm = Application.OpenForms.OfType(Of LogForm).Last()
                    Assert.Equal({"=12", "+3", "=15"}, log.List.Items.Cast(Of String).ToArray())
+                   ' The square root of a line cleared to its operator is that of 0.
+                   Click(calc.ClearButton, calc.SquareRootButton)
+                   Assert.Equal({"=12", "+3", "=", "=0"}, log.List.Items.Cast(Of String).ToArray())
                    calc.Close()
                End Sub)
     End Sub

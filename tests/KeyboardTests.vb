@@ -3,7 +3,8 @@ Public Class KeyboardTests
     Sub SplashStartsTheKeyboardPlacedFromResWithItsStatusBarEditorAndSettings()
         Ui.Run(Sub()
                    Dim screen As Rectangle = Windows.Forms.Screen.PrimaryScreen.Bounds
-                   SetTo("res", screen.Width & "×" & screen.Height)
+                   ' A stale size, which res.exe replaces before the keyboard reads it.
+                   SetTo("res", "800×600")
                    SetTo("key", "1")
                    Dim start As New splash
                    start.Show()
@@ -88,6 +89,26 @@ Public Class KeyboardTests
                    Click(k.DEL, k.LetterKeyY)
                    Pump(150)
                    Assert.Equal("axyc", txt.Text)
+                   ' Overwrite deletes in the field being typed: the display line, the address and the subject.
+                   Click(k.DISP)
+                   k.DISP.Text = "abcd"
+                   k.DISP.Select(0, 0)
+                   Click(k.DEL, k.CharsetKeyLabel)
+                   Pump(150)
+                   rutiny.Dstatus = False
+                   Click(k.DEL, k.FunctionKeyF15)
+                   Dim tx As TXForm = Editor()
+                   tx.ToBox.Text = "abcd"
+                   tx.ToBox.Select(0, 0)
+                   Click(k.DEL, k.LetterKeyX)
+                   Pump(150)
+                   Click(k.DEL, tx.SubjectBox)
+                   tx.SubjectBox.Text = "abcd"
+                   tx.SubjectBox.Select(0, 0)
+                   Click(k.DEL, k.CharsetKeyLabel)
+                   Pump(150)
+                   Click(k.DEL, k.FunctionKeyF15)
+                   Assert.Equal({"axyc", "chcd", "xbcd", "chcd"}, {txt.Text, k.DISP.Text, tx.ToBox.Text, tx.SubjectBox.Text})
                End Sub)
     End Sub
 

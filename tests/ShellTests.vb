@@ -45,6 +45,15 @@ Public Class ShellTests
                    Click(tx.SendButton)
                    Assert.True(Reported("send mailto:a%40b.sk?subject=Hi%20there&body=x%26y"))
                    Assert.False(tx.ToBox.Visible)
+                   ' A body too long for a command line is reported, and the fields stay.
+                   Typing(StrDup(6000, "ž"))
+                   Click(k.FunctionKeyF15)
+                   tx.ToBox.Text = "a@b.sk"
+                   tx.SubjectBox.Text = "Hi there"
+                   Answer("MousePad")
+                   Click(tx.SendButton)
+                   Assert.True(tx.ToBox.Visible)
+                   Click(k.FunctionKeyF15)
                End Sub)
     End Sub
 

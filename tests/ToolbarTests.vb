@@ -9,6 +9,10 @@ Public Class ToolbarTests
                    Assert.Equal(FontStyle.Regular, txt.Font.Style)
                    Raise(tx.BoldButton, "OnMouseEnter", EventArgs.Empty)
                    Assert.Equal(rutiny.ButtonTips(1), tx._TIPS.Text)
+                   ' An open font list leaves the focus in the editor.
+                   Click(tx.lstFiles)
+                   Pump(300)
+                   Assert.True(tx.lstFiles1.Visible And txt.Focused)
                    tx.lstFiles1.SelectedItem = "DejaVu Serif"
                    tx.lstFiles2.SelectedItem = "20"
                    Assert.Equal({"DejaVu Serif", "20"}, {txt.Font.Name, txt.Font.Size.ToString()})
@@ -27,6 +31,11 @@ Public Class ToolbarTests
                    tx.RtfBox.SelectAll()
                    Click(tx.AlignCenterButton)
                    Assert.Equal(HorizontalAlignment.Center, tx.RtfBox.SelectionAlignment)
+                   ' Cancel in the colour dialog keeps the colour.
+                   tx.Farba.Color = Color.Red
+                   Answer("Color", "", "Escape")
+                   Click(tx.ForeColorButton)
+                   Assert.Equal(Color.Black.ToArgb(), tx.RtfBox.SelectionColor.ToArgb())
                    tx.TabC.SelectedIndex = 0
                End Sub)
     End Sub
@@ -84,6 +93,14 @@ Public Class ToolbarTests
                    rutiny.Nstatus = False
                    Assert.Equal(6, rutiny.NoValue)
                    Assert.Equal({"a", "b"}, txt.Lines)
+                   ' No keeps the text; with the warning then off, the tools work again.
+                   rutiny.Nstatus = True
+                   Answer("MousePad", "", "Tab space")
+                   Click(tx.TriedZaButton)
+                   Assert.Equal({"a", "b"}, txt.Lines)
+                   rutiny.Nstatus = False
+                   Click(tx.TriedZaButton)
+                   Assert.Equal({"b", "a"}, txt.Lines)
                End Sub)
     End Sub
 End Class
