@@ -1,5 +1,0 @@
-Partial Public Class Key
-    Inherits System.Windows.Forms.Form
-
-
-End Class
