@@ -140,13 +140,13 @@ Partial Public Class Key
 
     ''' <summary>
     ''' Asks only about the active box; CloseTest asks about both. The text is Slovak unless
-    ''' CzechKeyboard is set.
+    ''' CzechMessages is set.
     ''' </summary>
     Public Sub SaveTest()
         Dim Pols As String
         Dim DIA As MsgBoxResult
         Pols = "Obsah súboru sa zmenil!" & ControlChars.NewLine & "Chcete ho uložiť?"
-        If CzechKeyboard = True Then
+        If CzechMessages = True Then
             Pols = "Obsah souboru se změnil!" & ControlChars.NewLine & "Chcete jej uložit?"
         End If
         If Not Rich Then
@@ -172,7 +172,7 @@ Partial Public Class Key
         If modT = True Then
             'Dialog zdomanda pred ulozenim TXT
             Pols = "Obsah súboru TXT sa zmenil!" & ControlChars.NewLine & "Chcete ho uložiť?"
-            If CzechKeyboard = True Then
+            If CzechMessages = True Then
                 Pols = "Obsah souboru TXT se změnil!" & ControlChars.NewLine & "Chcete jej uložit?"
             End If
             DIA = MsgBox(Pols, MsgBoxStyle.YesNo)
@@ -184,7 +184,7 @@ skok:
         If modR = True Then
             'Dialog zdomanda pred ulozenim RTF
             Pols = "Obsah súboru RTF sa zmenil!" & ControlChars.NewLine & "Chcete ho uložiť?"
-            If CzechKeyboard = True Then
+            If CzechMessages = True Then
                 Pols = "Obsah souboru RTF se změnil!" & ControlChars.NewLine & "Chcete jej uložit?"
             End If
             DIA = MsgBox(Pols, MsgBoxStyle.YesNo)
@@ -331,7 +331,7 @@ skok:
             PrintPreviewDialog1.ShowDialog()
         Catch ex As Exception
             Dim pols As String = "Pri tlači sa vyskytla chyba!"
-            If CzechKeyboard = True Then
+            If CzechMessages = True Then
                 pols = "Při tisku se vyskytla chyba!"
             End If
             MsgBox(pols & ControlChars.NewLine & ex.Message)
@@ -411,7 +411,7 @@ skok:
 
     Private Sub Mail(ByVal sender As System.Object, ByVal e As EventArgs) Handles FunctionKeyF15.Click
         With _textForm
-            If CzechKeyboard = True Then
+            If CzechMessages = True Then
                 .SubjectLabel.Text = "Předmět:"
                 .SendButton.Text = "Odeslat"
             Else

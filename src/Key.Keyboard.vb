@@ -43,12 +43,12 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
 
         If Cesky = False Then
             rutiny.SKtexty()
-            rutiny.SKtipy()
-            rutiny.LoadSlovakFileMenu()
+            rutiny.CZtipy()
+            rutiny.LoadCzechFileMenu()
         Else
             rutiny.CZtexty()
-            rutiny.LoadCzechTips()
-            rutiny.LoadCzechFileMenu()
+            rutiny.SKtipy()
+            rutiny.LoadSlovakFileMenu()
         End If
 
         Prepis = False
@@ -244,7 +244,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
 
         If CAPS.Tag = 0 Then 'Normalny klaves
             Me.BackgroundImage = _backupStore.BackgroundImage
-            UpdateEnabled = False
+            UpperCaseShown = False
             LetterKeyZ.Text = LCase(LetterKeyZ.Text)
             LetterKeyY.Text = LCase(LetterKeyY.Text)
             CharsetKeyLabel.Text = LCase(CharsetKeyLabel.Text)
@@ -277,7 +277,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         Else 'Velky klaves
             Me.BackgroundImage = _backupStore.UP.BackgroundImage
             CAPS.ForeColor = Color.Cyan
-            UpdateEnabled = True
+            UpperCaseShown = True
             LetterKeyZ.Text = UCase(LetterKeyZ.Text)
             LetterKeyY.Text = UCase(LetterKeyY.Text)
             CharsetKeyLabel.Text = UCase(CharsetKeyLabel.Text)
@@ -337,7 +337,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Me.BackgroundImage = _backupStore.BackgroundImage
             KeyS1.ForeColor = Color.White
             KeyS2.ForeColor = Color.White
-            UpdateEnabled = False
+            UpperCaseShown = False
             LetterKeyZ.Text = LCase(LetterKeyZ.Text)
             LetterKeyY.Text = LCase(LetterKeyY.Text)
             CharsetKeyLabel.Text = LCase(CharsetKeyLabel.Text)
@@ -370,7 +370,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Me.BackgroundImage = _backupStore.UP.BackgroundImage
             KeyS1.ForeColor = Color.Cyan
             KeyS2.ForeColor = Color.Cyan
-            UpdateEnabled = True
+            UpperCaseShown = True
             LetterKeyZ.Text = UCase(LetterKeyZ.Text)
             LetterKeyY.Text = UCase(LetterKeyY.Text)
             ' "Ch" is set directly because UCase would give "CH".
@@ -404,7 +404,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Me.BackgroundImage = _backupStore.UP.BackgroundImage
             KeyS1.ForeColor = Color.White
             KeyS2.ForeColor = Color.White
-            UpdateEnabled = True
+            UpperCaseShown = True
             LetterKeyZ.Text = UCase(LetterKeyZ.Text)
             LetterKeyY.Text = UCase(LetterKeyY.Text)
             CharsetKeyLabel.Text = "Ch"
@@ -437,7 +437,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Me.BackgroundImage = _backupStore.BackgroundImage
             KeyS1.ForeColor = Color.Cyan
             KeyS2.ForeColor = Color.Cyan
-            UpdateEnabled = False
+            UpperCaseShown = False
             LetterKeyZ.Text = LCase(LetterKeyZ.Text)
             LetterKeyY.Text = LCase(LetterKeyY.Text)
             CharsetKeyLabel.Text = LCase(CharsetKeyLabel.Text)
@@ -489,8 +489,8 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
 
     Private Sub SK_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SlovakRadio.CheckedChanged
 
-        ' Caps and ShiftFn set UpdateEnabled to True only while uppercase labels are showing.
-        If UpdateEnabled = False Then
+        ' Caps and ShiftFn set UpperCaseShown to True only while uppercase labels are showing.
+        If UpperCaseShown = False Then
             CharKeyDL.Text = "ľ"
             CharKeyDT.Text = "ť"
             KeyKx1.Text = "ď"
@@ -520,7 +520,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
 
     Private Sub CZ_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CzechRadio.CheckedChanged
 
-        If UpdateEnabled = False Then
+        If UpperCaseShown = False Then
             CharKeyDL.Text = "ě"
             CharKeyDT.Text = "ř"
             KeyKx1.Text = "ď"
@@ -601,7 +601,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         Process.Start(DISP.Text) : SaveDisplay() : Exit Sub
 
 prob1:
-        If CzechKeyboard = False Then
+        If CzechMessages = False Then
             MsgBox("Windows nemôže nájsť uvedený súbor!", MsgBoxStyle.Exclamation)
         Else
             MsgBox("Windows nemůže najít uvedený soubor!", MsgBoxStyle.Exclamation)

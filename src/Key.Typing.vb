@@ -126,19 +126,19 @@ Err_Handler:
         Call Reg_work()
 
         ' Settings are re-read on every tick. RegRead raises an error if a value is absent. A
-        ' value of "1" swaps the Y and Z captions; UpdateEnabled selects the uppercase captions.
+        ' value of "1" swaps the Y and Z captions; UpperCaseShown selects the uppercase captions.
         If CStr(WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\key")) = "1" Then
-            LetterKeyY.Text = "z" : If UpdateEnabled = True Then LetterKeyY.Text = "Z"
-            LetterKeyZ.Text = "y" : If UpdateEnabled = True Then LetterKeyZ.Text = "Y"
+            LetterKeyY.Text = "z" : If UpperCaseShown = True Then LetterKeyY.Text = "Z"
+            LetterKeyZ.Text = "y" : If UpperCaseShown = True Then LetterKeyZ.Text = "Y"
         Else
-            LetterKeyY.Text = "y" : If UpdateEnabled = True Then LetterKeyY.Text = "Y"
-            LetterKeyZ.Text = "z" : If UpdateEnabled = True Then LetterKeyZ.Text = "Z"
+            LetterKeyY.Text = "y" : If UpperCaseShown = True Then LetterKeyY.Text = "Y"
+            LetterKeyZ.Text = "z" : If UpperCaseShown = True Then LetterKeyZ.Text = "Z"
         End If
 
         If CStr(WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\lng")) = "1" Then
-            CZtexty() : SKtipy() : LoadSlovakFileMenu()
+            CZtexty() : CZtipy() : LoadCzechFileMenu()
         Else
-            SKtexty() : LoadCzechTips() : LoadCzechFileMenu()
+            SKtexty() : SKtipy() : LoadSlovakFileMenu()
         End If
 
         ' CShort fails on a non-numeric value. A value of 0 or less makes the tab key insert
@@ -272,7 +272,7 @@ Err_Handler:
 
             End If
 
-            If UpdateEnabled = True Then znak = UCase(znak)
+            If UpperCaseShown = True Then znak = UCase(znak)
 
             If SHstatus = True Then
                 Call ShiftFn()
@@ -283,7 +283,7 @@ Err_Handler:
 
             ' The tab key has already clicked once for the whole run of spaces, so no click is
             ' made per space.
-            If TMP <> "TAB" Then KeyClick()
+            If TypingKey <> "TAB" Then KeyClick()
 
             ' Collapsing the selection first makes SelectedText insert at the caret rather than
             ' replace selected text.
@@ -330,14 +330,14 @@ Err_Handler:
                 End If
             End If
 
-            If UpdateEnabled = True Then znak = UCase(znak)
+            If UpperCaseShown = True Then znak = UCase(znak)
 
             If SHstatus = True Then
                 Call ShiftFn()
                 If znak = "CH" Then znak = "Ch"
             End If
 
-            If TMP <> "TAB" Then KeyClick()
+            If TypingKey <> "TAB" Then KeyClick()
 
             _textForm.ToBox.SelectionLength = 0
             _textForm.ToBox.SelectedText = znak
@@ -382,14 +382,14 @@ Err_Handler:
                 End If
             End If
 
-            If UpdateEnabled = True Then znak = UCase(znak)
+            If UpperCaseShown = True Then znak = UCase(znak)
 
             If SHstatus = True Then
                 Call ShiftFn()
                 If znak = "CH" Then znak = "Ch"
             End If
 
-            If TMP <> "TAB" Then KeyClick()
+            If TypingKey <> "TAB" Then KeyClick()
 
             _textForm.SubjectBox.SelectionLength = 0
             _textForm.SubjectBox.SelectedText = znak
@@ -434,14 +434,14 @@ Err_Handler:
                 End If
             End If
 
-            If UpdateEnabled = True Then znak = UCase(znak)
+            If UpperCaseShown = True Then znak = UCase(znak)
 
             If SHstatus = True Then
                 Call ShiftFn()
                 If znak = "CH" Then znak = "Ch"
             End If
 
-            If TMP <> "TAB" Then KeyClick()
+            If TypingKey <> "TAB" Then KeyClick()
 
             _textForm.TXT.SelectedText = znak
             _textForm.TXT.SelectionLength = 0
@@ -486,14 +486,14 @@ Err_Handler:
                 End If
             End If
 
-            If UpdateEnabled = True Then znak = UCase(znak)
+            If UpperCaseShown = True Then znak = UCase(znak)
 
             If SHstatus = True Then
                 Call ShiftFn()
                 If znak = "CH" Then znak = "Ch"
             End If
 
-            If TMP <> "TAB" Then KeyClick()
+            If TypingKey <> "TAB" Then KeyClick()
 
             _textForm.RtfBox.SelectedText = znak
 
@@ -575,11 +575,11 @@ Err_Handler:
         Call _textForm.ToUndo()
 
         KeyClick()
-        TMP = "TAB"
+        TypingKey = "TAB"
         For I = 1 To TABULATOR
             Call Napis(" ")
         Next
-        TMP = ""
+        TypingKey = ""
 
         If Prva = True Then
             _textForm.TXT.SelectionLength = 0

@@ -24,8 +24,8 @@ Public Class SettingsForm
         Call Reg_work()
         If (Cesky = True) Then
             Call CZtexty()
-            Call LoadCzechFileMenu()
-            Call LoadCzechTips()
+            Call LoadSlovakFileMenu()
+            Call SKtipy()
             Me.Tab1.Text = "Jazykové nastavení"
             Me.Tab2.Text = "Nastavení programu"
             Me.Tab3.Text = "O programu"
@@ -40,8 +40,8 @@ Public Class SettingsForm
             WSHShell.RegWrite("HKEY_CURRENT_USER\Software\JalmeVex\MousePad\lng", "1")
         Else
             Call SKtexty()
-            Call LoadSlovakFileMenu()
-            Call SKtipy()
+            Call LoadCzechFileMenu()
+            Call CZtipy()
             Me.Tab1.Text = "Jazykové nastavenia"
             Me.Tab2.Text = "Nastavenia programu"
             Me.Tab3.Text = "O programe"
@@ -205,15 +205,15 @@ Public Class SettingsForm
         If sLng = 0 Then
             Me.SlovakRadio.Checked = True
             Call SKtexty()
-            Call SKtipy()
-            Call LoadSlovakFileMenu()
-            CzechKeyboard = False
+            Call CZtipy()
+            Call LoadCzechFileMenu()
+            CzechMessages = False
         Else
             Me.CzechRadio.Checked = True
             Call CZtexty()
-            Call LoadCzechTips()
-            Call LoadCzechFileMenu()
-            CzechKeyboard = True
+            Call SKtipy()
+            Call LoadSlovakFileMenu()
+            CzechMessages = True
         End If
         sReg = WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\key")
         If sReg = 0 Then

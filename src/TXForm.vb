@@ -136,9 +136,9 @@ iny:        _FORE.BackColor = RtfBox.SelectionColor
         BoldButton.BorderStyle = BorderStyle.None
         RichIsBold = False
         ItalicButton.BorderStyle = BorderStyle.None
-        rita = False
+        RichIsItalic = False
         UnderlineButton.BorderStyle = BorderStyle.None
-        rund = False
+        RichIsUnderline = False
         StrikeoutButton.BorderStyle = BorderStyle.None
         RichIsStrikethrough = False
         ' With a mixed-font selection SelectionFont is Nothing, so all four toggles stay
@@ -148,8 +148,8 @@ iny:        _FORE.BackColor = RtfBox.SelectionColor
         ' highest first, e.g. 13 = 8+4+1 gives strikeout, underline and bold.
         Dim STL As Int32 : STL = CInt(RtfBox.SelectionFont.Style)
         If STL >= 8 Then StrikeoutButton.BorderStyle = BorderStyle.FixedSingle : RichIsStrikethrough = True : STL -= 8
-        If STL >= 4 Then UnderlineButton.BorderStyle = BorderStyle.FixedSingle : rund = True : STL -= 4
-        If STL >= 2 Then ItalicButton.BorderStyle = BorderStyle.FixedSingle : rita = True : STL -= 2
+        If STL >= 4 Then UnderlineButton.BorderStyle = BorderStyle.FixedSingle : RichIsUnderline = True : STL -= 4
+        If STL >= 2 Then ItalicButton.BorderStyle = BorderStyle.FixedSingle : RichIsItalic = True : STL -= 2
         If STL >= 1 Then BoldButton.BorderStyle = BorderStyle.FixedSingle : RichIsBold = True
 end1:
     End Sub
@@ -158,7 +158,7 @@ end1:
         Dim warning As String
         NoValue = 0
         If Not Nstatus Then Exit Sub
-        If CzechKeyboard Then
+        If CzechMessages Then
             warning = "Pozor, funkce ovlivní formátování!" & Chr(13) & Chr(10) & "Chcete ji skutečně použít?"
         Else
             warning = "Pozor, funkcia ovplyvní formátovanie!" & Chr(13) & Chr(10) & "Chcete ju skutočne použiť?"
@@ -259,8 +259,8 @@ zle:
             IsItalic = Not IsItalic
             If IsItalic Then ItalicButton.BorderStyle = BorderStyle.FixedSingle Else ItalicButton.BorderStyle = BorderStyle.None
         Else
-            rita = Not rita
-            If rita Then ItalicButton.BorderStyle = BorderStyle.FixedSingle Else ItalicButton.BorderStyle = BorderStyle.None
+            RichIsItalic = Not RichIsItalic
+            If RichIsItalic Then ItalicButton.BorderStyle = BorderStyle.FixedSingle Else ItalicButton.BorderStyle = BorderStyle.None
         End If
         BIUT()
     End Sub
@@ -270,8 +270,8 @@ zle:
             IsUnderline = Not IsUnderline
             If IsUnderline Then UnderlineButton.BorderStyle = BorderStyle.FixedSingle Else UnderlineButton.BorderStyle = BorderStyle.None
         Else
-            rund = Not rund
-            If rund Then UnderlineButton.BorderStyle = BorderStyle.FixedSingle Else UnderlineButton.BorderStyle = BorderStyle.None
+            RichIsUnderline = Not RichIsUnderline
+            If RichIsUnderline Then UnderlineButton.BorderStyle = BorderStyle.FixedSingle Else UnderlineButton.BorderStyle = BorderStyle.None
         End If
         BIUT()
     End Sub
@@ -305,8 +305,8 @@ zle:
             TXT.Font = New Font(TXT.Font, FW)
         Else
             If RichIsBold Then FW = FW + FontStyle.Bold
-            If rita Then FW = FW + FontStyle.Italic
-            If rund Then FW = FW + FontStyle.Underline
+            If RichIsItalic Then FW = FW + FontStyle.Italic
+            If RichIsUnderline Then FW = FW + FontStyle.Underline
             If RichIsStrikethrough Then FW = FW + FontStyle.Strikeout
             If Not RtfBox.SelectedText = "" Then ToUndo()
             ' A mixed-font rich selection has a Nothing SelectionFont, so this also lands on
@@ -883,7 +883,7 @@ err2:       ret = CType(lstFiles1.Font.Clone(), Font)
     Private Sub OdoslatMail(ByVal sender As Object, ByVal e As System.EventArgs) Handles SendButton.Click
         Dim msg As String, NTxt As String
         Dim warning As String = "Nevyplnili ste pole adresy alebo predmetu!"
-        If CzechKeyboard Then
+        If CzechMessages Then
             warning = "Nevyplnili ste pole adresy nebo předmětu!"
         End If
         If ToBox.Text = "" Or SubjectBox.Text = "" Then
@@ -900,7 +900,7 @@ err2:       ret = CType(lstFiles1.Font.Clone(), Font)
         ' A command line holds at most 32767 characters, so a longer message is not handed on and
         ' the fields stay.
         If Len(NTxt) > 32767 Then
-            If CzechKeyboard Then warning = "Text je příliš dlouhý na odeslání!" Else warning = "Text je príliš dlhý na odoslanie!"
+            If CzechMessages Then warning = "Text je příliš dlouhý na odeslání!" Else warning = "Text je príliš dlhý na odoslanie!"
             MsgBox(warning, MsgBoxStyle.Exclamation)
             Exit Sub
         End If

@@ -78,7 +78,7 @@ L0:
     Public Clip As String = ""
     Public oldSada As String
     Public oldSize As String
-    Public CzechKeyboard As Boolean
+    Public CzechMessages As Boolean
     Public NoValue As Integer
     Public chars As String
     Public Cesky As Boolean
@@ -87,7 +87,7 @@ L0:
     Public Datum As String
     Public TimeText As String
     Public DayText As String
-    Public TMP As String = ""
+    Public TypingKey As String = ""
     ''' <summary>
     ''' Indices 0 to 15 exist; only 1 to 14 are filled, so 0 and 15 stay Nothing.
     ''' </summary>
@@ -165,9 +165,7 @@ L0:
         ShellTexts(14) = "Vložiť"
     End Sub
 
-    Sub LoadCzechTips()
-		' These tips are Slovak, and SKtipy loads the Czech ones; callers pick the language by the
-		' text, not by the routine name.
+    Sub SKtipy()
 		ButtonTips(0)="Pôvodné písmo"
 		ButtonTips(1)="Tučné"
 		ButtonTips(2)="Šikmé"
@@ -198,7 +196,7 @@ L0:
 
 
     End Sub
-    Sub SKtipy()
+    Sub CZtipy()
 		ButtonTips(0)="Původní písmo"
 		ButtonTips(1)="Tučné"
 		ButtonTips(2)="Šikmé"
@@ -229,8 +227,7 @@ L0:
 
     End Sub
 
-    Sub LoadCzechFileMenu()
-        ' These entries are Slovak, and LoadSlovakFileMenu loads the Czech ones.
+    Sub LoadSlovakFileMenu()
         FileMenuTexts(1) = "Nastavenia"
         FileMenuTexts(2) = "Pomocník"
         FileMenuTexts(3) = "Tlač"
@@ -250,7 +247,7 @@ L0:
         FileMenuTexts(17) = "Premiestniť klávesnicu"
 
     End Sub
-    Sub LoadSlovakFileMenu()
+    Sub LoadCzechFileMenu()
         FileMenuTexts(1) = "Nastavení"
         FileMenuTexts(2) = "Nápověda"
         FileMenuTexts(3) = "Tisk"
@@ -287,7 +284,7 @@ L0:
         Declare Auto Function GetKeyboardLayoutName Lib "user32.dll" Alias "GetKeyboardLayoutName" _
            (ByVal pwszKLID As System.Text.StringBuilder) As Int64
     End Class
-    Public UpdateEnabled As Boolean = False
+    Public UpperCaseShown As Boolean = False
     Public DialogKey As String
     Public ObjK As String
     Public Sust As String
@@ -297,5 +294,5 @@ L0:
     ''' Every name in each of these lists is Boolean.
     ''' </summary>
     Public IsBold, IsItalic, IsUnderline, IsStrikethrough, IsWrapped As Boolean
-    Public RichIsBold, rita, rund, RichIsStrikethrough, RichIsWrapped As Boolean
+    Public RichIsBold, RichIsItalic, RichIsUnderline, RichIsStrikethrough, RichIsWrapped As Boolean
 End Module

@@ -59,15 +59,15 @@ Public Class splash
         If kto = "1" Then
             runform.CzechRadio.Checked = True
             CZtexty()
-            LoadCzechTips()
-            LoadCzechFileMenu()
-            CzechKeyboard = True
+            SKtipy()
+            LoadSlovakFileMenu()
+            CzechMessages = True
         Else
             runform.SlovakRadio.Checked = True
             SKtexty()
-            SKtipy()
-            LoadSlovakFileMenu()
-            CzechKeyboard = False
+            CZtipy()
+            LoadCzechFileMenu()
+            CzechMessages = False
         End If
 
         kto = WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\tab")
