@@ -7,7 +7,7 @@ Partial Public Class Key
     Friend WithEvents StandardKeyLabel6 As System.Windows.Forms.Label
     Friend WithEvents StandardKeyLabel5 As System.Windows.Forms.Label
     Friend WithEvents StandardKeyLabel2 As System.Windows.Forms.Label
-    Friend WithEvents DiacriticKeyLabel As System.Windows.Forms.Label
+    Friend WithEvents DiacriticKey4 As System.Windows.Forms.Label
     Friend WithEvents BlueArrowBox As System.Windows.Forms.PictureBox
     Friend WithEvents GreenArrowBox As System.Windows.Forms.PictureBox
     Friend WithEvents SpecialKeyLabelPP As System.Windows.Forms.Label
@@ -30,8 +30,8 @@ Partial Public Class Key
     Friend WithEvents SpecialKeyLabelXX As System.Windows.Forms.Label
     Friend WithEvents SpecialKeyLabelYY As System.Windows.Forms.Label
     Public WithEvents DISP As System.Windows.Forms.ComboBox
-    Friend WithEvents Panel1 As System.Windows.Forms.StatusBarPanel
-    Friend WithEvents Panel0 As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents LayoutPanel As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents TipPanel As System.Windows.Forms.StatusBarPanel
     Friend WithEvents CapsLockPanel As System.Windows.Forms.StatusBarPanel
     Friend WithEvents NUM As System.Windows.Forms.StatusBarPanel
     Friend WithEvents ScrollLockPanel As System.Windows.Forms.StatusBarPanel
@@ -41,7 +41,7 @@ Partial Public Class Key
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
     Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
-    Friend WithEvents CharsetKeyLabel As System.Windows.Forms.Label
+    Friend WithEvents ChKey As System.Windows.Forms.Label
 #End Region
 
 
@@ -49,18 +49,18 @@ Partial Public Class Key
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Key))
         Me.SBar = New System.Windows.Forms.StatusBar
-        Me.Panel0 = New System.Windows.Forms.StatusBarPanel
+        Me.TipPanel = New System.Windows.Forms.StatusBarPanel
         Me.CapsLockPanel = New System.Windows.Forms.StatusBarPanel
         Me.NUM = New System.Windows.Forms.StatusBarPanel
         Me.ScrollLockPanel = New System.Windows.Forms.StatusBarPanel
-        Me.Panel1 = New System.Windows.Forms.StatusBarPanel
+        Me.LayoutPanel = New System.Windows.Forms.StatusBarPanel
         Me.SlovakRadio = New System.Windows.Forms.RadioButton
         Me.CzechRadio = New System.Windows.Forms.RadioButton
         Me.KeyF16 = New System.Windows.Forms.Label
-        Me.KeyKx1 = New System.Windows.Forms.Label
-        Me.KeyKx3 = New System.Windows.Forms.Label
-        Me.KeyKx2 = New System.Windows.Forms.Label
-        Me.KeyKx4 = New System.Windows.Forms.Label
+        Me.NationalKey1 = New System.Windows.Forms.Label
+        Me.NationalKey3 = New System.Windows.Forms.Label
+        Me.NationalKey2 = New System.Windows.Forms.Label
+        Me.NationalKey4 = New System.Windows.Forms.Label
         Me.TAB = New System.Windows.Forms.Label
         Me.CAPS = New System.Windows.Forms.Label
         Me.KeyS1 = New System.Windows.Forms.Label
@@ -90,7 +90,7 @@ Partial Public Class Key
         Me.CharKeyDC = New System.Windows.Forms.Label
         Me.CharKeyDS = New System.Windows.Forms.Label
         Me.CharKeyDL = New System.Windows.Forms.Label
-        Me.DigitKey1 = New System.Windows.Forms.Label
+        Me.PlusKey = New System.Windows.Forms.Label
         Me.LetterKeyI = New System.Windows.Forms.Label
         Me.LetterKeyU = New System.Windows.Forms.Label
         Me.LetterKeyO = New System.Windows.Forms.Label
@@ -120,7 +120,7 @@ Partial Public Class Key
         Me.DŇ = New System.Windows.Forms.Label
         Me.DÚ = New System.Windows.Forms.Label
         Me.DÄ = New System.Windows.Forms.Label
-        Me.CharsetKeyLabel = New System.Windows.Forms.Label
+        Me.ChKey = New System.Windows.Forms.Label
         Me.FunctionKeyF17 = New System.Windows.Forms.Label
         Me.FunctionKeyF15 = New System.Windows.Forms.Label
         Me.ZoomKey = New System.Windows.Forms.Label
@@ -174,8 +174,8 @@ Partial Public Class Key
         Me.DiacriticKey12 = New System.Windows.Forms.Label
         Me.DiacriticKey13 = New System.Windows.Forms.Label
         Me.DiacriticKey14 = New System.Windows.Forms.Label
-        Me.DiacriticKeyLabel = New System.Windows.Forms.Label
-        Me.UpperCaseKey = New System.Windows.Forms.Label
+        Me.DiacriticKey4 = New System.Windows.Forms.Label
+        Me.AccentKey = New System.Windows.Forms.Label
         Me.StandardKey1 = New System.Windows.Forms.Label
         Me.StandardKey0 = New System.Windows.Forms.Label
         Me.StandardKey9 = New System.Windows.Forms.Label
@@ -214,11 +214,11 @@ Partial Public Class Key
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
         Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog
         Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog
-        CType(Me.Panel0, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TipPanel, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CapsLockPanel, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NUM, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ScrollLockPanel, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Panel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutPanel, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BlueArrowBox, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GreenArrowBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -228,16 +228,16 @@ Partial Public Class Key
         Me.SBar.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.SBar.Location = New System.Drawing.Point(0, 246)
         Me.SBar.Name = "SBar"
-        Me.SBar.Panels.AddRange(New System.Windows.Forms.StatusBarPanel() {Me.Panel0, Me.CapsLockPanel, Me.NUM, Me.ScrollLockPanel, Me.Panel1})
+        Me.SBar.Panels.AddRange(New System.Windows.Forms.StatusBarPanel() {Me.TipPanel, Me.CapsLockPanel, Me.NUM, Me.ScrollLockPanel, Me.LayoutPanel})
         Me.SBar.ShowPanels = True
         Me.SBar.Size = New System.Drawing.Size(688, 16)
         Me.SBar.SizingGrip = False
         Me.SBar.TabIndex = 0
         '
-        'Panel0
+        'TipPanel
         '
-        Me.Panel0.Name = "Panel0"
-        Me.Panel0.Width = 536
+        Me.TipPanel.Name = "Panel0"
+        Me.TipPanel.Width = 536
         '
         'CapsLockPanel
         '
@@ -257,11 +257,11 @@ Partial Public Class Key
         Me.ScrollLockPanel.Text = "SCROLL"
         Me.ScrollLockPanel.Width = 50
         '
-        'Panel1
+        'LayoutPanel
         '
-        Me.Panel1.Alignment = System.Windows.Forms.HorizontalAlignment.Center
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Width = 26
+        Me.LayoutPanel.Alignment = System.Windows.Forms.HorizontalAlignment.Center
+        Me.LayoutPanel.Name = "Panel1"
+        Me.LayoutPanel.Width = 26
         '
         'SlovakRadio
         '
@@ -297,49 +297,49 @@ Partial Public Class Key
         Me.KeyF16.Size = New System.Drawing.Size(30, 34)
         Me.KeyF16.TabIndex = 7
         '
-        'KeyKx1
+        'NationalKey1
         '
-        Me.KeyKx1.BackColor = System.Drawing.Color.Transparent
-        Me.KeyKx1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.KeyKx1.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.KeyKx1.Location = New System.Drawing.Point(610, 80)
-        Me.KeyKx1.Name = "Kx1"
-        Me.KeyKx1.Size = New System.Drawing.Size(34, 32)
-        Me.KeyKx1.TabIndex = 8
-        Me.KeyKx1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.NationalKey1.BackColor = System.Drawing.Color.Transparent
+        Me.NationalKey1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.NationalKey1.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.NationalKey1.Location = New System.Drawing.Point(610, 80)
+        Me.NationalKey1.Name = "Kx1"
+        Me.NationalKey1.Size = New System.Drawing.Size(34, 32)
+        Me.NationalKey1.TabIndex = 8
+        Me.NationalKey1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'KeyKx3
+        'NationalKey3
         '
-        Me.KeyKx3.BackColor = System.Drawing.Color.Transparent
-        Me.KeyKx3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.KeyKx3.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.KeyKx3.Location = New System.Drawing.Point(610, 146)
-        Me.KeyKx3.Name = "Kx3"
-        Me.KeyKx3.Size = New System.Drawing.Size(34, 32)
-        Me.KeyKx3.TabIndex = 9
-        Me.KeyKx3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.NationalKey3.BackColor = System.Drawing.Color.Transparent
+        Me.NationalKey3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.NationalKey3.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.NationalKey3.Location = New System.Drawing.Point(610, 146)
+        Me.NationalKey3.Name = "Kx3"
+        Me.NationalKey3.Size = New System.Drawing.Size(34, 32)
+        Me.NationalKey3.TabIndex = 9
+        Me.NationalKey3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'KeyKx2
+        'NationalKey2
         '
-        Me.KeyKx2.BackColor = System.Drawing.Color.Transparent
-        Me.KeyKx2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.KeyKx2.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.KeyKx2.Location = New System.Drawing.Point(610, 114)
-        Me.KeyKx2.Name = "Kx2"
-        Me.KeyKx2.Size = New System.Drawing.Size(34, 32)
-        Me.KeyKx2.TabIndex = 10
-        Me.KeyKx2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.NationalKey2.BackColor = System.Drawing.Color.Transparent
+        Me.NationalKey2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.NationalKey2.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.NationalKey2.Location = New System.Drawing.Point(610, 114)
+        Me.NationalKey2.Name = "Kx2"
+        Me.NationalKey2.Size = New System.Drawing.Size(34, 32)
+        Me.NationalKey2.TabIndex = 10
+        Me.NationalKey2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'KeyKx4
+        'NationalKey4
         '
-        Me.KeyKx4.BackColor = System.Drawing.Color.Transparent
-        Me.KeyKx4.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.KeyKx4.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.KeyKx4.Location = New System.Drawing.Point(610, 180)
-        Me.KeyKx4.Name = "Kx4"
-        Me.KeyKx4.Size = New System.Drawing.Size(34, 32)
-        Me.KeyKx4.TabIndex = 11
-        Me.KeyKx4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.NationalKey4.BackColor = System.Drawing.Color.Transparent
+        Me.NationalKey4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.NationalKey4.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.NationalKey4.Location = New System.Drawing.Point(610, 180)
+        Me.NationalKey4.Name = "Kx4"
+        Me.NationalKey4.Size = New System.Drawing.Size(34, 32)
+        Me.NationalKey4.TabIndex = 11
+        Me.NationalKey4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'TAB
         '
@@ -661,15 +661,15 @@ Partial Public Class Key
         Me.CharKeyDL.Text = "ľ"
         Me.CharKeyDL.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         '
-        'DigitKey1
+        'PlusKey
         '
-        Me.DigitKey1.BackColor = System.Drawing.Color.Transparent
-        Me.DigitKey1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.DigitKey1.Location = New System.Drawing.Point(44, 80)
-        Me.DigitKey1.Name = "DigitKey1"
-        Me.DigitKey1.Size = New System.Drawing.Size(34, 30)
-        Me.DigitKey1.TabIndex = 42
-        Me.DigitKey1.Tag = "+"
+        Me.PlusKey.BackColor = System.Drawing.Color.Transparent
+        Me.PlusKey.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PlusKey.Location = New System.Drawing.Point(44, 80)
+        Me.PlusKey.Name = "DigitKey1"
+        Me.PlusKey.Size = New System.Drawing.Size(34, 30)
+        Me.PlusKey.TabIndex = 42
+        Me.PlusKey.Tag = "+"
         '
         'LetterKeyI
         '
@@ -974,19 +974,19 @@ Partial Public Class Key
         Me.DÄ.Text = "ä"
         Me.DÄ.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         '
-        'CharsetKeyLabel
+        'ChKey
         '
-        Me.CharsetKeyLabel.BackColor = System.Drawing.Color.Transparent
-        Me.CharsetKeyLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.CharsetKeyLabel.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CharsetKeyLabel.ForeColor = System.Drawing.Color.Black
-        Me.CharsetKeyLabel.Location = New System.Drawing.Point(62, 182)
-        Me.CharsetKeyLabel.Name = "CharsetKeyLabel"
-        Me.CharsetKeyLabel.Size = New System.Drawing.Size(34, 28)
-        Me.CharsetKeyLabel.TabIndex = 72
-        Me.CharsetKeyLabel.Tag = "ch"
-        Me.CharsetKeyLabel.Text = "ch"
-        Me.CharsetKeyLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ChKey.BackColor = System.Drawing.Color.Transparent
+        Me.ChKey.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ChKey.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ChKey.ForeColor = System.Drawing.Color.Black
+        Me.ChKey.Location = New System.Drawing.Point(62, 182)
+        Me.ChKey.Name = "CharsetKeyLabel"
+        Me.ChKey.Size = New System.Drawing.Size(34, 28)
+        Me.ChKey.TabIndex = 72
+        Me.ChKey.Tag = "ch"
+        Me.ChKey.Text = "ch"
+        Me.ChKey.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'FunctionKeyF17
         '
@@ -1522,28 +1522,28 @@ Partial Public Class Key
         Me.DiacriticKey14.TabIndex = 123
         Me.DiacriticKey14.Tag = "˝"
         '
-        'DiacriticKeyLabel
+        'DiacriticKey4
         '
-        Me.DiacriticKeyLabel.BackColor = System.Drawing.Color.Transparent
-        Me.DiacriticKeyLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.DiacriticKeyLabel.Location = New System.Drawing.Point(460, 82)
-        Me.DiacriticKeyLabel.Name = "DiacriticKeyLabel"
-        Me.DiacriticKeyLabel.Size = New System.Drawing.Size(16, 12)
-        Me.DiacriticKeyLabel.TabIndex = 124
-        Me.DiacriticKeyLabel.Tag = "¨"
+        Me.DiacriticKey4.BackColor = System.Drawing.Color.Transparent
+        Me.DiacriticKey4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.DiacriticKey4.Location = New System.Drawing.Point(460, 82)
+        Me.DiacriticKey4.Name = "DiacriticKeyLabel"
+        Me.DiacriticKey4.Size = New System.Drawing.Size(16, 12)
+        Me.DiacriticKey4.TabIndex = 124
+        Me.DiacriticKey4.Tag = "¨"
         '
-        'UpperCaseKey
+        'AccentKey
         '
-        Me.UpperCaseKey.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.UpperCaseKey.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.UpperCaseKey.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.UpperCaseKey.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.UpperCaseKey.Location = New System.Drawing.Point(484, 78)
-        Me.UpperCaseKey.Name = "UpperCaseKey"
-        Me.UpperCaseKey.Size = New System.Drawing.Size(30, 28)
-        Me.UpperCaseKey.TabIndex = 125
-        Me.UpperCaseKey.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpperCaseKey.Visible = False
+        Me.AccentKey.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.AccentKey.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AccentKey.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.AccentKey.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.AccentKey.Location = New System.Drawing.Point(484, 78)
+        Me.AccentKey.Name = "UpperCaseKey"
+        Me.AccentKey.Size = New System.Drawing.Size(30, 28)
+        Me.AccentKey.TabIndex = 125
+        Me.AccentKey.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.AccentKey.Visible = False
         '
         'StandardKey1
         '
@@ -1909,7 +1909,7 @@ Partial Public Class Key
         Me.Controls.Add(Me.SpaceKey)
         Me.Controls.Add(Me.SpecialKey15)
         Me.Controls.Add(Me.DISP)
-        Me.Controls.Add(Me.UpperCaseKey)
+        Me.Controls.Add(Me.AccentKey)
         Me.Controls.Add(Me.SpecialKeyLabelYY)
         Me.Controls.Add(Me.SpecialKeyLabelXX)
         Me.Controls.Add(Me.SpecialKeyLabelCC)
@@ -1941,7 +1941,7 @@ Partial Public Class Key
         Me.Controls.Add(Me.StandardKey9)
         Me.Controls.Add(Me.StandardKey0)
         Me.Controls.Add(Me.StandardKey1)
-        Me.Controls.Add(Me.DiacriticKeyLabel)
+        Me.Controls.Add(Me.DiacriticKey4)
         Me.Controls.Add(Me.DiacriticKey14)
         Me.Controls.Add(Me.DiacriticKey13)
         Me.Controls.Add(Me.DiacriticKey12)
@@ -1994,7 +1994,7 @@ Partial Public Class Key
         Me.Controls.Add(Me.ZoomKey)
         Me.Controls.Add(Me.FunctionKeyF15)
         Me.Controls.Add(Me.FunctionKeyF17)
-        Me.Controls.Add(Me.CharsetKeyLabel)
+        Me.Controls.Add(Me.ChKey)
         Me.Controls.Add(Me.DÄ)
         Me.Controls.Add(Me.DÚ)
         Me.Controls.Add(Me.DŇ)
@@ -2024,7 +2024,7 @@ Partial Public Class Key
         Me.Controls.Add(Me.LetterKeyO)
         Me.Controls.Add(Me.LetterKeyU)
         Me.Controls.Add(Me.LetterKeyI)
-        Me.Controls.Add(Me.DigitKey1)
+        Me.Controls.Add(Me.PlusKey)
         Me.Controls.Add(Me.CharKeyDL)
         Me.Controls.Add(Me.CharKeyDS)
         Me.Controls.Add(Me.CharKeyDC)
@@ -2053,10 +2053,10 @@ Partial Public Class Key
         Me.Controls.Add(Me.KeyS1)
         Me.Controls.Add(Me.CAPS)
         Me.Controls.Add(Me.TAB)
-        Me.Controls.Add(Me.KeyKx4)
-        Me.Controls.Add(Me.KeyKx2)
-        Me.Controls.Add(Me.KeyKx3)
-        Me.Controls.Add(Me.KeyKx1)
+        Me.Controls.Add(Me.NationalKey4)
+        Me.Controls.Add(Me.NationalKey2)
+        Me.Controls.Add(Me.NationalKey3)
+        Me.Controls.Add(Me.NationalKey1)
         Me.Controls.Add(Me.KeyF16)
         Me.Controls.Add(Me.CzechRadio)
         Me.Controls.Add(Me.SlovakRadio)
@@ -2068,11 +2068,11 @@ Partial Public Class Key
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.TopMost = True
-        CType(Me.Panel0, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TipPanel, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CapsLockPanel, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NUM, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ScrollLockPanel, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Panel1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutPanel, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BlueArrowBox, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GreenArrowBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -388,19 +388,19 @@ skok:
         Popis = New StringFormat(StringFormatFlags.LineLimit)
         ' With LineLimit only whole lines count, and ZeScri gets the number of characters that
         ' fit. Mid is 1-based, hence the + 1.
-        e.Graphics.MeasureString(Mid(textToPrint, _pendingModifier + 1), Praca, _
+        e.Graphics.MeasureString(Mid(textToPrint, _printedLength + 1), Praca, _
                 New SizeF(obdlzWidth, obdlzHeight), Popis, ZeScri, Kod)
-        e.Graphics.DrawString(Mid(textToPrint, _pendingModifier + 1), Praca, Brushes.Black, RectangleF, Popis)
+        e.Graphics.DrawString(Mid(textToPrint, _printedLength + 1), Praca, Brushes.Black, RectangleF, Popis)
         Praca.Dispose()
-        _pendingModifier = _pendingModifier + ZeScri
+        _printedLength = _printedLength + ZeScri
         ' E.g. 5000 characters at 2100 per page print from offsets 0, 2100 and 4200, and the third
         ' page ends the job.
-        If _pendingModifier < textToPrint.Length Then
+        If _printedLength < textToPrint.Length Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
             ' Reset so the next preview or print starts at the first character again.
-            _pendingModifier = 0
+            _printedLength = 0
         End If
     End Sub
 

@@ -247,15 +247,15 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             UpperCaseShown = False
             LetterKeyZ.Text = LCase(LetterKeyZ.Text)
             LetterKeyY.Text = LCase(LetterKeyY.Text)
-            CharsetKeyLabel.Text = LCase(CharsetKeyLabel.Text)
+            ChKey.Text = LCase(ChKey.Text)
             CAPS.ForeColor = Color.White
             If SlovakRadio.Checked = True Then
                 CharKeyDL.Text = "ľ"
                 CharKeyDT.Text = "ť"
-                KeyKx1.Text = "ď"
-                KeyKx2.Text = "ó"
-                KeyKx3.Text = "ĺ"
-                KeyKx4.Text = "ŕ"
+                NationalKey1.Text = "ď"
+                NationalKey2.Text = "ó"
+                NationalKey3.Text = "ĺ"
+                NationalKey4.Text = "ŕ"
                 DŇ.Text = "ň"
                 DÔ.Text = "ô"
                 DÄ.Text = "ä"
@@ -264,10 +264,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Else
                 CharKeyDL.Text = "ě"
                 CharKeyDT.Text = "ř"
-                KeyKx1.Text = "ď"
-                KeyKx2.Text = "ó"
-                KeyKx3.Text = "ť"
-                KeyKx4.Text = "ň"
+                NationalKey1.Text = "ď"
+                NationalKey2.Text = "ó"
+                NationalKey3.Text = "ť"
+                NationalKey4.Text = "ň"
                 DŇ.Text = "'"
                 DÔ.Text = "ů"
                 DÄ.Text = "("
@@ -280,14 +280,14 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             UpperCaseShown = True
             LetterKeyZ.Text = UCase(LetterKeyZ.Text)
             LetterKeyY.Text = UCase(LetterKeyY.Text)
-            CharsetKeyLabel.Text = UCase(CharsetKeyLabel.Text)
+            ChKey.Text = UCase(ChKey.Text)
             If SlovakRadio.Checked = True Then
                 CharKeyDL.Text = "Ľ"
                 CharKeyDT.Text = "Ť"
-                KeyKx1.Text = "Ď"
-                KeyKx2.Text = "Ó"
-                KeyKx3.Text = "Ĺ"
-                KeyKx4.Text = "Ŕ"
+                NationalKey1.Text = "Ď"
+                NationalKey2.Text = "Ó"
+                NationalKey3.Text = "Ĺ"
+                NationalKey4.Text = "Ŕ"
                 DŇ.Text = "Ň"
                 DÔ.Text = "Ô"
                 DÄ.Text = "Ä"
@@ -296,10 +296,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Else
                 CharKeyDL.Text = "Ě"
                 CharKeyDT.Text = "Ř"
-                KeyKx1.Text = "Ď"
-                KeyKx2.Text = "Ó"
-                KeyKx3.Text = "Ť"
-                KeyKx4.Text = "Ň"
+                NationalKey1.Text = "Ď"
+                NationalKey2.Text = "Ó"
+                NationalKey3.Text = "Ť"
+                NationalKey4.Text = "Ň"
                 DŇ.Text = "'"
                 DÔ.Text = "Ů"
                 DÄ.Text = "("
@@ -340,14 +340,14 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             UpperCaseShown = False
             LetterKeyZ.Text = LCase(LetterKeyZ.Text)
             LetterKeyY.Text = LCase(LetterKeyY.Text)
-            CharsetKeyLabel.Text = LCase(CharsetKeyLabel.Text)
+            ChKey.Text = LCase(ChKey.Text)
             If SlovakRadio.Checked = True Then
                 CharKeyDL.Text = "ľ"
                 CharKeyDT.Text = "ť"
-                KeyKx1.Text = "ď"
-                KeyKx2.Text = "ó"
-                KeyKx3.Text = "ĺ"
-                KeyKx4.Text = "ŕ"
+                NationalKey1.Text = "ď"
+                NationalKey2.Text = "ó"
+                NationalKey3.Text = "ĺ"
+                NationalKey4.Text = "ŕ"
                 DŇ.Text = "ň"
                 DÔ.Text = "ô"
                 DÄ.Text = "ä"
@@ -356,10 +356,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Else
                 CharKeyDL.Text = "ě"
                 CharKeyDT.Text = "ř"
-                KeyKx1.Text = "ď"
-                KeyKx2.Text = "ó"
-                KeyKx3.Text = "ť"
-                KeyKx4.Text = "ň"
+                NationalKey1.Text = "ď"
+                NationalKey2.Text = "ó"
+                NationalKey3.Text = "ť"
+                NationalKey4.Text = "ň"
                 DŇ.Text = "'"
                 DÔ.Text = "ů"
                 DÄ.Text = "("
@@ -374,14 +374,14 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             LetterKeyZ.Text = UCase(LetterKeyZ.Text)
             LetterKeyY.Text = UCase(LetterKeyY.Text)
             ' "Ch" is set directly because UCase would give "CH".
-            CharsetKeyLabel.Text = "Ch"
+            ChKey.Text = "Ch"
             If SlovakRadio.Checked = True Then
                 CharKeyDL.Text = "Ľ"
                 CharKeyDT.Text = "Ť"
-                KeyKx1.Text = "Ď"
-                KeyKx2.Text = "Ó"
-                KeyKx3.Text = "Ĺ"
-                KeyKx4.Text = "Ŕ"
+                NationalKey1.Text = "Ď"
+                NationalKey2.Text = "Ó"
+                NationalKey3.Text = "Ĺ"
+                NationalKey4.Text = "Ŕ"
                 DŇ.Text = "Ň"
                 DÔ.Text = "Ô"
                 DÄ.Text = "Ä"
@@ -390,10 +390,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Else
                 CharKeyDL.Text = "Ě"
                 CharKeyDT.Text = "Ř"
-                KeyKx1.Text = "Ď"
-                KeyKx2.Text = "Ó"
-                KeyKx3.Text = "Ť"
-                KeyKx4.Text = "Ň"
+                NationalKey1.Text = "Ď"
+                NationalKey2.Text = "Ó"
+                NationalKey3.Text = "Ť"
+                NationalKey4.Text = "Ň"
                 DŇ.Text = "'"
                 DÔ.Text = "Ů"
                 DÄ.Text = "("
@@ -407,14 +407,14 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             UpperCaseShown = True
             LetterKeyZ.Text = UCase(LetterKeyZ.Text)
             LetterKeyY.Text = UCase(LetterKeyY.Text)
-            CharsetKeyLabel.Text = "Ch"
+            ChKey.Text = "Ch"
             If SlovakRadio.Checked = True Then
                 CharKeyDL.Text = "Ľ"
                 CharKeyDT.Text = "Ť"
-                KeyKx1.Text = "Ď"
-                KeyKx2.Text = "Ó"
-                KeyKx3.Text = "Ĺ"
-                KeyKx4.Text = "Ŕ"
+                NationalKey1.Text = "Ď"
+                NationalKey2.Text = "Ó"
+                NationalKey3.Text = "Ĺ"
+                NationalKey4.Text = "Ŕ"
                 DŇ.Text = "Ň"
                 DÔ.Text = "Ô"
                 DÄ.Text = "Ä"
@@ -423,10 +423,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Else
                 CharKeyDL.Text = "Ě"
                 CharKeyDT.Text = "Ř"
-                KeyKx1.Text = "Ď"
-                KeyKx2.Text = "Ó"
-                KeyKx3.Text = "Ť"
-                KeyKx4.Text = "Ň"
+                NationalKey1.Text = "Ď"
+                NationalKey2.Text = "Ó"
+                NationalKey3.Text = "Ť"
+                NationalKey4.Text = "Ň"
                 DŇ.Text = "'"
                 DÔ.Text = "Ů"
                 DÄ.Text = "("
@@ -440,14 +440,14 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             UpperCaseShown = False
             LetterKeyZ.Text = LCase(LetterKeyZ.Text)
             LetterKeyY.Text = LCase(LetterKeyY.Text)
-            CharsetKeyLabel.Text = LCase(CharsetKeyLabel.Text)
+            ChKey.Text = LCase(ChKey.Text)
             If SlovakRadio.Checked = True Then
                 CharKeyDL.Text = "ľ"
                 CharKeyDT.Text = "ť"
-                KeyKx1.Text = "ď"
-                KeyKx2.Text = "ó"
-                KeyKx3.Text = "ĺ"
-                KeyKx4.Text = "ŕ"
+                NationalKey1.Text = "ď"
+                NationalKey2.Text = "ó"
+                NationalKey3.Text = "ĺ"
+                NationalKey4.Text = "ŕ"
                 DŇ.Text = "ň"
                 DÔ.Text = "ô"
                 DÄ.Text = "ä"
@@ -456,10 +456,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
             Else
                 CharKeyDL.Text = "ě"
                 CharKeyDT.Text = "ř"
-                KeyKx1.Text = "ď"
-                KeyKx2.Text = "ó"
-                KeyKx3.Text = "ť"
-                KeyKx4.Text = "ň"
+                NationalKey1.Text = "ď"
+                NationalKey2.Text = "ó"
+                NationalKey3.Text = "ť"
+                NationalKey4.Text = "ň"
                 DŇ.Text = "'"
                 DÔ.Text = "ů"
                 DÄ.Text = "("
@@ -474,7 +474,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
 
 #Region " Znaky "
 
-    Private Sub International(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeyKx1.Click, KeyKx3.Click, KeyKx2.Click, KeyKx4.Click
+    Private Sub International(ByVal sender As Object, ByVal e As System.EventArgs) Handles NationalKey1.Click, NationalKey3.Click, NationalKey2.Click, NationalKey4.Click
 
         If KeyF16.Tag <> 0 AndAlso (sender.name = "Kx1" Or sender.name = "Kx2" Or sender.name = "Kx3" Or sender.name = "Kx4") Then Exit Sub
         ' The key's label is the character inserted, so the case shown by Caps and Shift decides
@@ -493,10 +493,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         If UpperCaseShown = False Then
             CharKeyDL.Text = "ľ"
             CharKeyDT.Text = "ť"
-            KeyKx1.Text = "ď"
-            KeyKx2.Text = "ó"
-            KeyKx3.Text = "ĺ"
-            KeyKx4.Text = "ŕ"
+            NationalKey1.Text = "ď"
+            NationalKey2.Text = "ó"
+            NationalKey3.Text = "ĺ"
+            NationalKey4.Text = "ŕ"
             DŇ.Text = "ň"
             DÔ.Text = "ô"
             DÄ.Text = "ä"
@@ -505,10 +505,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         ElseIf (CPstatus = True And SHstatus = False) Or (CPstatus = False And SHstatus = True) Then
             CharKeyDL.Text = "Ľ"
             CharKeyDT.Text = "Ť"
-            KeyKx1.Text = "Ď"
-            KeyKx2.Text = "Ó"
-            KeyKx3.Text = "Ĺ"
-            KeyKx4.Text = "Ŕ"
+            NationalKey1.Text = "Ď"
+            NationalKey2.Text = "Ó"
+            NationalKey3.Text = "Ĺ"
+            NationalKey4.Text = "Ŕ"
             DŇ.Text = "Ň"
             DÔ.Text = "Ô"
             DÄ.Text = "Ä"
@@ -523,10 +523,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         If UpperCaseShown = False Then
             CharKeyDL.Text = "ě"
             CharKeyDT.Text = "ř"
-            KeyKx1.Text = "ď"
-            KeyKx2.Text = "ó"
-            KeyKx3.Text = "ť"
-            KeyKx4.Text = "ň"
+            NationalKey1.Text = "ď"
+            NationalKey2.Text = "ó"
+            NationalKey3.Text = "ť"
+            NationalKey4.Text = "ň"
             DŇ.Text = "'"
             DÔ.Text = "ů"
             DÄ.Text = "("
@@ -535,10 +535,10 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         ElseIf (CPstatus = True And SHstatus = False) Or (CPstatus = False And SHstatus = True) Then
             CharKeyDL.Text = "Ě"
             CharKeyDT.Text = "Ř"
-            KeyKx1.Text = "Ď"
-            KeyKx2.Text = "Ó"
-            KeyKx3.Text = "Ť"
-            KeyKx4.Text = "Ň"
+            NationalKey1.Text = "Ď"
+            NationalKey2.Text = "Ó"
+            NationalKey3.Text = "Ť"
+            NationalKey4.Text = "Ň"
             DŇ.Text = "'"
             DÔ.Text = "Ů"
             DÄ.Text = "("

@@ -98,26 +98,26 @@ Err_Handler:
         ' Virtual-key codes: 0x14 Caps Lock, 0x90 Num Lock, 0x91 Scroll Lock. They map to status
         ' panels 1–3.
         VK_KLAVES = &H14
-        _pressedCode = 1
+        _lockPanel = 1
         KeySt = "CAPS"
         Call RefreshLockIndicators()
 
         VK_KLAVES = &H90
-        _pressedCode = 2
+        _lockPanel = 2
         KeySt = "NUM"
         Call RefreshLockIndicators()
 
         VK_KLAVES = &H91
-        _pressedCode = 3
+        _lockPanel = 3
         KeySt = "SCROLL"
         Call RefreshLockIndicators()
     End Sub
 
     Private Sub RefreshLockIndicators()
-        ' VK_KLAVES, _pressedCode and KeySt are shared fields, so each of them must be set before
+        ' VK_KLAVES, _lockPanel and KeySt are shared fields, so each of them must be set before
         ' this call. Any nonzero GetKeyState result shows the label: the low bit is the toggle
         ' state and the high bit the pressed state.
-        If GetKeyState(VK_KLAVES) Then SBar.Panels.Item(_pressedCode).Text = KeySt Else SBar.Panels.Item(_pressedCode).Text = ""
+        If GetKeyState(VK_KLAVES) Then SBar.Panels.Item(_lockPanel).Text = KeySt Else SBar.Panels.Item(_lockPanel).Text = ""
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -160,7 +160,7 @@ Err_Handler:
         Call Napis(" ")
     End Sub
 
-    Private Sub Standardne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LetterKeyQ.Click, CharKeyDE.Click, CharKeyDI.Click, CharKeyDA.Click, CharKeyDY.Click, CharKeyDZ.Click, CharKeyDT.Click, CharKeyDC.Click, CharKeyDS.Click, CharKeyDL.Click, DigitKey1.Click, LetterKeyI.Click, LetterKeyU.Click, LetterKeyO.Click, LetterKeyP.Click, LetterKeyT.Click, LetterKeyR.Click, LetterKeyE.Click, LetterKeyW.Click, LetterKeyV.Click, LetterKeyC.Click, LetterKeyX.Click, LetterKeyK.Click, LetterKeyH.Click, LetterKeyG.Click, LetterKeyF.Click, LetterKeyA.Click, LetterKeyS.Click, LetterKeyD.Click, LetterKeyJ.Click, LetterKeyL.Click, LetterKeyM.Click, LetterKeyN.Click, LetterKeyB.Click, DÚ.Click, StandardKey1.Click, StandardKey0.Click, StandardKey9.Click, StandardKey8.Click, StandardKey7.Click, StandardKeyLabel4.Click, StandardKeyLabel3.Click, StandardKeyLabel6.Click, StandardKeyLabel5.Click, StandardKeyLabel2.Click
+    Private Sub Standardne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LetterKeyQ.Click, CharKeyDE.Click, CharKeyDI.Click, CharKeyDA.Click, CharKeyDY.Click, CharKeyDZ.Click, CharKeyDT.Click, CharKeyDC.Click, CharKeyDS.Click, CharKeyDL.Click, PlusKey.Click, LetterKeyI.Click, LetterKeyU.Click, LetterKeyO.Click, LetterKeyP.Click, LetterKeyT.Click, LetterKeyR.Click, LetterKeyE.Click, LetterKeyW.Click, LetterKeyV.Click, LetterKeyC.Click, LetterKeyX.Click, LetterKeyK.Click, LetterKeyH.Click, LetterKeyG.Click, LetterKeyF.Click, LetterKeyA.Click, LetterKeyS.Click, LetterKeyD.Click, LetterKeyJ.Click, LetterKeyL.Click, LetterKeyM.Click, LetterKeyN.Click, LetterKeyB.Click, DÚ.Click, StandardKey1.Click, StandardKey0.Click, StandardKey9.Click, StandardKey8.Click, StandardKey7.Click, StandardKeyLabel4.Click, StandardKeyLabel3.Click, StandardKeyLabel6.Click, StandardKeyLabel5.Click, StandardKeyLabel2.Click
         ' For these two keys the visible caption, not a fixed Tag, is what gets typed.
         If sender.name = "DT" Or sender.name = "DL" Then sender.tag = sender.text
         Call Napis(sender.tag)
@@ -171,11 +171,11 @@ Err_Handler:
     End Sub
 
     Private Sub Specialne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DÄ.Click, DÔ.Click, DŇ.Click, DÄA.Click, DŇA.Click
-        ' A "¨" caption acts as a dead key: it arms UpperCaseKey with the pending accent instead
+        ' A "¨" caption acts as a dead key: it arms AccentKey with the pending accent instead
         ' of typing.
         If sender.text = "¨" Then
-            UpperCaseKey.Text = sender.tag
-            UpperCaseKey.Visible = True
+            AccentKey.Text = sender.tag
+            AccentKey.Visible = True
         Else
             Call Napis(sender.text)
         End If
@@ -184,9 +184,9 @@ Err_Handler:
     ''' <summary>
     ''' Arms an accent. The next letter passed to Napis is composed through the L1/L2 tables.
     ''' </summary>
-    Private Sub Diakriticke(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiacriticKey1.Click, DiacriticKey2.Click, DiacriticKey3.Click, DiacriticKey5.Click, DiacriticKey6.Click, DiacriticKey7.Click, DiacriticKey8.Click, DiacriticKey9.Click, DiacriticKey10.Click, DiacriticKey11.Click, DiacriticKey12.Click, DiacriticKey13.Click, DiacriticKey14.Click, DiacriticKeyLabel.Click
-        UpperCaseKey.Text = sender.tag
-        UpperCaseKey.Visible = True
+    Private Sub Diakriticke(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiacriticKey1.Click, DiacriticKey2.Click, DiacriticKey3.Click, DiacriticKey5.Click, DiacriticKey6.Click, DiacriticKey7.Click, DiacriticKey8.Click, DiacriticKey9.Click, DiacriticKey10.Click, DiacriticKey11.Click, DiacriticKey12.Click, DiacriticKey13.Click, DiacriticKey14.Click, DiacriticKey4.Click
+        AccentKey.Text = sender.tag
+        AccentKey.Visible = True
 
         Call KeyClick()
 
@@ -195,16 +195,16 @@ Err_Handler:
     ''' <summary>
     ''' Right button cancels the pending accent. Left button types the accent character itself.
     ''' </summary>
-    Private Sub UPPER(ByVal sender As Object, ByVal e As Windows.Forms.MouseEventArgs) Handles UpperCaseKey.MouseDown
+    Private Sub UPPER(ByVal sender As Object, ByVal e As Windows.Forms.MouseEventArgs) Handles AccentKey.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            UpperCaseKey.Visible = False
+            AccentKey.Visible = False
             Call KeyClick()
         Else
-            If e.Button = Windows.Forms.MouseButtons.Left Then Call Napis(UpperCaseKey.Text)
+            If e.Button = Windows.Forms.MouseButtons.Left Then Call Napis(AccentKey.Text)
         End If
     End Sub
 
-    Private Sub ZYChkeys(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LetterKeyZ.Click, CharsetKeyLabel.Click, LetterKeyY.Click
+    Private Sub ZYChkeys(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LetterKeyZ.Click, ChKey.Click, LetterKeyY.Click
         Call Napis(sender.text)
     End Sub
 
@@ -227,14 +227,14 @@ Err_Handler:
 
 
         If Dstatus = True Then
-            If UpperCaseKey.Visible Then
+            If AccentKey.Visible Then
 
                 For I = 0 To _textForm.AccentMarks.Items.Count - 1
                     ' Each L1 row starts with an accent character followed by uppercase base
                     ' letters, and the L2 row at the same index holds the accented results one
                     ' position earlier. For example, with L1 row "´AEI" and L2 row "ÁÉÍ", a typed
                     ' "e" matches at K=3 and becomes Mid(L2,2,1) = "É".
-                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                    If AccentKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
                         For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
@@ -255,7 +255,7 @@ Err_Handler:
 
             End If
 
-            UpperCaseKey.Visible = False
+            AccentKey.Visible = False
 
             ' In overwrite mode a Delete key (VK 0x2E) is sent first to remove the character being
             ' replaced. The digraph "ch" replaces two characters, so a second Delete is sent.
@@ -294,10 +294,10 @@ Err_Handler:
         ElseIf Mstatus = True And MPole = 1 Then
 
 
-            If UpperCaseKey.Visible Then
+            If AccentKey.Visible Then
 
                 For I = 0 To _textForm.AccentMarks.Items.Count - 1
-                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                    If AccentKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
                         For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
@@ -316,7 +316,7 @@ Err_Handler:
 
             End If
 
-            UpperCaseKey.Visible = False
+            AccentKey.Visible = False
 
             If Prepis = True Then
                 keyxy = &H2E
@@ -346,10 +346,10 @@ Err_Handler:
         ElseIf Mstatus = True And MPole = 2 Then
 
 
-            If UpperCaseKey.Visible Then
+            If AccentKey.Visible Then
 
                 For I = 0 To _textForm.AccentMarks.Items.Count - 1
-                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                    If AccentKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
                         For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
@@ -368,7 +368,7 @@ Err_Handler:
 
             End If
 
-            UpperCaseKey.Visible = False
+            AccentKey.Visible = False
 
             If Prepis = True Then
                 keyxy = &H2E
@@ -398,10 +398,10 @@ Err_Handler:
         ElseIf Rich = False Then
 
 
-            If UpperCaseKey.Visible Then
+            If AccentKey.Visible Then
 
                 For I = 0 To _textForm.AccentMarks.Items.Count - 1
-                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                    If AccentKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
                         For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
@@ -420,7 +420,7 @@ Err_Handler:
 
             End If
 
-            UpperCaseKey.Visible = False
+            AccentKey.Visible = False
 
             If Prepis = True Then
                 keyxy = &H2E
@@ -450,10 +450,10 @@ Err_Handler:
 
         Else
 
-            If UpperCaseKey.Visible Then
+            If AccentKey.Visible Then
 
                 For I = 0 To _textForm.AccentMarks.Items.Count - 1
-                    If UpperCaseKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
+                    If AccentKey.Text = Mid(_textForm.AccentMarks.Items.Item(I), 1, 1) Then
                         For K = 2 To Len(_textForm.AccentMarks.Items.Item(I))
 
                             TMPznak = UCase(znak)
@@ -472,7 +472,7 @@ Err_Handler:
 
             End If
 
-            UpperCaseKey.Visible = False
+            AccentKey.Visible = False
 
             If Prepis = True Then
                 keyxy = &H2E

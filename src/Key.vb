@@ -35,8 +35,8 @@ Partial Public Class Key
     ''' Passed in dwFlags to mark the event as a key release rather than a press.
     ''' </summary>
     Private Const KEYEVENTF_KEYUP As Integer = &H2
-    Private _pressedCode As Short
-    Private _pendingModifier As Integer
+    Private _lockPanel As Short
+    Private _printedLength As Integer
 
     ''' <summary>
     ''' InitializeComponent must run before any control field is touched. Until then every
@@ -72,10 +72,10 @@ Partial Public Class Key
     Friend WithEvents SlovakRadio As System.Windows.Forms.RadioButton
     Friend WithEvents CzechRadio As System.Windows.Forms.RadioButton
     Friend WithEvents KeyF16 As System.Windows.Forms.Label
-    Friend WithEvents KeyKx1 As System.Windows.Forms.Label
-    Friend WithEvents KeyKx3 As System.Windows.Forms.Label
-    Friend WithEvents KeyKx2 As System.Windows.Forms.Label
-    Friend WithEvents KeyKx4 As System.Windows.Forms.Label
+    Friend WithEvents NationalKey1 As System.Windows.Forms.Label
+    Friend WithEvents NationalKey3 As System.Windows.Forms.Label
+    Friend WithEvents NationalKey2 As System.Windows.Forms.Label
+    Friend WithEvents NationalKey4 As System.Windows.Forms.Label
     Friend WithEvents TAB As System.Windows.Forms.Label
     Friend WithEvents CAPS As System.Windows.Forms.Label
     Friend WithEvents KeyS1 As System.Windows.Forms.Label
@@ -105,7 +105,7 @@ Partial Public Class Key
     Friend WithEvents CharKeyDC As System.Windows.Forms.Label
     Friend WithEvents CharKeyDS As System.Windows.Forms.Label
     Friend WithEvents CharKeyDL As System.Windows.Forms.Label
-    Friend WithEvents DigitKey1 As System.Windows.Forms.Label
+    Friend WithEvents PlusKey As System.Windows.Forms.Label
     Friend WithEvents LetterKeyI As System.Windows.Forms.Label
     Friend WithEvents LetterKeyU As System.Windows.Forms.Label
     Friend WithEvents LetterKeyO As System.Windows.Forms.Label
@@ -193,7 +193,7 @@ Partial Public Class Key
     Friend WithEvents DiacriticKey12 As System.Windows.Forms.Label
     Friend WithEvents DiacriticKey13 As System.Windows.Forms.Label
     Friend WithEvents DiacriticKey14 As System.Windows.Forms.Label
-    Friend WithEvents UpperCaseKey As System.Windows.Forms.Label
+    Friend WithEvents AccentKey As System.Windows.Forms.Label
     Friend WithEvents StandardKey1 As System.Windows.Forms.Label
     Friend WithEvents StandardKey0 As System.Windows.Forms.Label
     Friend WithEvents StandardKey9 As System.Windows.Forms.Label

@@ -7,7 +7,7 @@ Public Class PrintTests
     Private Shared Function PageEnds(ByVal k As Key, ByVal text As String) As List(Of Integer)
         GetType(Key).GetField("textToPrint", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(k, text)
         Dim ends As New List(Of Integer)
-        Dim record As PrintPageEventHandler = Sub(sender, e) ends.Add(CInt(Field(k, "_pendingModifier")))
+        Dim record As PrintPageEventHandler = Sub(sender, e) ends.Add(CInt(Field(k, "_printedLength")))
         AddHandler k.PrintDocument1.PrintPage, record
         k.PrintDocument1.PrintController = New PreviewPrintController
         k.PrintDocument1.Print()
