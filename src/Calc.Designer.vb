@@ -22,8 +22,8 @@ Partial Class Calc
     Public WithEvents Digit8Button As System.Windows.Forms.Label
     Public WithEvents Digit9Button As System.Windows.Forms.Label
     Public WithEvents MultiplyButton As System.Windows.Forms.Label
-    Public WithEvents DEC As System.Windows.Forms.Label
-    Public WithEvents INC As System.Windows.Forms.Label
+    Public WithEvents MinusButton As System.Windows.Forms.Label
+    Public WithEvents PlusButton As System.Windows.Forms.Label
     Public WithEvents EqualsButton As System.Windows.Forms.Label
     Public WithEvents SignButton As System.Windows.Forms.Label
     Public WithEvents DecimalButton As System.Windows.Forms.Label
@@ -31,7 +31,7 @@ Partial Class Calc
     Public WithEvents Digit1Button As System.Windows.Forms.Label
     Public WithEvents Digit4Button As System.Windows.Forms.Label
     Public WithEvents Digit7Button As System.Windows.Forms.Label
-    Public WithEvents DIV As System.Windows.Forms.Label
+    Public WithEvents DivideButton As System.Windows.Forms.Label
     Public WithEvents SquareRootButton As System.Windows.Forms.Label
     Public WithEvents PowerButton As System.Windows.Forms.Label
 
@@ -48,8 +48,8 @@ Partial Class Calc
         Me.Digit8Button = New System.Windows.Forms.Label
         Me.Digit9Button = New System.Windows.Forms.Label
         Me.MultiplyButton = New System.Windows.Forms.Label
-        Me.DEC = New System.Windows.Forms.Label
-        Me.INC = New System.Windows.Forms.Label
+        Me.MinusButton = New System.Windows.Forms.Label
+        Me.PlusButton = New System.Windows.Forms.Label
         Me.EqualsButton = New System.Windows.Forms.Label
         Me.SignButton = New System.Windows.Forms.Label
         Me.DecimalButton = New System.Windows.Forms.Label
@@ -57,7 +57,7 @@ Partial Class Calc
         Me.Digit1Button = New System.Windows.Forms.Label
         Me.Digit4Button = New System.Windows.Forms.Label
         Me.Digit7Button = New System.Windows.Forms.Label
-        Me.DIV = New System.Windows.Forms.Label
+        Me.DivideButton = New System.Windows.Forms.Label
         Me.SquareRootButton = New System.Windows.Forms.Label
         Me.PowerButton = New System.Windows.Forms.Label
         Me.SuspendLayout()
@@ -140,23 +140,23 @@ Partial Class Calc
         Me.MultiplyButton.Size = New System.Drawing.Size(36, 30)
         Me.MultiplyButton.TabIndex = 7
         '
-        'DEC
+        'MinusButton
         '
-        Me.DEC.BackColor = System.Drawing.Color.Transparent
-        Me.DEC.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.DEC.Location = New System.Drawing.Point(126, 74)
-        Me.DEC.Name = "DEC"
-        Me.DEC.Size = New System.Drawing.Size(36, 30)
-        Me.DEC.TabIndex = 8
+        Me.MinusButton.BackColor = System.Drawing.Color.Transparent
+        Me.MinusButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.MinusButton.Location = New System.Drawing.Point(126, 74)
+        Me.MinusButton.Name = "DEC"
+        Me.MinusButton.Size = New System.Drawing.Size(36, 30)
+        Me.MinusButton.TabIndex = 8
         '
-        'INC
+        'PlusButton
         '
-        Me.INC.BackColor = System.Drawing.Color.Transparent
-        Me.INC.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.INC.Location = New System.Drawing.Point(126, 104)
-        Me.INC.Name = "INC"
-        Me.INC.Size = New System.Drawing.Size(36, 30)
-        Me.INC.TabIndex = 9
+        Me.PlusButton.BackColor = System.Drawing.Color.Transparent
+        Me.PlusButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.PlusButton.Location = New System.Drawing.Point(126, 104)
+        Me.PlusButton.Name = "INC"
+        Me.PlusButton.Size = New System.Drawing.Size(36, 30)
+        Me.PlusButton.TabIndex = 9
         '
         'EqualsButton
         '
@@ -226,14 +226,14 @@ Partial Class Calc
         Me.Digit7Button.TabIndex = 16
         Me.Digit7Button.Tag = "7"
         '
-        'DIV
+        'DivideButton
         '
-        Me.DIV.BackColor = System.Drawing.Color.Transparent
-        Me.DIV.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.DIV.Location = New System.Drawing.Point(126, 6)
-        Me.DIV.Name = "DIV"
-        Me.DIV.Size = New System.Drawing.Size(36, 30)
-        Me.DIV.TabIndex = 17
+        Me.DivideButton.BackColor = System.Drawing.Color.Transparent
+        Me.DivideButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DivideButton.Location = New System.Drawing.Point(126, 6)
+        Me.DivideButton.Name = "DIV"
+        Me.DivideButton.Size = New System.Drawing.Size(36, 30)
+        Me.DivideButton.TabIndex = 17
         '
         'SquareRootButton
         '
@@ -260,7 +260,7 @@ Partial Class Calc
         Me.ClientSize = New System.Drawing.Size(162, 168)
         Me.Controls.Add(Me.PowerButton)
         Me.Controls.Add(Me.SquareRootButton)
-        Me.Controls.Add(Me.DIV)
+        Me.Controls.Add(Me.DivideButton)
         Me.Controls.Add(Me.Digit7Button)
         Me.Controls.Add(Me.Digit4Button)
         Me.Controls.Add(Me.Digit1Button)
@@ -268,8 +268,8 @@ Partial Class Calc
         Me.Controls.Add(Me.DecimalButton)
         Me.Controls.Add(Me.SignButton)
         Me.Controls.Add(Me.EqualsButton)
-        Me.Controls.Add(Me.INC)
-        Me.Controls.Add(Me.DEC)
+        Me.Controls.Add(Me.PlusButton)
+        Me.Controls.Add(Me.MinusButton)
         Me.Controls.Add(Me.MultiplyButton)
         Me.Controls.Add(Me.Digit9Button)
         Me.Controls.Add(Me.Digit8Button)

@@ -74,7 +74,7 @@ Public Class Calc
         lg.List.Items.Add("=" & v)
         counter += 1
     End Sub
-    Private Sub Delenie(ByVal sender As Object, ByVal e As System.EventArgs) Handles DIV.Click
+    Private Sub Delenie(ByVal sender As Object, ByVal e As System.EventArgs) Handles DivideButton.Click
         KeyClick()
         If lg.List.Items.Count > 1 Then
             Vypocet()
@@ -98,7 +98,7 @@ Public Class Calc
         lg.List.Items.Add("×")
         counter += 1
     End Sub
-    Private Sub Minus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DEC.Click
+    Private Sub Minus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinusButton.Click
         KeyClick()
         If lg.List.Items.Count > 1 Then
             Vypocet()
@@ -110,7 +110,7 @@ Public Class Calc
         lg.List.Items.Add("-")
         counter += 1
     End Sub
-    Private Sub Plus(ByVal sender As Object, ByVal e As System.EventArgs) Handles INC.Click
+    Private Sub Plus(ByVal sender As Object, ByVal e As System.EventArgs) Handles PlusButton.Click
         KeyClick()
         If lg.List.Items.Count > 1 Then
             Vypocet()

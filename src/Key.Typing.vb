@@ -150,8 +150,8 @@ Err_Handler:
         If _textForm.WindowState <> FormWindowState.Minimized Then Me.Show()
 
         ' A list that can't take focus is hidden; asking leaves the focus where it is.
-        If _textForm.lstFiles1.CanFocus = False Then _textForm.lstFiles1.Visible = False
-        If _textForm.lstFiles2.CanFocus = False Then _textForm.lstFiles2.Visible = False
+        If _textForm.FontFamilyList.CanFocus = False Then _textForm.FontFamilyList.Visible = False
+        If _textForm.FontSizeList.CanFocus = False Then _textForm.FontSizeList.Visible = False
 
         If Rich Then _textForm.Text = RTFfileName Else _textForm.Text = TXTfileName
     End Sub
@@ -215,8 +215,8 @@ Err_Handler:
 
         Call _textForm.ToUndo()
 
-        _textForm.lstFiles1.Visible = False
-        _textForm.lstFiles2.Visible = False
+        _textForm.FontFamilyList.Visible = False
+        _textForm.FontSizeList.Visible = False
 
         ' A right-button press on a letter key sets Wstatus, so the click that follows it inserts
         ' nothing and only clears the flag. ToUndo has already run by this point.

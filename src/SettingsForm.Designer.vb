@@ -26,7 +26,7 @@ Partial Class SettingsForm
     Friend WithEvents PreviewLabel As System.Windows.Forms.Label
     Friend WithEvents MonthFormatBox As System.Windows.Forms.ComboBox
     Friend WithEvents HourFormatBox As System.Windows.Forms.ComboBox
-    Friend WithEvents MIN As System.Windows.Forms.ComboBox
+    Friend WithEvents MinuteFormatBox As System.Windows.Forms.ComboBox
     Friend WithEvents TimeSeparatorBox As System.Windows.Forms.ComboBox
     Friend WithEvents DayFormatBox As System.Windows.Forms.ComboBox
     Friend WithEvents KeyboardLayoutGroup As System.Windows.Forms.GroupBox
@@ -69,7 +69,7 @@ Partial Class SettingsForm
         Me.MonthFormatBox = New System.Windows.Forms.ComboBox()
         Me.HourFormatBox = New System.Windows.Forms.ComboBox()
         Me.YearFormatBox = New System.Windows.Forms.ComboBox()
-        Me.MIN = New System.Windows.Forms.ComboBox()
+        Me.MinuteFormatBox = New System.Windows.Forms.ComboBox()
         Me.TimeSeparatorBox = New System.Windows.Forms.ComboBox()
         Me.DayFormatBox = New System.Windows.Forms.ComboBox()
         Me.KeyboardLayoutGroup = New System.Windows.Forms.GroupBox()
@@ -147,7 +147,7 @@ Partial Class SettingsForm
         Me.DateFormatGroup.Controls.Add(Me.MonthFormatBox)
         Me.DateFormatGroup.Controls.Add(Me.HourFormatBox)
         Me.DateFormatGroup.Controls.Add(Me.YearFormatBox)
-        Me.DateFormatGroup.Controls.Add(Me.MIN)
+        Me.DateFormatGroup.Controls.Add(Me.MinuteFormatBox)
         Me.DateFormatGroup.Controls.Add(Me.TimeSeparatorBox)
         Me.DateFormatGroup.Controls.Add(Me.DayFormatBox)
         Me.DateFormatGroup.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -225,14 +225,14 @@ Partial Class SettingsForm
         Me.YearFormatBox.Size = New System.Drawing.Size(72, 24)
         Me.YearFormatBox.TabIndex = 3
         '
-        'MIN
+        'MinuteFormatBox
         '
-        Me.MIN.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.MIN.Items.AddRange(New Object() {"", "H", "HH", "m", "mm", "s", "ss"})
-        Me.MIN.Location = New System.Drawing.Point(90, 70)
-        Me.MIN.Name = "MIN"
-        Me.MIN.Size = New System.Drawing.Size(72, 24)
-        Me.MIN.TabIndex = 5
+        Me.MinuteFormatBox.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MinuteFormatBox.Items.AddRange(New Object() {"", "H", "HH", "m", "mm", "s", "ss"})
+        Me.MinuteFormatBox.Location = New System.Drawing.Point(90, 70)
+        Me.MinuteFormatBox.Name = "MIN"
+        Me.MinuteFormatBox.Size = New System.Drawing.Size(72, 24)
+        Me.MinuteFormatBox.TabIndex = 5
         '
         'TimeSeparatorBox
         '

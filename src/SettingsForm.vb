@@ -118,9 +118,9 @@ Public Class SettingsForm
         Call RegRead()
     End Sub
 
-    Private Sub MIN_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MIN.SelectedIndexChanged
+    Private Sub MinuteFormatBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinuteFormatBox.SelectedIndexChanged
         Call Reg_work()
-        Dim sReg As String = Me.MIN.Text
+        Dim sReg As String = Me.MinuteFormatBox.Text
         WSHShell.RegWrite("HKEY_CURRENT_USER\Software\JalmeVex\MousePad\tim2", sReg)
         Call RegRead()
     End Sub
@@ -322,7 +322,7 @@ Public Class SettingsForm
         Me.HourFormatBox.Text = sReg
         sReg = WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\tim2")
         sM = sReg
-        Me.MIN.Text = sReg
+        Me.MinuteFormatBox.Text = sReg
         sReg = WSHShell.RegRead("HKCU\Software\JalmeVex\MousePad\tim3")
         sR = sReg
         Me.SecondFormatBox.Text = sReg

@@ -26,8 +26,8 @@ Partial Class TXForm
     Friend WithEvents StrikeoutButton As System.Windows.Forms.PictureBox
     Friend WithEvents UnderlineButton As System.Windows.Forms.PictureBox
     Friend WithEvents ItalicButton As System.Windows.Forms.PictureBox
-    Friend WithEvents _FORE As System.Windows.Forms.PictureBox
-    Friend WithEvents _BACK As System.Windows.Forms.PictureBox
+    Friend WithEvents ForeColorSample As System.Windows.Forms.PictureBox
+    Friend WithEvents BackColorSample As System.Windows.Forms.PictureBox
     Friend WithEvents TriedZaButton As System.Windows.Forms.PictureBox
     Friend WithEvents TriedAzButton As System.Windows.Forms.PictureBox
     Friend WithEvents SelectAllButton As System.Windows.Forms.PictureBox
@@ -38,7 +38,7 @@ Partial Class TXForm
     Friend WithEvents ToLowerButton As System.Windows.Forms.PictureBox
     Friend WithEvents WrapButton As System.Windows.Forms.PictureBox
     Friend WithEvents LineNumbersButton As System.Windows.Forms.PictureBox
-    Friend WithEvents _TIPS As System.Windows.Forms.Label
+    Friend WithEvents TipLabel As System.Windows.Forms.Label
     Friend WithEvents ToRtfButton As System.Windows.Forms.PictureBox
     Friend WithEvents ToTxtButton As System.Windows.Forms.PictureBox
     Friend WithEvents TxtRtfSwapButton As System.Windows.Forms.PictureBox
@@ -48,11 +48,11 @@ Partial Class TXForm
     Friend WithEvents EndButton As System.Windows.Forms.Button
     Friend WithEvents DefaultStyleButton As System.Windows.Forms.Button
     Friend WithEvents Velkost As System.Windows.Forms.ComboBox
-    Friend WithEvents lstFiles1 As System.Windows.Forms.ListBox
-    Friend WithEvents lstFiles As System.Windows.Forms.ComboBox
+    Friend WithEvents FontFamilyList As System.Windows.Forms.ListBox
+    Friend WithEvents FontFamilyBox As System.Windows.Forms.ComboBox
     Friend WithEvents DiacriticsButton As System.Windows.Forms.PictureBox
     Friend WithEvents Farba As System.Windows.Forms.ColorDialog
-    Friend WithEvents lstFiles2 As System.Windows.Forms.ListBox
+    Friend WithEvents FontSizeList As System.Windows.Forms.ListBox
     Friend WithEvents Tab2 As System.Windows.Forms.TabPage
     Friend WithEvents RtfBox As System.Windows.Forms.RichTextBox
     Friend WithEvents AccentLetters As System.Windows.Forms.ListBox
@@ -81,8 +81,8 @@ Partial Class TXForm
         Me.StrikeoutButton = New System.Windows.Forms.PictureBox
         Me.UnderlineButton = New System.Windows.Forms.PictureBox
         Me.ItalicButton = New System.Windows.Forms.PictureBox
-        Me._FORE = New System.Windows.Forms.PictureBox
-        Me._BACK = New System.Windows.Forms.PictureBox
+        Me.ForeColorSample = New System.Windows.Forms.PictureBox
+        Me.BackColorSample = New System.Windows.Forms.PictureBox
         Me.InvertCaseButton = New System.Windows.Forms.PictureBox
         Me.TriedZaButton = New System.Windows.Forms.PictureBox
         Me.TriedAzButton = New System.Windows.Forms.PictureBox
@@ -93,21 +93,21 @@ Partial Class TXForm
         Me.ToUpperButton = New System.Windows.Forms.PictureBox
         Me.WrapButton = New System.Windows.Forms.PictureBox
         Me.LineNumbersButton = New System.Windows.Forms.PictureBox
-        Me._TIPS = New System.Windows.Forms.Label
+        Me.TipLabel = New System.Windows.Forms.Label
         Me.ToRtfButton = New System.Windows.Forms.PictureBox
         Me.ToTxtButton = New System.Windows.Forms.PictureBox
         Me.TxtRtfSwapButton = New System.Windows.Forms.PictureBox
-        Me.lstFiles1 = New System.Windows.Forms.ListBox
+        Me.FontFamilyList = New System.Windows.Forms.ListBox
         Me.Lista1 = New System.Windows.Forms.PictureBox
         Me.Lista2 = New System.Windows.Forms.PictureBox
         Me.HomeButton = New System.Windows.Forms.Button
         Me.EndButton = New System.Windows.Forms.Button
         Me.DefaultStyleButton = New System.Windows.Forms.Button
-        Me.lstFiles = New System.Windows.Forms.ComboBox
+        Me.FontFamilyBox = New System.Windows.Forms.ComboBox
         Me.Velkost = New System.Windows.Forms.ComboBox
         Me.DiacriticsButton = New System.Windows.Forms.PictureBox
         Me.Farba = New System.Windows.Forms.ColorDialog
-        Me.lstFiles2 = New System.Windows.Forms.ListBox
+        Me.FontSizeList = New System.Windows.Forms.ListBox
         Me.CursorTimer = New System.Windows.Forms.Timer(Me.components)
         Me.Tab2 = New System.Windows.Forms.TabPage
         Me.RtfBox = New System.Windows.Forms.RichTextBox
@@ -133,8 +133,8 @@ Partial Class TXForm
         CType(Me.StrikeoutButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UnderlineButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ItalicButton, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me._FORE, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me._BACK, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ForeColorSample, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BackColorSample, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.InvertCaseButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TriedZaButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TriedAzButton, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -238,25 +238,25 @@ Partial Class TXForm
         Me.ItalicButton.TabIndex = 17
         Me.ItalicButton.TabStop = False
         '
-        '_FORE
+        'ForeColorSample
         '
-        Me._FORE.BackColor = System.Drawing.Color.Black
-        Me._FORE.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me._FORE.Location = New System.Drawing.Point(401, 18)
-        Me._FORE.Name = "_FORE"
-        Me._FORE.Size = New System.Drawing.Size(18, 6)
-        Me._FORE.TabIndex = 18
-        Me._FORE.TabStop = False
+        Me.ForeColorSample.BackColor = System.Drawing.Color.Black
+        Me.ForeColorSample.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.ForeColorSample.Location = New System.Drawing.Point(401, 18)
+        Me.ForeColorSample.Name = "_FORE"
+        Me.ForeColorSample.Size = New System.Drawing.Size(18, 6)
+        Me.ForeColorSample.TabIndex = 18
+        Me.ForeColorSample.TabStop = False
         '
-        '_BACK
+        'BackColorSample
         '
-        Me._BACK.BackColor = System.Drawing.Color.White
-        Me._BACK.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me._BACK.Location = New System.Drawing.Point(425, 17)
-        Me._BACK.Name = "_BACK"
-        Me._BACK.Size = New System.Drawing.Size(18, 6)
-        Me._BACK.TabIndex = 19
-        Me._BACK.TabStop = False
+        Me.BackColorSample.BackColor = System.Drawing.Color.White
+        Me.BackColorSample.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BackColorSample.Location = New System.Drawing.Point(425, 17)
+        Me.BackColorSample.Name = "_BACK"
+        Me.BackColorSample.Size = New System.Drawing.Size(18, 6)
+        Me.BackColorSample.TabIndex = 19
+        Me.BackColorSample.TabStop = False
         '
         'InvertCaseButton
         '
@@ -348,16 +348,16 @@ Partial Class TXForm
         Me.LineNumbersButton.TabIndex = 31
         Me.LineNumbersButton.TabStop = False
         '
-        '_TIPS
+        'TipLabel
         '
-        Me._TIPS.BackColor = System.Drawing.Color.White
-        Me._TIPS.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me._TIPS.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me._TIPS.Location = New System.Drawing.Point(4, 28)
-        Me._TIPS.Name = "_TIPS"
-        Me._TIPS.Size = New System.Drawing.Size(222, 18)
-        Me._TIPS.TabIndex = 32
-        Me._TIPS.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.TipLabel.BackColor = System.Drawing.Color.White
+        Me.TipLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TipLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.TipLabel.Location = New System.Drawing.Point(4, 28)
+        Me.TipLabel.Name = "_TIPS"
+        Me.TipLabel.Size = New System.Drawing.Size(222, 18)
+        Me.TipLabel.TabIndex = 32
+        Me.TipLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'ToRtfButton
         '
@@ -389,16 +389,16 @@ Partial Class TXForm
         Me.TxtRtfSwapButton.TabIndex = 35
         Me.TxtRtfSwapButton.TabStop = False
         '
-        'lstFiles1
+        'FontFamilyList
         '
-        Me.lstFiles1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lstFiles1.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.lstFiles1.ItemHeight = 18
-        Me.lstFiles1.Location = New System.Drawing.Point(26, 24)
-        Me.lstFiles1.Name = "lstFiles1"
-        Me.lstFiles1.Size = New System.Drawing.Size(150, 236)
-        Me.lstFiles1.TabIndex = 41
-        Me.lstFiles1.Visible = False
+        Me.FontFamilyList.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FontFamilyList.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.FontFamilyList.ItemHeight = 18
+        Me.FontFamilyList.Location = New System.Drawing.Point(26, 24)
+        Me.FontFamilyList.Name = "lstFiles1"
+        Me.FontFamilyList.Size = New System.Drawing.Size(150, 236)
+        Me.FontFamilyList.TabIndex = 41
+        Me.FontFamilyList.Visible = False
         '
         'Lista1
         '
@@ -452,14 +452,14 @@ Partial Class TXForm
         Me.DefaultStyleButton.TabIndex = 51
         Me.DefaultStyleButton.Text = "u"
         '
-        'lstFiles
+        'FontFamilyBox
         '
-        Me.lstFiles.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.lstFiles.ItemHeight = 16
-        Me.lstFiles.Location = New System.Drawing.Point(26, 2)
-        Me.lstFiles.Name = "lstFiles"
-        Me.lstFiles.Size = New System.Drawing.Size(150, 24)
-        Me.lstFiles.TabIndex = 52
+        Me.FontFamilyBox.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.FontFamilyBox.ItemHeight = 16
+        Me.FontFamilyBox.Location = New System.Drawing.Point(26, 2)
+        Me.FontFamilyBox.Name = "lstFiles"
+        Me.FontFamilyBox.Size = New System.Drawing.Size(150, 24)
+        Me.FontFamilyBox.TabIndex = 52
         '
         'Velkost
         '
@@ -482,17 +482,17 @@ Partial Class TXForm
         '
         Me.Farba.AnyColor = True
         '
-        'lstFiles2
+        'FontSizeList
         '
-        Me.lstFiles2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lstFiles2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.lstFiles2.ItemHeight = 16
-        Me.lstFiles2.Items.AddRange(New Object() {"8", "9", "10", "11", "12", "14", "16", "18", "20", "22", "24", "26", "28", "36", "48", "72"})
-        Me.lstFiles2.Location = New System.Drawing.Point(176, 26)
-        Me.lstFiles2.Name = "lstFiles2"
-        Me.lstFiles2.Size = New System.Drawing.Size(50, 226)
-        Me.lstFiles2.TabIndex = 56
-        Me.lstFiles2.Visible = False
+        Me.FontSizeList.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FontSizeList.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.FontSizeList.ItemHeight = 16
+        Me.FontSizeList.Items.AddRange(New Object() {"8", "9", "10", "11", "12", "14", "16", "18", "20", "22", "24", "26", "28", "36", "48", "72"})
+        Me.FontSizeList.Location = New System.Drawing.Point(176, 26)
+        Me.FontSizeList.Name = "lstFiles2"
+        Me.FontSizeList.Size = New System.Drawing.Size(50, 226)
+        Me.FontSizeList.TabIndex = 56
+        Me.FontSizeList.Visible = False
         '
         'CursorTimer
         '
@@ -683,9 +683,9 @@ Partial Class TXForm
         Me.Controls.Add(Me.SubjectBox)
         Me.Controls.Add(Me.ToBox)
         Me.Controls.Add(Me.BackgroundPicture)
-        Me.Controls.Add(Me.lstFiles2)
-        Me.Controls.Add(Me.lstFiles1)
-        Me.Controls.Add(Me.lstFiles)
+        Me.Controls.Add(Me.FontSizeList)
+        Me.Controls.Add(Me.FontFamilyList)
+        Me.Controls.Add(Me.FontFamilyBox)
         Me.Controls.Add(Me.DiacriticsButton)
         Me.Controls.Add(Me.DefaultStyleButton)
         Me.Controls.Add(Me.EndButton)
@@ -693,7 +693,7 @@ Partial Class TXForm
         Me.Controls.Add(Me.TxtRtfSwapButton)
         Me.Controls.Add(Me.ToTxtButton)
         Me.Controls.Add(Me.ToRtfButton)
-        Me.Controls.Add(Me._TIPS)
+        Me.Controls.Add(Me.TipLabel)
         Me.Controls.Add(Me.LineNumbersButton)
         Me.Controls.Add(Me.WrapButton)
         Me.Controls.Add(Me.ToUpperButton)
@@ -704,8 +704,8 @@ Partial Class TXForm
         Me.Controls.Add(Me.TriedAzButton)
         Me.Controls.Add(Me.TriedZaButton)
         Me.Controls.Add(Me.InvertCaseButton)
-        Me.Controls.Add(Me._BACK)
-        Me.Controls.Add(Me._FORE)
+        Me.Controls.Add(Me.BackColorSample)
+        Me.Controls.Add(Me.ForeColorSample)
         Me.Controls.Add(Me.ItalicButton)
         Me.Controls.Add(Me.UnderlineButton)
         Me.Controls.Add(Me.StrikeoutButton)
@@ -735,8 +735,8 @@ Partial Class TXForm
         CType(Me.StrikeoutButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.UnderlineButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ItalicButton, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me._FORE, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me._BACK, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ForeColorSample, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BackColorSample, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.InvertCaseButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TriedZaButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TriedAzButton, System.ComponentModel.ISupportInitialize).EndInit()

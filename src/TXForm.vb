@@ -24,7 +24,7 @@ Public Class TXForm
         DefaultStyleButton.Focus()
         DefaultSada(sender, e)
         ZmenaSady()
-        oldSada = lstFiles.Text
+        oldSada = FontFamilyBox.Text
         oldSize = Velkost.Text
     End Sub
 
@@ -57,8 +57,8 @@ Public Class TXForm
     ''' </summary>
     Private Sub HideFonts(ByVal sender As Object, ByVal e As System.EventArgs) Handles RtfBox.Click
         If sender.name = "RTF" Then Rich = True Else Rich = False
-        lstFiles1.Visible = False
-        lstFiles2.Visible = False
+        FontFamilyList.Visible = False
+        FontSizeList.Visible = False
         Dstatus = False
         ToFocus()
     End Sub
@@ -75,7 +75,7 @@ Public Class TXForm
         ' and "B0" gives 0. Every handled control's designer Name must stay a letter followed
         ' by a number, or CInt throws.
         Dim cislo As String = Mid(sender.name, 2)
-        _TIPS.Text = ButtonTips(CInt(cislo))
+        TipLabel.Text = ButtonTips(CInt(cislo))
     End Sub
 
     Private Sub Buttons_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DefaultStyleButton.MouseLeave, _
@@ -86,7 +86,7 @@ Public Class TXForm
             InvertCaseButton.MouseLeave, LineNumbersButton.MouseLeave, WrapButton.MouseLeave, ToRtfButton.MouseLeave, _
             ToTxtButton.MouseLeave, TxtRtfSwapButton.MouseLeave, HomeButton.MouseLeave, EndButton.MouseLeave, _
             DiacriticsButton.MouseLeave
-        _TIPS.Text = ""
+        TipLabel.Text = ""
     End Sub
 
     ''' <summary>
@@ -95,16 +95,16 @@ Public Class TXForm
     ''' </summary>
     Public Sub AktivaciaRTF(ByVal sender As Object, ByVal e As System.EventArgs) Handles CursorTimer.Tick
         If Not Rich Then Exit Sub
-        If lstFiles1.Visible Then Exit Sub
-        If lstFiles2.Visible Then Exit Sub
+        If FontFamilyList.Visible Then Exit Sub
+        If FontSizeList.Visible Then Exit Sub
         ' SelectionFont is Nothing when the selection mixes fonts. The error then jumps to
         ' iny, which leaves the family and size boxes unchanged and still updates colors and
         ' alignment.
         On Error GoTo iny
-        lstFiles.Text = RtfBox.SelectionFont.Name
+        FontFamilyBox.Text = RtfBox.SelectionFont.Name
         Velkost.Text = RtfBox.SelectionFont.Size
-iny:        _FORE.BackColor = RtfBox.SelectionColor
-        _BACK.BackColor = RtfBox.SelectionBackColor
+iny:        ForeColorSample.BackColor = RtfBox.SelectionColor
+        BackColorSample.BackColor = RtfBox.SelectionBackColor
         If RtfBox.SelectionAlignment = HorizontalAlignment.Left Then AlignLeftButton.BorderStyle = BorderStyle.FixedSingle Else AlignLeftButton.BorderStyle = BorderStyle.None
         If RtfBox.SelectionAlignment = HorizontalAlignment.Center Then AlignCenterButton.BorderStyle = BorderStyle.FixedSingle Else AlignCenterButton.BorderStyle = BorderStyle.None
         If RtfBox.SelectionAlignment = HorizontalAlignment.Right Then AlignRightButton.BorderStyle = BorderStyle.FixedSingle Else AlignRightButton.BorderStyle = BorderStyle.None
@@ -116,7 +116,7 @@ iny:        _FORE.BackColor = RtfBox.SelectionColor
         If Farba.ShowDialog() <> DialogResult.OK Then Exit Sub
         If (RtfBox.SelectedText <> "") Or Rich = False Then ToUndo()
         RtfBox.SelectionColor = Farba.Color
-        _FORE.BackColor = Farba.Color
+        ForeColorSample.BackColor = Farba.Color
         ToRedo()
     End Sub
 
@@ -124,7 +124,7 @@ iny:        _FORE.BackColor = RtfBox.SelectionColor
         If Farba.ShowDialog() <> DialogResult.OK Then Exit Sub
         If (RtfBox.SelectedText <> "") Or (Rich = False) Then ToUndo()
         RtfBox.SelectionBackColor = Farba.Color
-        _BACK.BackColor = Farba.Color
+        BackColorSample.BackColor = Farba.Color
         ToRedo()
     End Sub
 
@@ -178,7 +178,7 @@ end1:
         ToUndo()
         Dim b As Short
         Reg_work()
-        lstFiles.Text = WSHShell.regread("HKCU\Software\JalmeVex\MousePad\fnt")
+        FontFamilyBox.Text = WSHShell.regread("HKCU\Software\JalmeVex\MousePad\fnt")
         Velkost.Text = WSHShell.regread("HKCU\Software\JalmeVex\MousePad\siz")
         b = Int(Velkost.Text)
 
@@ -186,14 +186,14 @@ end1:
         ItalicButton.BorderStyle = BorderStyle.None
         UnderlineButton.BorderStyle = BorderStyle.None
         StrikeoutButton.BorderStyle = BorderStyle.None
-        If Not Rich Then TXT.Font = New Font(lstFiles.Text, b, FontStyle.Regular)
-        If Rich Then RtfBox.SelectionFont = New Font(lstFiles.Text, b, FontStyle.Regular)
+        If Not Rich Then TXT.Font = New Font(FontFamilyBox.Text, b, FontStyle.Regular)
+        If Rich Then RtfBox.SelectionFont = New Font(FontFamilyBox.Text, b, FontStyle.Regular)
         ToRedo()
         ToFocus()
     End Sub
 
     ''' <summary>
-    ''' Applies the family in lstFiles and the size in Velkost, which falls back to "12" when
+    ''' Applies the family in FontFamilyBox and the size in Velkost, which falls back to "12" when
     ''' empty.
     ''' </summary>
     Public Sub ZmenaSady()
@@ -208,22 +208,22 @@ end1:
         ' then Italic. If Italic also fails, zle ends the sub.
         If Not Rich Then
             On Error GoTo iny
-            TXT.Font = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Regular)
+            TXT.Font = New Font(FontFamilyBox.Text, CType(velky, Single), FontStyle.Regular)
             If b <> 1 Then ToRedo() : Exit Sub
             On Error GoTo chyba
-            TXT.Font = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Bold)
+            TXT.Font = New Font(FontFamilyBox.Text, CType(velky, Single), FontStyle.Bold)
             If b <> 2 Then ToRedo() : Exit Sub
             On Error GoTo zle
-            TXT.Font = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Italic)
+            TXT.Font = New Font(FontFamilyBox.Text, CType(velky, Single), FontStyle.Italic)
         Else
             On Error GoTo iny
-            RtfBox.SelectionFont = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Regular)
+            RtfBox.SelectionFont = New Font(FontFamilyBox.Text, CType(velky, Single), FontStyle.Regular)
             If b <> 1 Then ToRedo() : Exit Sub
             On Error GoTo chyba
-            RtfBox.SelectionFont = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Bold)
+            RtfBox.SelectionFont = New Font(FontFamilyBox.Text, CType(velky, Single), FontStyle.Bold)
             If b <> 2 Then ToRedo() : Exit Sub
             On Error GoTo zle
-            RtfBox.SelectionFont = New Font(lstFiles.Text, CType(velky, Single), FontStyle.Italic)
+            RtfBox.SelectionFont = New Font(FontFamilyBox.Text, CType(velky, Single), FontStyle.Italic)
         End If
         ToRedo()
         Exit Sub
@@ -321,20 +321,20 @@ end1:
 #Region "Udalosti B7"
     Public Sub ListFontFamilies()
         ' Owner drawing lets each family name be drawn in its own face.
-        lstFiles1.DrawMode = DrawMode.OwnerDrawFixed
+        FontFamilyList.DrawMode = DrawMode.OwnerDrawFixed
         Dim Rodina As FontFamily
-        lstFiles1.Items.Clear()
+        FontFamilyList.Items.Clear()
         For Each Rodina In FontFamily.Families
-            lstFiles1.Items.Add(Rodina.Name)
+            FontFamilyList.Items.Add(Rodina.Name)
         Next
     End Sub
 
     ''' <summary>
     ''' Draws one family name in that family at 12 points, using GetFont's fallbacks.
     ''' </summary>
-    Private Sub lstFiles_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles lstFiles1.DrawItem
+    Private Sub FontFamilyList_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles FontFamilyList.DrawItem
         Dim ret As Drawing.Font
-        Dim str As Object = lstFiles1.Items(e.Index)
+        Dim str As Object = FontFamilyList.Items(e.Index)
         ret = GetFont(str)
 
         Dim br As New SolidBrush(e.ForeColor)
@@ -371,7 +371,7 @@ end1:
 
 err0:       errIndex = 1 : Resume Next
 err1:       errIndex = 2 : Resume Next
-err2:       ret = CType(lstFiles1.Font.Clone(), Font)
+err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
 
         Return ret
 
@@ -381,34 +381,34 @@ err2:       ret = CType(lstFiles1.Font.Clone(), Font)
     ''' Clicking the family box toggles its list and hides the size list, so only one dropdown
     ''' is open at a time.
     ''' </summary>
-    Private Sub lstFiles_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstFiles.SelectedIndexChanged, lstFiles.Click
-        lstFiles2.Visible = False
-        lstFiles1.Visible = Not (lstFiles1.Visible)
+    Private Sub FontFamilyBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FontFamilyBox.SelectedIndexChanged, FontFamilyBox.Click
+        FontSizeList.Visible = False
+        FontFamilyList.Visible = Not (FontFamilyList.Visible)
         ToFocus()
     End Sub
 
     ''' <summary>
-    ''' A choice in the family list is copied into lstFiles and applied at once through
+    ''' A choice in the family list is copied into FontFamilyBox and applied at once through
     ''' ZmenaSady.
     ''' </summary>
-    Private Sub VelkostFontu(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstFiles1.SelectedIndexChanged
-        lstFiles.Text = lstFiles1.SelectedItem
+    Private Sub FontFamilyList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FontFamilyList.SelectedIndexChanged
+        FontFamilyBox.Text = FontFamilyList.SelectedItem
         ZmenaSady()
-        lstFiles1.Visible = False
+        FontFamilyList.Visible = False
         ToFocus()
     End Sub
 #End Region
 #Region "Udalosti B8"
-    Private Sub lstFiles2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstFiles2.SelectedIndexChanged
-        Velkost.Text = lstFiles2.SelectedItem
+    Private Sub FontSizeList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FontSizeList.SelectedIndexChanged
+        Velkost.Text = FontSizeList.SelectedItem
         ZmenaVelkosti()
-        lstFiles2.Visible = False
+        FontSizeList.Visible = False
         ToFocus()
     End Sub
 
     Private Sub Velkost_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Velkost.SelectedIndexChanged, Velkost.Click
-        lstFiles1.Visible = False
-        lstFiles2.Visible = Not lstFiles2.Visible
+        FontFamilyList.Visible = False
+        FontSizeList.Visible = Not FontSizeList.Visible
         ToFocus()
     End Sub
 
@@ -422,10 +422,10 @@ err2:       ret = CType(lstFiles1.Font.Clone(), Font)
         If velky = "" Then velky = 12
         If Not Rich Then
             ToUndo()
-            TXT.Font = New Font(lstFiles.Text, CType(velky, Single))
+            TXT.Font = New Font(FontFamilyBox.Text, CType(velky, Single))
         Else
             If Not RtfBox.SelectedText = "" Then ToUndo()
-            RtfBox.SelectionFont = New Font(lstFiles.Text, CType(velky, Single))
+            RtfBox.SelectionFont = New Font(FontFamilyBox.Text, CType(velky, Single))
         End If
         ToRedo()
     End Sub
@@ -726,8 +726,8 @@ err2:       ret = CType(lstFiles1.Font.Clone(), Font)
             AlignLeftButton.BorderStyle = BorderStyle.None
             AlignCenterButton.BorderStyle = BorderStyle.None
             AlignRightButton.BorderStyle = BorderStyle.None
-            _FORE.BackColor = Color.Black
-            _BACK.BackColor = Color.White
+            ForeColorSample.BackColor = Color.Black
+            BackColorSample.BackColor = Color.White
             If TXT.Text = "" Then Prva = True
             If IsWrapped Then
                 WrapButton.BorderStyle = BorderStyle.FixedSingle
@@ -735,7 +735,7 @@ err2:       ret = CType(lstFiles1.Font.Clone(), Font)
             Else
                 WrapButton.BorderStyle = BorderStyle.None
                 TXT.WordWrap = False
-                lstFiles.Text = oldSada
+                FontFamilyBox.Text = oldSada
                 Velkost.Text = oldSize
                 ZmenaSady()
                 If IsBold Then BoldButton.BorderStyle = BorderStyle.FixedSingle Else BoldButton.BorderStyle = BorderStyle.None
@@ -748,7 +748,7 @@ err2:       ret = CType(lstFiles1.Font.Clone(), Font)
             Rich = True
             Dstatus = False
             Text = RTFfileName
-            oldSada = lstFiles.Text
+            oldSada = FontFamilyBox.Text
             oldSize = Velkost.Text
             If RichIsWrapped Then
                 WrapButton.BorderStyle = BorderStyle.FixedSingle

@@ -85,9 +85,9 @@ Public Class EditorTests
                    Dim k As Key = Keyboard(), tx As TXForm = Editor(), txt As TextBox = Typing("")
                    tx.TabC.SelectedIndex = 1
                    tx.RtfBox.Text = ""
-                   tx.lstFiles1.Visible = True
+                   tx.FontFamilyList.Visible = True
                    Click(tx.RtfBox)
-                   Assert.False(tx.lstFiles1.Visible)
+                   Assert.False(tx.FontFamilyList.Visible)
                    Click(k.LetterKeyA)
                    tx.TabC.SelectedIndex = 0
                    Click(k.LetterKeyB)

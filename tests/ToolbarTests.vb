@@ -8,13 +8,13 @@ Public Class ToolbarTests
                    Click(tx.BoldButton, tx.ItalicButton, tx.UnderlineButton, tx.StrikeoutButton)
                    Assert.Equal(FontStyle.Regular, txt.Font.Style)
                    Raise(tx.BoldButton, "OnMouseEnter", EventArgs.Empty)
-                   Assert.Equal(rutiny.ButtonTips(1), tx._TIPS.Text)
+                   Assert.Equal(rutiny.ButtonTips(1), tx.TipLabel.Text)
                    ' An open font list leaves the focus in the editor.
-                   Click(tx.lstFiles)
+                   Click(tx.FontFamilyBox)
                    Pump(300)
-                   Assert.True(tx.lstFiles1.Visible And txt.Focused)
-                   tx.lstFiles1.SelectedItem = "DejaVu Serif"
-                   tx.lstFiles2.SelectedItem = "20"
+                   Assert.True(tx.FontFamilyList.Visible And txt.Focused)
+                   tx.FontFamilyList.SelectedItem = "DejaVu Serif"
+                   tx.FontSizeList.SelectedItem = "20"
                    Assert.Equal({"DejaVu Serif", "20"}, {txt.Font.Name, txt.Font.Size.ToString()})
                    Click(tx.DefaultStyleButton)
                    Assert.Equal({"DejaVu Sans", "12"}, {txt.Font.Name, txt.Font.Size.ToString()})
