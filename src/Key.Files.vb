@@ -197,17 +197,14 @@ skok:
     Public Sub SavingTXT()
         TopMost = False
         Dim Ulož As System.IO.StreamWriter
-        Dim Drop As String
         ' A file name is asked for only while Tname is empty; later saves reuse it without a
         ' dialog.
         If Tname = "" Then
             SaveFileDialog1.DefaultExt = "txt"
             SaveFileDialog1.Filter = "Textové súbory(*.txt)|*.txt|HTML súbory(*.html)|*.html|HTM súbory(*.htm)|*.htm"
             SaveFileDialog1.FilterIndex = 1
-            Drop = SaveFileDialog1.ShowDialog()
-            ' DialogResult.Cancel is 2, held as text in Drop. On cancel nothing is written and
-            ' modT keeps its value.
-            If Drop = 2 Or SaveFileDialog1.FileName = "" Then
+            ' On cancel nothing is written and modT keeps its value.
+            If SaveFileDialog1.ShowDialog() = DialogResult.Cancel Or SaveFileDialog1.FileName = "" Then
                 TopMost = True
                 Exit Sub
             End If
@@ -229,13 +226,11 @@ skok:
     End Sub
 
     Public Sub SavingRTF()
-        Dim Drop As String
         TopMost = False
         If Rname = "" Then
             SaveFileDialog1.Filter = "Súbory RTF(*.rtf)|*.RTF"
             SaveFileDialog1.DefaultExt = "rtf"
-            Drop = SaveFileDialog1.ShowDialog()
-            If Drop = 2 Or SaveFileDialog1.FileName = "" Then
+            If SaveFileDialog1.ShowDialog() = DialogResult.Cancel Or SaveFileDialog1.FileName = "" Then
                 TopMost = True
                 Exit Sub
             End If
@@ -254,15 +249,13 @@ skok:
 #Region " Open "
 
     Public Sub OpenTXT()
-        Dim Drop As String
         TopMost = False
         OpenFileDialog1.DefaultExt = "TXT"
         ' Cleared so the dialog does not offer the last chosen file.
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "Textové súbory(*.txt)|*.txt|HTML súbory(*.html)|*.html|HTM súbory(*.htm)|*.htm"
         OpenFileDialog1.FilterIndex = 1
-        Drop = OpenFileDialog1.ShowDialog()
-        If Drop = "2" Then
+        If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
             TopMost = True
             Exit Sub
         End If
@@ -281,11 +274,9 @@ skok:
     End Sub
 
     Public Sub OpenRTF()
-        Dim Drop As String
         OpenFileDialog1.Filter = "Súbory RTF(*.rtf)|*.RTF"
         OpenFileDialog1.FileName = ""
-        Drop = OpenFileDialog1.ShowDialog()
-        If Drop = 2 Then
+        If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
             TopMost = True
             Exit Sub
         End If

@@ -659,12 +659,12 @@ prob1:
         ' the tip follows the letter on the key.
         If sender.tabindex = 10 Or sender.tabindex = 11 Then
             tmp = UCase(LetterKeyZ.Text)
-            If sender.tabindex = 10 And tmp = "Z" Then SBar.Panels(0).Text = ShellTexts(10)
-            If sender.tabindex = 10 And tmp = "Y" Then SBar.Panels(0).Text = ShellTexts(11)
-            If sender.tabindex = 11 And tmp = "Z" Then SBar.Panels(0).Text = ShellTexts(11)
-            If sender.tabindex = 11 And tmp = "Y" Then SBar.Panels(0).Text = ShellTexts(10)
+            If sender.tabindex = 10 And tmp = "Z" Then TipPanel.Text = ShellTexts(10)
+            If sender.tabindex = 10 And tmp = "Y" Then TipPanel.Text = ShellTexts(11)
+            If sender.tabindex = 11 And tmp = "Z" Then TipPanel.Text = ShellTexts(11)
+            If sender.tabindex = 11 And tmp = "Y" Then TipPanel.Text = ShellTexts(10)
         Else
-            SBar.Panels(0).Text = ShellTexts(sender.tabindex)
+            TipPanel.Text = ShellTexts(sender.tabindex)
             FNstatus = (sender.tabindex)
         End If
 
@@ -673,7 +673,7 @@ prob1:
     Private Sub WinCtrl_prec_popisky(ByVal sender As Object, ByVal e As System.EventArgs) Handles LetterKeyO.MouseLeave, LetterKeyP.MouseLeave, LetterKeyR.MouseLeave, LetterKeyE.MouseLeave, LetterKeyZ.MouseLeave, LetterKeyV.MouseLeave, LetterKeyC.MouseLeave, LetterKeyX.MouseLeave, LetterKeyY.MouseLeave, LetterKeyF.MouseLeave, LetterKeyS.MouseLeave, LetterKeyD.MouseLeave, LetterKeyL.MouseLeave, LetterKeyM.MouseLeave, LetterKeyN.MouseLeave, SpecialKeyLabelPP.MouseLeave, SpecialKeyLabelZZ.MouseLeave, SpecialKeyLabelRR.MouseLeave, SpecialKeyLabelEE.MouseLeave, SpecialKeyLabelLL.MouseLeave, SpecialKeyLabelFF.MouseLeave, SpecialKeyLabelDD.MouseLeave, SpecialKeyLabelSS.MouseLeave, SpecialKeyLabelNN.MouseLeave, SpecialKeyLabelVV.MouseLeave, SpecialKeyLabelCC.MouseLeave, SpecialKeyLabelXX.MouseLeave, SpecialKeyLabelYY.MouseLeave
 
         ' Clearing FNstatus to 0 marks that no key is hovered.
-        SBar.Panels(0).Text = ""
+        TipPanel.Text = ""
         FNstatus = 0
 
     End Sub
@@ -685,7 +685,7 @@ prob1:
         ' The digits after the first letter of the name are used as the index, for example "F12"
         ' gives FileMenuTexts(12).
         tmp = Mid(sender.name, 2)
-        SBar.Panels(0).Text = FileMenuTexts(CInt(tmp))
+        TipPanel.Text = FileMenuTexts(CInt(tmp))
 
     End Sub
 

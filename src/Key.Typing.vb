@@ -2,7 +2,7 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
 
     Private Sub Funkcne_prec_popisky(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsKey.MouseLeave, HelpKey.MouseLeave, PrintKey.MouseLeave, UndoKey.MouseLeave, RedoKey.MouseLeave, NewKey.MouseLeave, OpenKey.MouseLeave, SaveKey.MouseLeave, SaveAsKey.MouseLeave, CutKey.MouseLeave, CopyKey.MouseLeave, PasteKey.MouseLeave, ClipboardKey.MouseLeave, ZoomKey.MouseLeave, FunctionKeyF15.MouseLeave, KeyF16.MouseLeave, FunctionKeyF17.MouseLeave
         ' Clears the tip that hovering a function key put in panel 0.
-        SBar.Panels.Item(0).Text = ""
+        TipPanel.Text = ""
     End Sub
 
     ''' <summary>
@@ -86,28 +86,27 @@ Partial Public Class Key : Inherits System.Windows.Forms.Form
         layoutId = Int32.Parse(layoutName, System.Globalization.NumberStyles.HexNumber)
         On Error GoTo Err_Handler
         locale = New System.Globalization.CultureInfo(layoutId)
-        SBar.Panels.Item(4).Text = UCase(locale.TwoLetterISOLanguageName)
+        LayoutPanel.Text = UCase(locale.TwoLetterISOLanguageName)
         Exit Sub
 Err_Handler:
-        SBar.Panels.Item(4).Text = "N/A"
+        LayoutPanel.Text = "N/A"
         Exit Sub
     End Sub
 
     Private Sub Lock()
 
-        ' Virtual-key codes: 0x14 Caps Lock, 0x90 Num Lock, 0x91 Scroll Lock. They map to status
-        ' panels 1–3.
-        VK_KLAVES = &H14
+        ' Caps Lock, Num Lock and Scroll Lock map to status panels 1–3.
+        VK_KLAVES = Keys.CapsLock
         _lockPanel = 1
         KeySt = "CAPS"
         Call RefreshLockIndicators()
 
-        VK_KLAVES = &H90
+        VK_KLAVES = Keys.NumLock
         _lockPanel = 2
         KeySt = "NUM"
         Call RefreshLockIndicators()
 
-        VK_KLAVES = &H91
+        VK_KLAVES = Keys.Scroll
         _lockPanel = 3
         KeySt = "SCROLL"
         Call RefreshLockIndicators()
@@ -210,7 +209,6 @@ Err_Handler:
 
     Sub Napis(ByVal znak As String)
         Dim TMPznak As String = "", I As Integer, K As Integer
-        Dim keyxy As Object
 
 
         Call _textForm.ToUndo()
@@ -257,17 +255,16 @@ Err_Handler:
 
             AccentKey.Visible = False
 
-            ' In overwrite mode a Delete key (VK 0x2E) is sent first to remove the character being
+            ' In overwrite mode a Delete key is sent first to remove the character being
             ' replaced. The digraph "ch" replaces two characters, so a second Delete is sent.
             If Prepis = True Then
-                keyxy = &H2E
                 DISP.Focus()
-                keybd_event(keyxy, 0, 0, 0)
-                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                keybd_event(Keys.Delete, 0, 0, 0)
+                keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
                     DISP.Focus()
-                    keybd_event(keyxy, 0, 0, 0)
-                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                    keybd_event(Keys.Delete, 0, 0, 0)
+                    keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 End If
 
             End If
@@ -319,14 +316,13 @@ Err_Handler:
             AccentKey.Visible = False
 
             If Prepis = True Then
-                keyxy = &H2E
                 _textForm.ToBox.Focus()
-                keybd_event(keyxy, 0, 0, 0)
-                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                keybd_event(Keys.Delete, 0, 0, 0)
+                keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
                     _textForm.ToBox.Focus()
-                    keybd_event(keyxy, 0, 0, 0)
-                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                    keybd_event(Keys.Delete, 0, 0, 0)
+                    keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 End If
             End If
 
@@ -371,14 +367,13 @@ Err_Handler:
             AccentKey.Visible = False
 
             If Prepis = True Then
-                keyxy = &H2E
                 _textForm.SubjectBox.Focus()
-                keybd_event(keyxy, 0, 0, 0)
-                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                keybd_event(Keys.Delete, 0, 0, 0)
+                keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
                     _textForm.SubjectBox.Focus()
-                    keybd_event(keyxy, 0, 0, 0)
-                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                    keybd_event(Keys.Delete, 0, 0, 0)
+                    keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 End If
             End If
 
@@ -423,14 +418,13 @@ Err_Handler:
             AccentKey.Visible = False
 
             If Prepis = True Then
-                keyxy = &H2E
                 _textForm.TXT.Focus()
-                keybd_event(keyxy, 0, 0, 0)
-                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                keybd_event(Keys.Delete, 0, 0, 0)
+                keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
                     _textForm.TXT.Focus()
-                    keybd_event(keyxy, 0, 0, 0)
-                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                    keybd_event(Keys.Delete, 0, 0, 0)
+                    keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 End If
             End If
 
@@ -475,14 +469,13 @@ Err_Handler:
             AccentKey.Visible = False
 
             If Prepis = True Then
-                keyxy = &H2E
                 _textForm.RtfBox.Focus()
-                keybd_event(keyxy, 0, 0, 0)
-                keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                keybd_event(Keys.Delete, 0, 0, 0)
+                keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 If LCase(znak) = "ch" Then
                     _textForm.RtfBox.Focus()
-                    keybd_event(keyxy, 0, 0, 0)
-                    keybd_event(keyxy, 0, KEYEVENTF_KEYUP, 0)
+                    keybd_event(Keys.Delete, 0, 0, 0)
+                    keybd_event(Keys.Delete, 0, KEYEVENTF_KEYUP, 0)
                 End If
             End If
 

@@ -30,7 +30,7 @@ Partial Public Class Key
     ''' This is a field, not a Const like KEYEVENTF_KEYUP, so its value can be reassigned at run
     ''' time.
     ''' </summary>
-    Private VK_KLAVES As Integer = &H14
+    Private VK_KLAVES As Integer = Keys.CapsLock
     ''' <summary>
     ''' Passed in dwFlags to mark the event as a key release rather than a press.
     ''' </summary>

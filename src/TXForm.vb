@@ -147,10 +147,10 @@ iny:        ForeColorSample.BackColor = RtfBox.SelectionColor
         ' FontStyle flags are Bold=1, Italic=2, Underline=4, Strikeout=8. They are removed
         ' highest first, e.g. 13 = 8+4+1 gives strikeout, underline and bold.
         Dim STL As Int32 : STL = CInt(RtfBox.SelectionFont.Style)
-        If STL >= 8 Then StrikeoutButton.BorderStyle = BorderStyle.FixedSingle : RichIsStrikethrough = True : STL -= 8
-        If STL >= 4 Then UnderlineButton.BorderStyle = BorderStyle.FixedSingle : RichIsUnderline = True : STL -= 4
-        If STL >= 2 Then ItalicButton.BorderStyle = BorderStyle.FixedSingle : RichIsItalic = True : STL -= 2
-        If STL >= 1 Then BoldButton.BorderStyle = BorderStyle.FixedSingle : RichIsBold = True
+        If STL >= FontStyle.Strikeout Then StrikeoutButton.BorderStyle = BorderStyle.FixedSingle : RichIsStrikethrough = True : STL -= FontStyle.Strikeout
+        If STL >= FontStyle.Underline Then UnderlineButton.BorderStyle = BorderStyle.FixedSingle : RichIsUnderline = True : STL -= FontStyle.Underline
+        If STL >= FontStyle.Italic Then ItalicButton.BorderStyle = BorderStyle.FixedSingle : RichIsItalic = True : STL -= FontStyle.Italic
+        If STL >= FontStyle.Bold Then BoldButton.BorderStyle = BorderStyle.FixedSingle : RichIsBold = True
 end1:
     End Sub
 
@@ -163,8 +163,8 @@ end1:
         Else
             warning = "Pozor, funkcia ovplyvní formátovanie!" & Chr(13) & Chr(10) & "Chcete ju skutočne použiť?"
         End If
-        ' Callers compare NoValue with 7, the MsgBox result for No. The question is only asked
-        ' while Nstatus is set; otherwise NoValue stays 0.
+        ' Callers compare NoValue with MsgBoxResult.No. The question is only asked while Nstatus
+        ' is set; otherwise NoValue stays 0.
         NoValue = MsgBox(warning, vbYesNo + vbCritical + vbQuestion, Nothing)
     End Sub
 
@@ -472,7 +472,7 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
         If Not Rich Then
             If TXT.SelectedText = "" Then Exit Sub
             Formatovanie()
-            If NoValue = 7 Then Exit Sub
+            If NoValue = MsgBoxResult.No Then Exit Sub
             ToUndo()
             TXT.SelectedText = UCase(TXT.SelectedText)
             ' The selection is collapsed so a second click does not act on the same text
@@ -482,7 +482,7 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
         Else
             If RtfBox.SelectedText = "" Then Exit Sub
             Formatovanie()
-            If NoValue = 7 Then Exit Sub
+            If NoValue = MsgBoxResult.No Then Exit Sub
             ToUndo()
             RtfBox.SelectedText = UCase(RtfBox.SelectedText)
             RtfBox.SelectionLength = 0
@@ -495,7 +495,7 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
         If Not Rich Then
             If TXT.SelectedText = "" Then Exit Sub
             Formatovanie()
-            If NoValue = 7 Then Exit Sub
+            If NoValue = MsgBoxResult.No Then Exit Sub
             ToUndo()
             TXT.SelectedText = LCase(TXT.SelectedText)
             TXT.SelectionLength = 0
@@ -503,7 +503,7 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
         Else
             If RtfBox.SelectedText = "" Then Exit Sub
             Formatovanie()
-            If NoValue = 7 Then Exit Sub
+            If NoValue = MsgBoxResult.No Then Exit Sub
             ToUndo()
             RtfBox.SelectedText = LCase(RtfBox.SelectedText)
             RtfBox.SelectionLength = 0
@@ -522,7 +522,7 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
         If Not Rich Then
             If TXT.SelectedText = "" Then Exit Sub
             Formatovanie()
-            If NoValue = 7 Then Exit Sub
+            If NoValue = MsgBoxResult.No Then Exit Sub
             ToUndo()
             b1 = TXT.SelectedText
             b2 = ""
@@ -535,7 +535,7 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
         Else
             If RtfBox.SelectedText = "" Then Exit Sub
             Formatovanie()
-            If NoValue = 7 Then Exit Sub
+            If NoValue = MsgBoxResult.No Then Exit Sub
             ToUndo()
             b1 = RtfBox.SelectedText
             b2 = ""
@@ -559,7 +559,7 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
         Dim i As Integer
         Dim SB As New System.Text.StringBuilder
         Formatovanie()
-        If NoValue = 7 Then Exit Sub
+        If NoValue = MsgBoxResult.No Then Exit Sub
         ToUndo()
         If Not Rich Then
             For i = 0 To TXT.Lines.Length - 1
@@ -580,8 +580,8 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
 
     ''' <summary>
     ''' Replaces accented characters in the selection. Each character is searched in rows 0 to
-    ''' 37 of dia.Dia, so that list must hold at least 38 items. A match takes the item at the
-    ''' same index in dia.OK, a later matching row overrides an earlier one, and unmatched
+    ''' 37 of unic.Dia, so that list must hold at least 38 items. A match takes the item at the
+    ''' same index in unic.OK, a later matching row overrides an earlier one, and unmatched
     ''' characters are copied unchanged.
     ''' </summary>
     Private Sub Diakritika(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiacriticsButton.Click
@@ -589,19 +589,18 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
         Dim ii As Int32, iii As Int32
         Dim OK As String, j As Int32, jj As Int32
         Dim vstup As String, OKp As String, p As Int32, pp2 As String
-        Dim dia As DiaForm : dia = unic
         If Not Rich Then
             If TXT.SelectedText = "" Then Exit Sub
             Formatovanie()
-            If NoValue = 7 Then Exit Sub
+            If NoValue = MsgBoxResult.No Then Exit Sub
             ToUndo()
             OK = ""
             pp = ""
             b1 = TXT.SelectedText
             For i = 1 To Len(b1)
                 For ii = 0 To 37
-                    For iii = 1 To Len(dia.Dia.Items(ii))
-                        If Mid(b1, i, 1) = Mid(dia.Dia.Items(ii), iii, 1) Then OK = dia.OK.Items(ii)
+                    For iii = 1 To Len(unic.Dia.Items(ii))
+                        If Mid(b1, i, 1) = Mid(unic.Dia.Items(ii), iii, 1) Then OK = unic.OK.Items(ii)
                     Next iii
                 Next ii
                 If OK = "" Then pp = pp & Mid(b1, i, 1) Else pp = pp & OK
@@ -611,15 +610,15 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
         Else
             If RtfBox.SelectedText = "" Then Exit Sub
             Formatovanie()
-            If NoValue = 7 Then Exit Sub
+            If NoValue = MsgBoxResult.No Then Exit Sub
             ToUndo()
             OKp = ""
             pp2 = ""
             vstup = RtfBox.SelectedText
             For j = 1 To Len(vstup)
                 For jj = 0 To 37
-                    For p = 1 To Len(dia.Dia.Items(jj))
-                        If Mid(vstup, j, 1) = Mid(dia.Dia.Items(jj), p, 1) Then OKp = dia.OK.Items(jj)
+                    For p = 1 To Len(unic.Dia.Items(jj))
+                        If Mid(vstup, j, 1) = Mid(unic.Dia.Items(jj), p, 1) Then OKp = unic.OK.Items(jj)
                     Next p
                 Next jj
                 If OKp = "" Then pp2 = pp2 & Mid(vstup, j, 1) Else pp2 = pp2 & OKp
@@ -627,7 +626,6 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
             Next j
             RtfBox.SelectedText = pp2
         End If
-        dia = Nothing
         ToRedo()
     End Sub
 
@@ -655,7 +653,7 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
     Private Sub TriedAZ(ByVal sender As Object, ByVal e As System.EventArgs) Handles TriedAzButton.Click
         Dim i As Integer
         Formatovanie()
-        If NoValue = 7 Then Exit Sub
+        If NoValue = MsgBoxResult.No Then Exit Sub
         ToUndo()
         If Not Rich Then
             For i = 0 To TXT.Lines.Length - 1
@@ -687,7 +685,7 @@ err2:       ret = CType(FontFamilyList.Font.Clone(), Font)
     Private Sub TriedZA(ByVal sender As Object, ByVal e As System.EventArgs) Handles TriedZaButton.Click
         Dim i As Integer
         Formatovanie()
-        If NoValue = 7 Then Exit Sub
+        If NoValue = MsgBoxResult.No Then Exit Sub
         ToUndo()
         If Not Rich Then
             For i = 0 To TXT.Lines.Length - 1
