@@ -34,14 +34,12 @@ Public Class Calc
 
     Private Sub DigitsAndSeparator(ByVal sender As Object, ByVal e As System.EventArgs) Handles Digit2Button.Click, Digit3Button.Click, Digit5Button.Click, Digit4Button.Click, Digit6Button.Click, Digit7Button.Click, Digit8Button.Click, Digit9Button.Click, Digit0Button.Click, Digit1Button.Click, DecimalButton.Click
         KeyClick()
-        Dim a As String = CType(lg.List.Items.Item(counter), String), b As String
-        b = CType(sender.tag, String)
-        lg.List.Items.Item(counter) = a & b
+        lg.List.Items.Item(counter) = lg.List.Items.Item(counter) & sender.tag
     End Sub
     Private Sub ClearEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         KeyClick()
         ' Keeps only the operator character, e.g. "+123" becomes "+".
-        lg.List.Items.Item(counter) = Mid(CType(lg.List.Items.Item(counter), String), 1, 1)
+        lg.List.Items.Item(counter) = Mid(lg.List.Items.Item(counter), 1, 1)
     End Sub
     Private Sub Mocnina(ByVal sender As Object, ByVal e As System.EventArgs) Handles PowerButton.Click
         KeyClick()
@@ -69,7 +67,7 @@ Public Class Calc
 
         ' Takes the number from the current line, which is the new result if one was just added.
         ' An empty number, as in "=" alone, reads as 0. Negative input gives 0.
-        Double.TryParse(Mid(CType(lg.List.Items.Item(counter), String), 2), d)
+        Double.TryParse(Mid(lg.List.Items.Item(counter), 2), d)
         If d >= 0 Then v = Math.Sqrt(d) Else v = 0
         lg.List.Items.Add("=" & v)
         counter += 1
@@ -133,9 +131,9 @@ Public Class Calc
     Private Sub Znamienko(ByVal sender As Object, ByVal e As System.EventArgs) Handles SignButton.Click
         Dim a As String
         KeyClick()
-        a = Mid(CType(lg.List.Items.Item(counter), String), 2, 1)
+        a = Mid(lg.List.Items.Item(counter), 2, 1)
         ' Toggles a minus right after the operator: "+5" becomes "+-5" and back.
-        If a = "-" Then lg.List.Items.Item(counter) = Mid(CType(lg.List.Items.Item(counter), String), 1, 1) & Mid(CType(lg.List.Items.Item(counter), String), 3) Else lg.List.Items.Item(counter) = Mid(CType(lg.List.Items.Item(counter), String), 1, 1) & "-" & Mid(CType(lg.List.Items.Item(counter), String), 2)
+        If a = "-" Then lg.List.Items.Item(counter) = Mid(lg.List.Items.Item(counter), 1, 1) & Mid(lg.List.Items.Item(counter), 3) Else lg.List.Items.Item(counter) = Mid(lg.List.Items.Item(counter), 1, 1) & "-" & Mid(lg.List.Items.Item(counter), 2)
     End Sub
     ''' <summary>
     ''' Applies the current line's operator to the previous line's number. For an "=" line no branch
@@ -145,10 +143,10 @@ Public Class Calc
         On Error GoTo Chyba
         ' Parsing follows the current culture, so the decimal key's comma only reads as a
         ' separator where that culture uses one.
-        p = CType(Mid(CType(lg.List.Items(counter - 1), String), 2), Double)
+        p = CType(Mid(lg.List.Items(counter - 1), 2), Double)
         On Error GoTo Chyba2
-        d = CType(Mid(CType(lg.List.Items(counter), String), 2), Double)
-        op = Mid(CType(lg.List.Items(counter), String), 1, 1)
+        d = CType(Mid(lg.List.Items(counter), 2), Double)
+        op = Mid(lg.List.Items(counter), 1, 1)
         If op = "+" Then v = p + d
         If op = "-" Then v = p - d
         If op = "×" Then v = p * d
@@ -158,10 +156,10 @@ Public Class Calc
 ' An empty number, as in "+" alone, fails to parse. Prefixing "0" reads it as 0, and Resume Next
 ' continues after the failed line.
 Chyba:
-        p = CType("0" & Mid(CType(lg.List.Items(counter - 1), String), 2), Double)
+        p = CType("0" & Mid(lg.List.Items(counter - 1), 2), Double)
         Resume Next
 Chyba2:
-        d = CType("0" & Mid(CType(lg.List.Items(counter), String), 2), Double)
+        d = CType("0" & Mid(lg.List.Items(counter), 2), Double)
         Resume Next
     End Sub
 
